@@ -5,12 +5,6 @@ Partial Public Class Form10
     'maxY2は縦軸目盛値、maxYは大きいほうの縦軸目盛値
     'sciはスクロールバーの値、scは表示する分布の幅が何個分かを表す数値
 #End Region
-#Region "Marshal"
-    <Runtime.InteropServices.DllImport("gdi32.dll")> _
-        Private Shared Function BitBlt(ByVal hdcDest As IntPtr, ByVal nXDest As Integer, ByVal nYDest As Integer, ByVal nWidth As Integer, ByVal nHeight As Integer, ByVal hdcSrc As IntPtr, ByVal nXSrc As Integer, ByVal nYSrc As Integer, ByVal dwRop As Integer) As Boolean
-    End Function
-    Private Const SRCCOPY As Integer = &HCC0020
-#End Region
 #Region "Form10_Load"
     Private Sub Sagyo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Lets the form see key presses before the focused control does.

@@ -75,4 +75,52 @@ Partial Class Form11
     Friend WithEvents Label48 As Label
     Friend WithEvents Button5 As Button
     Friend WithEvents Label53 As Label
+    Friend WithEvents Label149 As Label
+    Friend WithEvents Label150 As Label
+    Friend WithEvents Label151 As Label
+    Friend WithEvents Label152 As Label
+    Friend WithEvents Label153 As Label
+    Friend WithEvents Label154 As Label
+    Friend WithEvents Label155 As Label
+    Friend WithEvents Label156 As Label
+    Friend WithEvents Label157 As Label
+    Friend WithEvents Label158 As Label
+    Friend WithEvents Label159 As Label
+    Friend WithEvents Label160 As Label
+    Friend WithEvents Label161 As Label
+    Friend WithEvents Label162 As Label
+    Friend WithEvents Label163 As Label
+    Friend WithEvents Label164 As Label
+    Friend WithEvents Label165 As Label
+    Friend WithEvents Label166 As Label
+    Friend WithEvents Label167 As Label
+    Friend WithEvents Label168 As Label
+    Friend WithEvents Label169 As Label
+    Friend WithEvents Label170 As Label
+    Friend WithEvents Label171 As Label
+    Friend WithEvents Label172 As Label
+    Friend WithEvents Label173 As Label
+    Friend WithEvents Label175 As Label
+    Friend WithEvents Label176 As Label
+    Friend WithEvents Label177 As Label
+    Friend WithEvents Label178 As Label
+    Friend WithEvents Label179 As Label
+    Friend WithEvents Label180 As Label
+    Friend WithEvents Label45 As Label
+    Friend WithEvents Label52 As Label
+    Friend WithEvents Label193 As Label
+    Friend WithEvents Label195 As Label
+    Friend WithEvents Label202 As Label
+    Friend WithEvents Label205 As Label
+    Friend WithEvents Label208 As Label
+    Friend WithEvents Label211 As Label
+    Friend WithEvents Label214 As Label
+    Friend WithEvents Label216 As Label
+    Friend WithEvents Panel5 As Panel
+    Friend WithEvents Label33 As Label
+    Friend WithEvents Label54 As Label
+    Friend WithEvents Label65 As Label
+    Friend WithEvents Label69 As Label
+    Friend WithEvents Label78 As Label
+    Friend WithEvents Label79 As Label
 End Class

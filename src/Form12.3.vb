@@ -5,6 +5,13 @@ Imports System.IO
 Partial Public Class Form12
     Inherits Form
 
+    Private x As String = ""
+    Private 原点 As Integer = 500
+    Private 下限 As Integer = 50
+    Private 天井 As Integer = 350
+    Private 実線限界 As Double = 0.5
+    Private confir As Integer = 0
+
     Private Sub Sagyo_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         KeyPreview = True
 

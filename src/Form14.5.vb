@@ -7,7 +7,6 @@ Partial Public Class Form14
 
     End Sub
 
-    Private Const SRCCOPY As Integer = &HCC0020
     Public Sub PrintForm(frm As Form)
         memoryImage = CaptureControl(frm)
         Dim pd As PrintDocument = New PrintDocument()

@@ -551,7 +551,6 @@ Partial Public Class Form15
     End Sub
 
 #Region "印刷"
-    Private Const SRCCOPY As Int32 = &HCC0020
 
     ''' <summary>
     ''' memoryImage is read by PrintDocument1_PrintPage. It must be set before Print and disposed

@@ -1,6 +1,20 @@
 Partial Public Class Form17
     Inherits System.Windows.Forms.Form
 
+    Private presamSu As Long, presamSu2 As Long, sampleSu As Long, sampleSu2 As Long
+    Private prejiyuDo As Long, jiyuDo As Long
+    Private HS As Integer
+    Private maxY1 As Double, maxY2 As Double, premaxY1 As Double, premaxY2 As Double
+    Private ramudax As Double, ramuday As Double, jizenmaeshaku As Double, jizenmaeshaku2 As Double
+    Private jigoMenseki As Double, jigoMenseki2 As Double, jizenMenseki As Double, jizenMenseki2 As Double
+    Private heikinx As Double, heikiny As Double, heikinxx As Double, heikinyy As Double
+    Private Pprheikix As Double, Pprheikiy As Double
+    Private prheiki1x As Double, prheiki1y As Double, prheiki2x As Double, prheiki2y As Double
+    Private kanheiki1x As Double, kanheiki1y As Double, kanheiki2x As Double, kanheiki2y As Double
+    Private maeshaku1x As Double, maeshaku1y As Double, maeshaku2x As Double, maeshaku2y As Double
+    Private hhoWa1x As Double, hhoWa1y As Double, hhoWa2x As Double, hhoWa2y As Double
+    Private n As Double, nn As Double
+
     Private Sub Sagyo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub

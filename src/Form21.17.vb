@@ -1,13 +1,6 @@
 Partial Public Class Form21
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' This is 0xCC0020, the GDI raster operation that copies source pixels unchanged.
-    ''' </summary>
-    Private Const SRCCOPY As Integer = 13369376 'SRCCOPY constant value for blit transfer from source to destination
-    <System.Runtime.InteropServices.DllImport("gdi32.dll", EntryPoint:="BitBlt")>
-    Private Shared Function BitBlt(hdcDest As IntPtr, nXDest As Integer, nYDest As Integer, nWidth As Integer, nHeight As Integer, hdcSrc As IntPtr, nXSrc As Integer, nYSrc As Integer, dwRop As Integer) As Boolean
-    End Function
 
     Private Sub XBar_ValueChanged(sender As Object, e As EventArgs) Handles XBar.ValueChanged
         ' Refresh repaints at once, before the notice visibility is decided below. The label

@@ -354,11 +354,6 @@ Partial Public Class Form6
         End If
     End Sub
 
-    Private Declare Function BitBlt Lib "gdi32.dll" (ByVal hdcDest As IntPtr, ByVal nXDest As Integer, ByVal nYDest As Integer, ByVal nWidth As Integer, ByVal nHeight As Integer, ByVal hdcSrc As IntPtr, ByVal nXSrc As Integer, ByVal nYSrc As Integer, ByVal dwRop As Integer) As Boolean
-    ''' <summary>
-    ''' The raster operation named SRCCOPY copies the source pixels to the destination unchanged.
-    ''' </summary>
-    Private Const SRCCOPY As Int32 = &HCC0020
 
     ''' <summary>
     ''' Returns a new bitmap holding a copy of the control's client area as it currently appears on

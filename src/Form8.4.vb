@@ -3,21 +3,6 @@ Imports System.Drawing.Printing
 Partial Public Class Form8
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' GDI raster operation that copies source pixels unchanged.
-    ''' </summary>
-    Const SRCCOPY As Int32 = &HCC0020
-
-    Private Declare Function BitBlt Lib "gdi32.dll" ( _
-        ByVal hdcDest As IntPtr, _
-        ByVal nXDest As Integer, _
-        ByVal nYDest As Integer, _
-        ByVal nWidth As Integer, _
-        ByVal nHeight As Integer, _
-        ByVal hdcSrc As IntPtr, _
-        ByVal nXSrc As Integer, _
-        ByVal nYSrc As Integer, _
-        ByVal dwRop As Integer) As Boolean
 
     Private Sub Label46_Click(sender As System.Object, e As System.EventArgs) Handles Label46.Click
 

@@ -73,4 +73,20 @@ Partial Class FormExtra1
     Friend WithEvents ButtonVer As Button
     Friend WithEvents ButtonPO As Button
     Friend WithEvents Panelmid As Panel
+    Friend WithEvents Button1 As Button
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents Panel2 As Panel
+    Friend WithEvents Panel3 As Panel
+    Friend WithEvents Panel4 As Panel
+    Friend WithEvents Button3 As Button
+    Friend WithEvents Button4 As Button
+    Friend WithEvents Label8 As Label
+    Friend WithEvents Label9 As Label
+    Friend WithEvents RadioButton2 As RadioButton
+    Friend WithEvents Label15 As Label
+    Friend WithEvents Label39 As Label
+    Friend WithEvents Label40 As Label
+    Friend WithEvents Label48 As Label
+    Friend WithEvents Label41 As Label
+    Friend WithEvents Label45 As Label
 End Class

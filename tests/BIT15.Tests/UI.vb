@@ -1,0 +1,48 @@
+Imports System.Threading
+
+''' <summary>
+''' Runs test code on one long-lived STA thread, the thread that first touches Module1 and so
+''' creates and owns every form, as the program's own main thread does.
+''' </summary>
+Module UI
+    Private ReadOnly work As New System.Collections.Concurrent.BlockingCollection(Of Action)
+    Private ReadOnly thread As Thread = StartThread()
+
+    Private Function StartThread() As Thread
+        Dim t As New Thread(Sub()
+                                For Each a In work.GetConsumingEnumerable()
+                                    a()
+                                Next
+                            End Sub)
+        t.SetApartmentState(ApartmentState.STA)
+        t.IsBackground = True
+        t.Start()
+        Return t
+    End Function
+
+    ''' <summary>Runs body on the UI thread and rethrows what it throws.</summary>
+    Sub Run(body As Action)
+        Dim err As Exception = Nothing
+        Using done As New ManualResetEventSlim()
+            work.Add(Sub()
+                         Try
+                             body()
+                         Catch ex As Exception
+                             err = ex
+                         Finally
+                             done.Set()
+                         End Try
+                     End Sub)
+            done.Wait()
+        End Using
+        If err IsNot Nothing Then Throw New Exception(err.Message, err)
+    End Sub
+
+    ''' <summary>Lets the form handle its pending messages (paints, layout).</summary>
+    Sub Pump()
+        For k = 1 To 5
+            Application.DoEvents()
+            Thread.Sleep(20)
+        Next
+    End Sub
+End Module
