@@ -5,10 +5,7 @@ set -e
 here=$(cd "$(dirname "$0")" && pwd)
 export MONO_IOMAP=all MONO_MWF_SCALING=disable FONTCONFIG_FILE="$here/stubs/fonts.conf"
 if [ -z "$DISPLAY" ]; then
-  Xvfb :87 -screen 0 1280x1024x24 -nolisten tcp >/dev/null 2>&1 &
-  trap "kill $! 2>/dev/null" EXIT
-  export DISPLAY=:87
-  sleep 1
+  exec xvfb-run -a -s "-screen 0 1280x1024x24" bash "$0" "$@"
 fi
 case "$1" in
   start)
@@ -17,11 +14,12 @@ case "$1" in
   test)
     dotnet build "$here/tests/BIT15.Tests" -nologo -v q
     runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
+    log=$(mktemp)
     cd "$here/tests/BIT15.Tests/bin/Debug/net48"
-    mono "$runner" BIT15.Tests.dll -parallel none -noshadow | tee /tmp/bit15-tests.log
+    mono "$runner" BIT15.Tests.dll -parallel none -noshadow | tee "$log"
     rc=${PIPESTATUS[0]}
     # The plain closing line that CI reads.
-    grep -o 'Total: [0-9]*, Errors: [0-9]*, Failed: [0-9]*' /tmp/bit15-tests.log | tail -1 |
+    grep -o 'Total: [0-9]*, Errors: [0-9]*, Failed: [0-9]*' "$log" | tail -1 |
       awk -F'[:,] *' '{print $2-$4-$6 " passed, " $4+$6 " failed"}'
     exit $rc ;;
   *) echo "usage: bash bit15.sh start|test" >&2; exit 2 ;;
