@@ -1602,7 +1602,7 @@ Partial Public Class Form7
         '
         Me.Label96.Location = New System.Drawing.Point(700, 520)
         Me.Label96.Name = "Label96"
-        Me.Label96.Size = New System.Drawing.Size(92, 16)
+        Me.Label96.Size = New System.Drawing.Size(85, 16)
         Me.Label96.TabIndex = 288
         Me.Label96.Text = "、分散"
         '
@@ -1618,7 +1618,7 @@ Partial Public Class Form7
         '
         Me.Label7.Location = New System.Drawing.Point(697, 608)
         Me.Label7.Name = "Label7"
-        Me.Label7.Size = New System.Drawing.Size(95, 16)
+        Me.Label7.Size = New System.Drawing.Size(88, 16)
         Me.Label7.TabIndex = 290
         Me.Label7.Text = "、分散"
         '

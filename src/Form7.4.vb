@@ -470,4 +470,138 @@ Partial Public Class Form7
 
     End Sub
 
+    Private Sub NumericUpDown2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown2.ValueChanged
+
+        Me.Refresh()
+
+    End Sub
+
+    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
+
+        Me.Refresh()
+
+    End Sub
+
+    Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
+
+        Me.Refresh()
+
+    End Sub
+
+    Private Sub HScrollBar1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HScrollBar1.ValueChanged
+
+        Me.Refresh()
+
+    End Sub
+
+    Private Sub HScrollBar2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HScrollBar2.ValueChanged
+
+        Me.Refresh()
+
+    End Sub
+
+    ''' <summary>
+    ''' 初期表示: puts the inputs back to the designer's values.
+    ''' </summary>
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        ' HScrollBar2 goes back first, so the later repaints already use the -1000..1000 bar ranges.
+        HScrollBar1.Value = 0
+        HScrollBar2.Value = 0
+        RadioButton1.Checked = True
+        NumericUpDown1.Value = 5
+        NumericUpDown2.Value = 5
+        NumericUpDown3.Value = 5
+        NumericUpDown4.Value = 5
+
+        LabelmaeHeikin.Text = "****"
+        LabelmaeHeikin2.Text = "****"
+        Labelkansokuheikin.Text = 0
+        Labelkansokuheikin2.Text = 0
+        Labelheihouwa.Text = 100
+        Labelheihouwa2.Text = 100
+
+        ' A TrackBar rejects a Value outside its current range, so the range is set first.
+        maeHeikinBar.Minimum = -1000
+        maeHeikinBar.Maximum = 1000
+        maeHeikinBar.Value = 0
+        maeHeikinBar2.Minimum = -1000
+        maeHeikinBar2.Maximum = 1000
+        maeHeikinBar2.Value = 0
+        maeshakuBar.Value = 100
+        maeshakuBar2.Value = 100
+        kansokuheikinBar.Minimum = -1000
+        kansokuheikinBar.Maximum = 1000
+        kansokuheikinBar.Value = 0
+        kansokuheikinBar2.Minimum = -1000
+        kansokuheikinBar2.Maximum = 1000
+        kansokuheikinBar2.Value = 0
+        heihouwaBar.Value = 100
+        heihouwaBar2.Value = 100
+
+        LabelJogen.Text = 100
+        LabelKagen.Text = -100
+        TrackBarJogen.Value = 250
+        TrackBarKagen.Value = 0
+
+        Label200.Text = 100
+        Label201.Text = -100
+        Label202.Text = 100
+        Label203.Text = -100
+
+        probValue.Text = "***"
+    End Sub
+
+    ''' <summary>
+    ''' Captures the form as an image and prints it through a user-chosen printer.
+    ''' </summary>
+    Public Sub PrintForm(frm As Form)
+        memoryImage = CaptureControl(frm)
+        Dim pd As New System.Drawing.Printing.PrintDocument()
+        AddHandler pd.PrintPage, AddressOf PrintDocument1_PrintPage
+        Dim ppd As New PrintDialog()
+        ppd.Document = pd
+        If ppd.ShowDialog() = DialogResult.OK Then
+            pd.Print()
+        End If
+        ' Print returns after the last page, so the capture is released only after use.
+        memoryImage.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' Returns a new bitmap holding a copy of the control's client area as it is on screen.
+    ''' </summary>
+    Public Function CaptureControl(ByVal ctrl As Control) As Bitmap
+        Dim g As Graphics = ctrl.CreateGraphics()
+        Dim b As Bitmap = New Bitmap(ctrl.ClientRectangle.Width, ctrl.ClientRectangle.Height, g)
+        Dim mg As Graphics = Graphics.FromImage(b)
+        ' Both device contexts are released before either Graphics is disposed.
+        Dim dc1 As IntPtr = g.GetHdc()
+        Dim dc2 As IntPtr = mg.GetHdc()
+        BitBlt(dc2, 0, 0, b.Width, b.Height, dc1, 0, 0, SRCCOPY)
+        g.ReleaseHdc(dc1)
+        mg.ReleaseHdc(dc2)
+        mg.Dispose()
+        g.Dispose()
+        Return b
+    End Function
+
+    ''' <summary>
+    ''' Each page shows the captured image at three quarters of its size, 0.35 inch from the corner.
+    ''' </summary>
+    Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+        Dim w As Int32 = memoryImage.Width
+        Dim h As Int32 = memoryImage.Height
+        w = CInt(w * 0.75)
+        h = CInt(h * 0.75)
+        e.Graphics.DrawImage(memoryImage, 35, 35, w, h)
+    End Sub
+
+    Private Sub ButtonPO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPO.Click
+        ' Any runtime error in PrintForm ends the click without a message.
+        On Error GoTo L0
+        PrintForm(Me)
+
+L0:
+    End Sub
+
 End Class
