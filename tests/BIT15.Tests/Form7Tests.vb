@@ -19,6 +19,7 @@ Public Class Form7Tests
         UI.Run(Sub()
                    Dim f = Module1.F7
                    f.Show()
+                   UI.Pump()
                    f.RadioButton1.Checked = True
                    f.Refresh()
                    Assert.Equal("***", f.Label106.Text)
@@ -36,6 +37,7 @@ Public Class Form7Tests
         UI.Run(Sub()
                    Dim f = Module1.F7
                    f.Show()
+                   UI.Pump()
                    f.RadioButton2.Checked = True
                    f.HScrollBar1.Value = 40
                    f.HScrollBar2.Value = 30
