@@ -3,6 +3,11 @@ Partial Public Class FormExtra1
 
 #Region " Windows フォーム デザイナで生成されたコード "
 
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+    End Sub
+
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.Panel1 = New System.Windows.Forms.Panel()
@@ -853,7 +858,7 @@ Partial Public Class FormExtra1
         Me.postmoodo.Name = "postmoodo"
         Me.postmoodo.Size = New System.Drawing.Size(104, 16)
         Me.postmoodo.TabIndex = 315
-        Me.postmoodo.Text = "0.08333333"
+        Me.postmoodo.Text = "-"
         Me.postmoodo.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'Label1
