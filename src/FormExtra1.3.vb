@@ -15,6 +15,142 @@ Partial Public Class FormExtra1
     Const SRCCOPY As Integer = &HCC0020
     Private Declare Function BitBlt Lib "gdi32.dll" (ByVal hdcDest As IntPtr, ByVal nXDest As Integer, ByVal nYDest As Integer, ByVal nWidth As Integer, ByVal nHeight As Integer, ByVal hdcSrc As IntPtr, ByVal nXSrc As Integer, ByVal nYSrc As Integer, ByVal dwRop As Integer) As Boolean
 
+    ''' <summary>
+    ''' Recomputes every figure and redraws both curves on each paint; the input handlers only call
+    ''' Refresh. π from 0 to 1 is plotted across pixels 450 to 950 between the axis lines at y=50
+    ''' and y=300. The red curve is the posterior and the blue curve is the prior.
+    ''' </summary>
+    Private Sub 平均推測_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
+
+        Dim tuika3 As System.Drawing.Graphics
+        tuika3 = Me.CreateGraphics()
+        Dim Fpen1 As New System.Drawing.Pen(Drawing.Color.Red, 2)
+        Dim tuika As System.Drawing.Graphics
+        tuika = Me.CreateGraphics()
+        Dim Fpen2 As New System.Drawing.Pen(Drawing.Color.Blue, 2)
+
+        Dim a0, b0, a, b As Double
+        Dim s As Integer = SeikoBar.Value
+        Dim f As Integer = SippaiBar.Value
+        SeikoLabel.Text = s
+        SippaiLabel.Text = f
+        siKouLabel.Text = s + f
+
+        ' 局所一様分布 P(π) ∝ π^(-1/2) (1-π)^(-1/2) is Be(1/2, 1/2); the earlier counts are not used.
+        If RadioButton1.Checked = True Then
+            maeSeikoBar.Enabled = False
+            maeSippaiBar.Enabled = False
+            maeSeikoLabel.Text = "***"
+            maeSippaiLabel.Text = "***"
+            a0 = 0.5
+            b0 = 0.5
+        End If
+        ' 自然共役事前分布: s0 earlier successes and f0 failures give Be(s0+1, f0+1), so no counts
+        ' give the uniform Be(1, 1).
+        If RadioButton2.Checked = True Then
+            maeSeikoBar.Enabled = True
+            maeSippaiBar.Enabled = True
+            maeSeikoLabel.Text = maeSeikoBar.Value
+            maeSippaiLabel.Text = maeSippaiBar.Value
+            a0 = maeSeikoBar.Value + 1
+            b0 = maeSippaiBar.Value + 1
+        End If
+        ' The posterior adds the observed successes and failures to the prior's parameters.
+        a = a0 + s
+        b = b0 + f
+
+        ' Be(a, b) has mean a/(a+b) and variance ab/((a+b)^2(a+b+1)); Be(1, 1) gives 0.5 and 1/12.
+        Labela.Text = a0
+        Labelb.Text = b0
+        kkitaichi.Text = Math.Round(a0 / (a0 + b0), 8)
+        bbunsan.Text = Math.Round(a0 * b0 / ((a0 + b0) * (a0 + b0) * (a0 + b0 + 1)), 8)
+        mmoodo.Text = モード(a0, b0)
+        moodo.Text = mmoodo.Text
+
+        LabelAA.Text = a
+        LabelBB.Text = b
+        kitaichi.Text = Math.Round(a / (a + b), 8)
+        Lbunsan.Text = Math.Round(a * b / ((a + b) * (a + b) * (a + b + 1)), 8)
+        postmoodo.Text = モード(a, b)
+
+        Dim i, k As Integer
+        Dim x As Double
+        Dim wb(500) As Integer
+        Dim hb(500) As Double
+        Dim hj(500) As Integer
+        Dim wb0(500) As Integer
+        Dim hb0(500) As Double
+        Dim hj0(500) As Integer
+        Dim 面積 As Double = 0
+        Dim 面積0 As Double = 0
+        Dim 分母 As Double = 0
+
+        ' Areas under π^(a-1)(1-π)^(b-1) by the midpoint rule over 250 strips of 0.004, one per
+        ' range-bar step. The rule never reads π=0 or 1, where a parameter below 1 is infinite.
+        For k = 0 To 249
+            x = 0.004 * (k + 0.5)
+            面積 = 面積 + 0.004 * x ^ (a - 1) * (1 - x) ^ (b - 1)
+            面積0 = 面積0 + 0.004 * x ^ (a0 - 1) * (1 - x) ^ (b0 - 1)
+        Next k
+
+        ' Pixel 450+i is π = 0.002*i; the two end pixels are read half a pixel inside.
+        For i = 0 To 500
+            x = 0.002 * i
+            If i = 0 Then x = 0.001
+            If i = 500 Then x = 0.999
+            wb(i) = i + 450
+            hb(i) = x ^ (a - 1) * (1 - x) ^ (b - 1) / 面積
+            wb0(i) = i + 450
+            hb0(i) = x ^ (a0 - 1) * (1 - x) ^ (b0 - 1) / 面積0
+            分母 = Math.Max(分母, Math.Max(hb(i), hb0(i)))
+        Next i
+
+        For i = 0 To 500
+            ' The highest point of the two curves is 250 px high, and a zero density lands on y=300.
+            hj(i) = 300 - Math.Round(hb(i) / 分母 * 250)
+            hj0(i) = 300 - Math.Round(hb0(i) / 分母 * 250)
+            tuika3.DrawLine(Fpen1, wb(i), hj(i), wb(i), hj(i))
+            tuika.DrawLine(Fpen2, wb0(i), hj0(i), wb0(i), hj0(i))
+        Next i
+
+        For i = 0 To 499
+            tuika3.DrawLine(Fpen1, wb(i), hj(i), wb(i + 1), hj(i + 1))
+            tuika.DrawLine(Fpen2, wb0(i), hj0(i), wb0(i + 1), hj0(i + 1))
+        Next i
+
+        ' A range-bar value (0 to 250) is π = value*0.004, the same mapping as the panels' x.
+        LabelJogen.Text = Math.Round(TrackBarJogen.Value * 0.004, 3)
+        LabelKagen.Text = Math.Round(TrackBarKagen.Value * 0.004, 3)
+
+        Label200.Text = Math.Round(TrackBarKagen.Value * 0.004, 3)
+        Label201.Text = Math.Round(TrackBarJogen.Value * 0.004, 3)
+        Label202.Text = Math.Round(TrackBarKagen.Value * 0.004, 3)
+        Label203.Text = Math.Round(TrackBarJogen.Value * 0.004, 3)
+
+        ' The same midpoint strips between the bounds, over the whole area, so 0 to 1 gives 1.
+        Dim Seigun As Double = 0
+        Dim Seigun0 As Double = 0
+        For k = TrackBarKagen.Value To TrackBarJogen.Value - 1
+            x = 0.004 * (k + 0.5)
+            Seigun = Seigun + 0.004 * x ^ (a - 1) * (1 - x) ^ (b - 1) / 面積
+            Seigun0 = Seigun0 + 0.004 * x ^ (a0 - 1) * (1 - x) ^ (b0 - 1) / 面積0
+        Next k
+
+        Labelpost.Text = Math.Round(Seigun, 4)
+        probValue.Text = Math.Round(Seigun0, 4)
+    End Sub
+
+    ''' <summary>
+    ''' Mode of Be(a, b): (a-1)/(a+b-2), held to 0 or 1 where one parameter is below 1 and the
+    ''' density peaks at that end. With both at most 1 there is no single mode ("-").
+    ''' </summary>
+    Private Function モード(ByVal a As Double, ByVal b As Double) As String
+        If a <= 1 And b <= 1 Then
+            Return "-"
+        End If
+        Return Math.Round(Math.Max(0, Math.Min(1, (a - 1) / (a + b - 2))), 8)
+    End Function
+
     Private Sub maebunsanBar_ValueChanged(sender As Object, e As EventArgs)
 
         Me.Refresh()
