@@ -291,6 +291,8 @@ Public Class Form1
     End Sub
 
     Private Sub NumericUpDown2_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDown2.ValueChanged
+        ' Before the window exists (InitializeComponent) CreateGraphics would create it too early.
+        If Not IsHandleCreated Then Exit Sub
         ' Refresh repaints synchronously through 平均推測_Paint, which reads the new n and redraws the
         ' curves. The sums below use the values that paint left in the fields.
         Me.Refresh()

@@ -385,6 +385,8 @@ Public Class Form4
     End Sub
 
     Private Sub maeshakuBar_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles maeshakuBar.ValueChanged
+        ' Before the window exists (InitializeComponent) CreateGraphics would create it too early.
+        If Not IsHandleCreated Then Exit Sub
         Me.Refresh()
         Dim gr As System.Drawing.Graphics = Me.CreateGraphics()
         Dim p As New System.Drawing.Pen(Drawing.Color.Blue, 1)
