@@ -32,12 +32,11 @@ Module Module1
 
     ''' <summary>
     ''' STAThread is required by Windows Forms dialogs. The splash screen runs modally first, and
-    ''' Sagyo becomes the main form after it ends.
+    ''' Sagyo becomes the main form after it ends, unless Quit ended it.
     ''' </summary>
     <STAThread()> _
     Sub main()
-        PortalGamen.ShowDialog()
-        Application.Run(Sagyo)
+        If PortalGamen.ShowDialog() <> DialogResult.Abort Then Application.Run(Sagyo)
     End Sub
 
 End Module

@@ -46,8 +46,8 @@ Public Class PortalGamen
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        'プログラム終了
-        Application.Exit()
+        'プログラム終了: Abort ends the dialog and tells main not to open the menu.
+        Me.DialogResult = DialogResult.Abort
 
     End Sub
 
