@@ -15,6 +15,8 @@ Public Class StartTests
                                       End Sub
                    t.Start()
                    Module1.main()
+                   ' Closing the main form disposed the shared menu; later tests get a new one.
+                   Module1.Sagyo = New Sagyo()
                    Assert.True(shown)
                End Sub)
     End Sub
