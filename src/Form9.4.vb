@@ -1,3 +1,5 @@
+Imports System.Drawing.Printing
+
 Partial Public Class Form9
     Inherits System.Windows.Forms.Form
 
@@ -111,11 +113,23 @@ Partial Public Class Form9
         Me.Refresh()
     End Sub
 
+    Private Sub kansokuheikinBar3_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles kansokuheikinBar3.ValueChanged
+        Me.Refresh()
+    End Sub
+
     Private Sub heihouwaBar2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles heihouwaBar2.ValueChanged
         Me.Refresh()
     End Sub
 
+    Private Sub heihouwaBar3_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles heihouwaBar3.ValueChanged
+        Me.Refresh()
+    End Sub
+
     Private Sub maeHeikinBar2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles maeHeikinBar2.ValueChanged
+        Me.Refresh()
+    End Sub
+
+    Private Sub maeHeikinBar3_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles maeHeikinBar3.ValueChanged
         Me.Refresh()
     End Sub
 
@@ -158,6 +172,145 @@ Partial Public Class Form9
         CheckBox4.Enabled = True
         CheckBox5.Enabled = True
         CheckBox6.Enabled = True
+    End Sub
+
+    Private Sub RadioButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.Click
+        CheckBox4.Enabled = False
+        CheckBox5.Enabled = False
+        CheckBox6.Enabled = False
+    End Sub
+
+    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
+        Me.Refresh()
+    End Sub
+
+    ' 各グラフの表示/非表示はPaintがCheckBox1～6を読む
+    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
+        Me.Refresh()
+    End Sub
+
+    Private Sub CheckBox2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox2.CheckedChanged
+        Me.Refresh()
+    End Sub
+
+    Private Sub CheckBox3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox3.CheckedChanged
+        Me.Refresh()
+    End Sub
+
+    Private Sub CheckBox4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox4.CheckedChanged
+        Me.Refresh()
+    End Sub
+
+    Private Sub CheckBox5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox5.CheckedChanged
+        Me.Refresh()
+    End Sub
+
+    Private Sub CheckBox6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox6.CheckedChanged
+        Me.Refresh()
+    End Sub
+
+    Private Sub HScrollBar1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HScrollBar1.ValueChanged
+        Me.Refresh()
+    End Sub
+
+    '初期表示
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        ' HScrollBar1 first: its repaint moves the mean bars' ranges back around 0 before their
+        ' values are set.
+        HScrollBar1.Value = 0
+        RadioButton1.Checked = True
+        CheckBox1.Checked = True
+        CheckBox2.Checked = True
+        CheckBox3.Checked = True
+        CheckBox4.Checked = False
+        CheckBox5.Checked = False
+        CheckBox6.Checked = False
+        CheckBox4.Enabled = False
+        CheckBox5.Enabled = False
+        CheckBox6.Enabled = False
+
+        NumericUpDown1.Value = 2
+        NumericUpDown2.Value = 2
+        NumericUpDown3.Value = 2
+        NumericUpDown01.Value = 2
+        NumericUpDown02.Value = 2
+        NumericUpDown03.Value = 2
+
+        maeHeikinBar.Value = 0
+        maeHeikinBar2.Value = 0
+        maeHeikinBar3.Value = 0
+        maeshakuBar.Value = 100
+        kansokuheikinBar.Value = 0
+        kansokuheikinBar2.Value = 0
+        kansokuheikinBar3.Value = 0
+        heihouwaBar.Value = 100
+        heihouwaBar2.Value = 100
+        heihouwaBar3.Value = 100
+
+        TrackBarJogen.Value = 250
+        TrackBarKagen.Value = 0
+    End Sub
+
+    Public Sub PrintForm(ByVal frm As Form)
+        memoryImage = CaptureControl(frm)
+
+        'PrintDocumentオブジェクトの作成
+        Dim pd As System.Drawing.Printing.PrintDocument = _
+            New System.Drawing.Printing.PrintDocument
+
+        'PrintPageイベントハンドラの追加
+        AddHandler pd.PrintPage, AddressOf _
+            PrintDocument1_PrintPage
+
+        'プリンタを選択して印刷
+        Dim pdi As System.Windows.Forms.PrintDialog = _
+        New System.Windows.Forms.PrintDialog
+        pdi.Document = pd
+
+        If pdi.ShowDialog() = _
+            System.Windows.Forms.DialogResult.OK Then
+            pd.Print()
+        End If
+        memoryImage.Dispose()
+    End Sub
+    Public Function CaptureControl(ByVal ctrl As System.Windows.Forms.Control) As Bitmap
+
+        Dim g1 As Graphics = ctrl.CreateGraphics()
+
+        Dim img As Bitmap = New Bitmap(ctrl.ClientRectangle.Width, ctrl.ClientRectangle.Height, g1)
+
+        Dim g2 As Graphics = Graphics.FromImage(img)
+
+        Dim dc1 As IntPtr = g1.GetHdc()
+        Dim dc2 As IntPtr = g2.GetHdc()
+
+        BitBlt(dc2, 0, 0, img.Width, img.Height, dc1, 0, 0, SRCCOPY)
+
+        g1.ReleaseHdc(dc1)
+        g2.ReleaseHdc(dc2)
+
+        g2.Dispose()
+        g1.Dispose()
+
+        Return img
+    End Function
+    Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As PrintPageEventArgs)
+        Dim x As Integer = memoryImage.Width
+        Dim y As Integer = memoryImage.Height
+
+        x = x * 0.75
+        y = y * 0.75
+
+        ' 印刷する画像のサイズを指定
+        e.Graphics.DrawImage(memoryImage, 35, 35, x, y)
+
+    End Sub
+    Private Sub ButtonPO_Click(sender As System.Object, e As System.EventArgs) Handles ButtonPO.Click
+        On Error GoTo L0
+        PrintForm(Me)
+
+L0:
+
     End Sub
 
 End Class
