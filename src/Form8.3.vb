@@ -1370,7 +1370,7 @@ Partial Public Class Form8
             Label58.Location = New System.Drawing.Point(460, 530)
             Label58.Size = New System.Drawing.Size(300, 23)
             Label58.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-            Label58.Text = "⇒In prior diostribution, probability σ2^2 /σ1^2 ≦"
+            Label58.Text = "⇒In posterior diostribution, probability σ2^2 /σ1^2 ≦"
             ' Posterior counterpart of Label46, widened to 300x18 with the ratio written inline.
             Label8.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
             Label8.Location = New System.Drawing.Point(456, 508)

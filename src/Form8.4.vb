@@ -24,6 +24,109 @@ Partial Public Class Form8
         Me.Refresh()
     End Sub
 
+    ' νo + n stays at 29 or less for each population, so ν1, ν2 ≦ 28 and Paint never reads past
+    ' gmA(57). The value just entered gives way, so it never falls below its Minimum.
+    Private Sub NumericUpDown1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown1.ValueChanged
+        If NumericUpDown1.Value + NumericUpDown2.Value > 29 Then
+            NumericUpDown1.Value = 29 - NumericUpDown2.Value
+        End If
+        Me.Refresh()
+    End Sub
+
+    Private Sub NumericUpDown2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown2.ValueChanged
+        If NumericUpDown1.Value + NumericUpDown2.Value > 29 Then
+            NumericUpDown2.Value = 29 - NumericUpDown1.Value
+        End If
+        Me.Refresh()
+    End Sub
+
+    Private Sub NumericUpDown3_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown3.ValueChanged
+        If NumericUpDown4.Value + NumericUpDown3.Value > 29 Then
+            NumericUpDown3.Value = 29 - NumericUpDown4.Value
+        End If
+        Me.Refresh()
+    End Sub
+
+    Private Sub NumericUpDown4_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown4.ValueChanged
+        If NumericUpDown4.Value + NumericUpDown3.Value > 29 Then
+            NumericUpDown4.Value = 29 - NumericUpDown3.Value
+        End If
+        Me.Refresh()
+    End Sub
+
+    Private Sub heihouwaBar_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles heihouwaBar.ValueChanged
+        Me.Refresh()
+    End Sub
+
+    Private Sub heihouwaBar2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles heihouwaBar2.ValueChanged
+        Me.Refresh()
+    End Sub
+
+    Private Sub maeshakuBar_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles maeshakuBar.ValueChanged
+        Me.Refresh()
+    End Sub
+
+    Private Sub maeshakuBar2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles maeshakuBar2.ValueChanged
+        Me.Refresh()
+    End Sub
+
+    Private Sub yokoScaleBar_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles yokoScaleBar.ValueChanged
+        sci = yokoScaleBar.Value
+        If sci = 0 Then sc = 0.004
+        If sci = 1 Then sc = 0.02
+        If sci = 2 Then sc = 0.04
+        If sci = 3 Then sc = 0.08
+        If sci = 4 Then sc = 0.2
+        If sci = 5 Then sc = 0.4
+        If sci = 6 Then sc = 2.0
+        LabelSaidai.Text = sc * 250
+        LabelHanbun.Text = sc * 125
+        LabelJogen.Text = TrackBarJogen.Value * sc
+        Label201.Text = TrackBarJogen.Value * sc
+        Label203.Text = TrackBarJogen.Value * sc
+        Me.Refresh()
+    End Sub
+
+    Private Sub TrackBarJogen_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBarJogen.ValueChanged
+        ' The green marker sits on the last step of the probability sum, 2 pixels per step.
+        PanelJogen.Location = New System.Drawing.Point(450 + TrackBarJogen.Value * 2, 50)
+        sci = yokoScaleBar.Value
+        If sci = 0 Then sc = 0.004
+        If sci = 1 Then sc = 0.02
+        If sci = 2 Then sc = 0.04
+        If sci = 3 Then sc = 0.08
+        If sci = 4 Then sc = 0.2
+        If sci = 5 Then sc = 0.4
+        If sci = 6 Then sc = 2.0
+        LabelJogen.Text = TrackBarJogen.Value * sc
+        Label201.Text = TrackBarJogen.Value * sc
+        Label203.Text = TrackBarJogen.Value * sc
+        Me.Refresh()
+    End Sub
+
+    Private Sub Sagyo_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+    End Sub
+
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        If System.IO.File.Exists("BIT_manual.pdf") Then
+            System.Diagnostics.Process.Start("BIT_manual.pdf")
+        Else
+            MessageBox.Show("正しくインストールされてないか、または誤って削除された可能性があります", "ファイルが見つかりません")
+        End If
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        Me.Close()
+    End Sub
+
+    Private Sub ButtonVer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonVer.Click
+        versionD.ShowDialog()
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        MsgBox("グラフ曲線の縦軸方向は適当な縮尺を用い高さを一定以内に表示しております。" + vbCr + "計算結果は桁を丸めておりますので実際の数値と少し異なることがあります。" + vbCr + "確率は確率密度関数の積分にニュートン・コーツ法を用いて算出しておりますので、グラフ曲線の形によっては実際の値と大きく異なる場合があります。" + vbCr + "本ソフトの操作時に画面がちらつくことがあります。健康のため、ちらつきを見つめることや長時間連続してコンピュータを操作することはやめましょう。", MsgBoxStyle.Exclamation)
+    End Sub
+
 
     ''' <summary>
     ''' Each assigned value must lie within that control's Minimum and Maximum, or the assignment
