@@ -15,7 +15,8 @@ Partial Public Class Form10
     Private bunsan As Double
     Private heikin As Double
     Private myu As Double
-    Private gmA() As Decimal
+    ' gmA(k) = Γ(k/2), k = 0..57 (entry 0 is a filler 1), the same table as Form11.
+    Private gmA() As Decimal = {1D, 1.772453851D, 1D, 0.886226925D, 1D, 1.329340388D, 2D, 3.32335097D, 6D, 11.63172839D, 24D, 52.34277778D, 120D, 287.8852778D, 720D, 1871.254305D, 5040D, 14034.40729D, 40320D, 119292.462D, 362880D, 1133278.389D, 3628800D, 11899423.08D, 39916800D, 136843365.4D, 479001600D, 1710542068D, 6227020800D, 23092317917D, 87178291200D, 334838609800D, 1307674368000D, 5189998452000D, 20922789880000D, 85634974460000D, 355687428000000D, 1498612053000000D, 6402373704000000D, 27724322980000000D, 121645100400000000D, 540624298100000000D, 2432902007700000000D, 11082798110000000000D, 51090942160000000000D, 238280159400000000000D, 1124000728000000000000D, 5361303586000000000000D, 25852016730000000000000D, 125990634300000000000000D, 620448401600000000000000D, 3086768540000000000000000D, 15511210040000000000000000D, 78712648770000000000000000D, 403291461050000000000000000D, 2085885192000000000000000000D, 10888869450000000000000000000D, 57361842789000000000000000000D}
     Private shakudo As Long
     Private maejiyuDo As Long
     Private preheikin As Double
@@ -34,12 +35,12 @@ Partial Public Class Form10
     ''' becomes 4. A value outside the Integer range of -2,147,483,648 to 2,147,483,647 throws
     ''' OverflowException.
     ''' </summary>
-    Private X1() As Integer
-    Private yY1() As Double
-    Private Y1() As Integer
+    Private X1(250) As Integer
+    Private yY1(250) As Double
+    Private Y1(250) As Integer
     Private maxY1 As Double
-    Private yY2() As Double
-    Private Y2() As Integer
+    Private yY2(250) As Double
+    Private Y2(250) As Integer
     Private maxY2 As Double
     ''' <summary>
     ''' Double division by zero does not throw. For example, 5 / 0 gives Infinity and 0 / 0 gives
@@ -68,6 +69,10 @@ Partial Public Class Form10
 
     'Windows フォーム デザイナで必要です。
     Private components As System.ComponentModel.IContainer
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
 
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
