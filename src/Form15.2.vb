@@ -619,4 +619,416 @@ Partial Public Class Form15
         PrintForm(Me)
 L0:
     End Sub
+
+    ''' <summary>
+    ''' Cycles the form's language on each click, as Form14 does. A count of 0 applies the Japanese
+    ''' captions and layout, then moves to 1. A count of 1 applies the English captions, then moves
+    ''' to 2. Any other count only returns to 0.
+    ''' </summary>
+    Private Sub switch_Click(sender As Object, e As EventArgs) Handles switch.Click
+        ' This branch sets the designer's Font, Location, Size and Text again, while the English
+        ' branch mostly changes only Text and Font.
+        If count = 0 Then
+            count = count + 1
+
+            switch.Text = "日/英"
+            Label15.Font = New Font("MS UI Gothic", 11.25, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label15.Location = New Point(144, 28)
+            Label15.Size = New Size(264, 24)
+            Label15.Text = "以下の2つのうちいずれかを選択してください"
+            Label8.Font = New Font("MS UI Gothic", 11.25, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label8.Location = New Point(140, 58)
+            Label8.Size = New Size(300, 50)
+            Label8.Text = "二変量正規母集団(確率変数x　、x　の平均ベクトル(μ　、μ　)、サンプル数ｎ、分散共分散行列Σ)についての事前情報が得られていない場合"
+            Label9.Font = New Font("MS UI Gothic", 11.25, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label9.Location = New Point(140, 114)
+            Label9.Size = New Size(292, 68)
+            Label9.Text = "二変量正規母集団の事後分布の自然共役事前分布の平均ベクトル、サンプル数、分散共分散行列がそれぞれ(μ 　 、μ 　 )　、ｎ　 、Λ　である場合"
+            ' The menu buttons stack in a 104-wide column at x 0, as in Form14.
+            Button4.Location = New Point(0, 0)
+            Button4.Size = New Size(104, 24)
+            Button4.Text = "説明書を見る"
+            Button3.Font = New Font("MS UI Gothic", 11.25, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Button3.Location = New Point(0, 24)
+            Button3.Size = New Size(104, 24)
+            Button3.Text = "Menuにもどる"
+            ButtonVer.Font = New Font("MS UI Gothic", 9.75, FontStyle.Regular, GraphicsUnit.Point, 128)
+            ButtonVer.Location = New Point(0, 48)
+            ButtonVer.Size = New Size(104, 24)
+            ButtonVer.Text = "バージョン情報"
+            Button1.Location = New Point(0, 72)
+            Button1.Size = New Size(104, 23)
+            Button1.Text = "note"
+            ButtonPO.Location = New Point(0, 95)
+            ButtonPO.Size = New Size(104, 23)
+            ButtonPO.Text = "画面を印刷する"
+            ButtonReSet.Location = New Point(0, 118)
+            ButtonReSet.Size = New Size(104, 23)
+            ButtonReSet.Text = "初期値にもどす"
+            ' Input captions down the left-hand side, from the prior sample size to the observed
+            ' means.
+            Label14.Font = New Font("MS UI Gothic", 9.75, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label14.Location = New Point(8, 191)
+            Label14.Size = New Size(204, 21)
+            Label14.Text = "自然共役事前分布の標本数n"
+            Label14.TextAlign = ContentAlignment.MiddleLeft
+            Label13.Font = New Font("MS UI Gothic", 11.25, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label13.Location = New Point(7, 220)
+            Label13.Size = New Size(182, 45)
+            Label13.Text = "自然共役事前分布のΛ　の対角要素λ"
+            Label11.Font = New Font("MS UI Gothic", 11.25, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label11.Location = New Point(7, 268)
+            Label11.Size = New Size(182, 47)
+            Label11.Text = "自然共役事前分布のΛ　の対角要素λ"
+            Label10.Font = New Font("MS UI Gothic", 11.25, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label10.Location = New Point(8, 320)
+            Label10.Size = New Size(194, 16)
+            Label10.Text = "観測値標本数　ｎ"
+            Label72.Font = New Font("MS UI Gothic", 11.25, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label72.Location = New Point(8, 348)
+            Label72.Size = New Size(176, 36)
+            Label72.Text = "ｘ　の観測値の偏差平方和"
+            Label73.Font = New Font("MS UI Gothic", 11.25, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label73.Location = New Point(8, 396)
+            Label73.Size = New Size(176, 38)
+            Label73.Text = "ｘ　の観測値の偏差平方和"
+            Label19.Font = New Font("MS UI Gothic", 11.25, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label19.Location = New Point(8, 452)
+            Label19.Size = New Size(170, 32)
+            Label19.Text = "事前情報の平均ベクトルの要素μ"
+            Label71.Font = New Font("MS UI Gothic", 11.25, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label71.Location = New Point(8, 508)
+            Label71.Size = New Size(170, 32)
+            Label71.Text = "事前情報の平均ベクトルの要素μ"
+            Label93.Font = New Font("MS UI Gothic", 11.25, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label93.Location = New Point(8, 558)
+            Label93.Size = New Size(180, 32)
+            Label93.Text = "ｘ　の観測値の平均ｘ"
+            Label91.Font = New Font("MS UI Gothic", 11.25, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label91.Location = New Point(8, 614)
+            Label91.Size = New Size(180, 32)
+            Label91.Text = "ｘ　の観測値の平均ｘ"
+            ' The bars over the sample-mean ｘ end on the top edge of Label93 and Label91. Their x
+            ' position differs between languages to follow where that ｘ falls in each caption.
+            Label120.Location = New Point(129, 552)
+            Label120.Size = New Size(16, 6)
+            Label120.Text = "―"
+            Label120.TextAlign = ContentAlignment.TopCenter
+            Label121.Location = New Point(128, 608)
+            Label121.Size = New Size(16, 6)
+            Label121.Text = "―"
+            Label121.TextAlign = ContentAlignment.TopCenter
+            Label119.Location = New Point(450, 18)
+            Label119.Size = New Size(222, 16)
+            Label119.Text = "平均の選択範囲をずらす"
+            Label119.TextAlign = ContentAlignment.TopRight
+            Label49.Location = New Point(450, 328)
+            Label49.Size = New Size(86, 16)
+            Label49.Text = "範囲上限"
+            Label49.TextAlign = ContentAlignment.TopRight
+            Label36.Location = New Point(452, 388)
+            Label36.Size = New Size(260, 16)
+            Label36.Text = "グラフ横軸のスケールを変える"
+            Label36.TextAlign = ContentAlignment.MiddleRight
+            ChuiLabel.Font = New Font("MS UI Gothic", 11.25, FontStyle.Regular, GraphicsUnit.Point, 128)
+            ChuiLabel.Location = New Point(528, 368)
+            ChuiLabel.Size = New Size(465, 16)
+            ChuiLabel.Text = "確率計算の際はグラフ横軸のスケールの調整を願います"
+            Label109.Font = New Font("MS UI Gothic", 9.75, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label109.Location = New Point(450, 417)
+            Label109.Size = New Size(234, 36)
+            Label109.Text = "分散共分散行列の対角要素σ　σ　　について"
+            ' Probability rows: σ11 and σ22 of the prior at y 457 and 481, then of the posterior at
+            ' y 505 and 529. Each row reads caption, lower bound, "と", upper bound, "の範囲で存在する
+            ' 確率≒" and the value.
+            Label67.Font = New Font("MS UI Gothic", 12, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label67.Location = New Point(450, 457)
+            Label67.Size = New Size(232, 20)
+            Label67.Text = "σ　　の事前分布が"
+            Label67.TextAlign = ContentAlignment.TopRight
+            Label66.Font = New Font("MS UI Gothic", 12, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label66.Location = New Point(450, 481)
+            Label66.Size = New Size(232, 20)
+            Label66.Text = "σ　　の事前分布が"
+            Label66.TextAlign = ContentAlignment.TopRight
+            Label59.Font = New Font("MS UI Gothic", 12, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label59.Location = New Point(450, 505)
+            Label59.Size = New Size(232, 20)
+            Label59.Text = "σ　　の事後分布が"
+            Label59.TextAlign = ContentAlignment.TopRight
+            Label58.Font = New Font("MS UI Gothic", 12, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label58.Location = New Point(450, 529)
+            Label58.Size = New Size(232, 20)
+            Label58.Text = "σ　　の事後分布が"
+            Label58.TextAlign = ContentAlignment.TopRight
+            Label63.Font = New Font("MS UI Gothic", 12, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label63.Location = New Point(700, 457)
+            Label63.Size = New Size(22, 18)
+            Label63.Text = "と"
+            Label63.TextAlign = ContentAlignment.MiddleCenter
+            Label56.Font = New Font("MS UI Gothic", 12, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label56.Location = New Point(700, 481)
+            Label56.Size = New Size(22, 18)
+            Label56.Text = "と"
+            Label56.TextAlign = ContentAlignment.MiddleCenter
+            Label48.Font = New Font("MS UI Gothic", 12, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label48.Location = New Point(700, 505)
+            Label48.Size = New Size(22, 18)
+            Label48.Text = "と"
+            Label48.TextAlign = ContentAlignment.MiddleCenter
+            Label55.Font = New Font("MS UI Gothic", 12, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label55.Location = New Point(700, 529)
+            Label55.Size = New Size(22, 18)
+            Label55.Text = "と"
+            Label55.TextAlign = ContentAlignment.MiddleCenter
+            Label61.Font = New Font("MS UI Gothic", 12, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label61.Location = New Point(761, 457)
+            Label61.Size = New Size(182, 18)
+            Label61.Text = "の範囲で存在する確率≒"
+            Label61.TextAlign = ContentAlignment.MiddleCenter
+            Label52.Font = New Font("MS UI Gothic", 12, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label52.Location = New Point(761, 481)
+            Label52.Size = New Size(182, 18)
+            Label52.Text = "の範囲で存在する確率≒"
+            Label52.TextAlign = ContentAlignment.MiddleCenter
+            Label46.Font = New Font("MS UI Gothic", 12, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label46.Location = New Point(761, 505)
+            Label46.Size = New Size(182, 18)
+            Label46.Text = "の範囲で存在する確率≒"
+            Label46.TextAlign = ContentAlignment.MiddleCenter
+            Label53.Font = New Font("MS UI Gothic", 12, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label53.Location = New Point(761, 529)
+            Label53.Size = New Size(182, 18)
+            Label53.Text = "の範囲で存在する確率≒"
+            Label53.TextAlign = ContentAlignment.MiddleCenter
+            ' Distribution captions and their line-colour tags, one row each from y 557 to 635.
+            ' The designer gives these captions and Label86 no font of their own, so ResetFont
+            ' gives back the form's font after the English branch's smaller one.
+            Label89.ResetFont()
+            Label89.Location = New Point(538, 557)
+            Label89.Size = New Size(174, 16)
+            Label89.Text = "σ　　の事前分布"
+            Label89.TextAlign = ContentAlignment.TopRight
+            Label88.ResetFont()
+            Label88.Location = New Point(538, 583)
+            Label88.Size = New Size(174, 16)
+            Label88.Text = "σ　　の事前分布"
+            Label88.TextAlign = ContentAlignment.TopRight
+            Label1.ResetFont()
+            Label1.Location = New Point(538, 609)
+            Label1.Size = New Size(174, 16)
+            Label1.Text = "σ　　の事後分布"
+            Label1.TextAlign = ContentAlignment.TopRight
+            Label2.ResetFont()
+            Label2.Location = New Point(538, 635)
+            Label2.Size = New Size(174, 16)
+            Label2.Text = "σ　　の事後分布"
+            Label2.TextAlign = ContentAlignment.TopRight
+            Label87.Location = New Point(714, 557)
+            Label87.Size = New Size(62, 16)
+            Label87.Text = "（薄赤線）"
+            Label86.ResetFont()
+            Label86.Location = New Point(712, 583)
+            Label86.Size = New Size(70, 16)
+            Label86.Text = "（薄青線）"
+            Label3.Location = New Point(712, 609)
+            Label3.Size = New Size(48, 16)
+            Label3.Text = "（赤線）"
+            Label4.Location = New Point(712, 635)
+            Label4.Size = New Size(48, 16)
+            Label4.Text = "（青線）"
+            Label26.Location = New Point(584, 663)
+            Label26.Size = New Size(398, 16)
+            Label26.Text = "(ν，λ)は自由度ν、尺度母数λの逆カイ二乗分布)"
+            ' This list must match the one in the English branch item for item: the subscripts and
+            ' exponents laid over the Japanese captions.
+            Label12.Visible = True
+            Label17.Visible = True
+            Label18.Visible = True
+            Label27.Visible = True
+            Label32.Visible = True
+            Label33.Visible = True
+            Label34.Visible = True
+            Label35.Visible = True
+            Label45.Visible = True
+            Label47.Visible = True
+            Label50.Visible = True
+            Label51.Visible = True
+            Label60.Visible = True
+            Label65.Visible = True
+            Label68.Visible = True
+            Label69.Visible = True
+            Label70.Visible = True
+            Label90.Visible = True
+            Label92.Visible = True
+            Label95.Visible = True
+            Label96.Visible = True
+            Label97.Visible = True
+            Label98.Visible = True
+            Label99.Visible = True
+            Label100.Visible = True
+            Label101.Visible = True
+            Label102.Visible = True
+            Label103.Visible = True
+            Label104.Visible = True
+            Label105.Visible = True
+            Label106.Visible = True
+            Label107.Visible = True
+            Label108.Visible = True
+            Label110.Visible = True
+            Label111.Visible = True
+            Label112.Visible = True
+            Label113.Visible = True
+            Label115.Visible = True
+            Label116.Visible = True
+            Label117.Visible = True
+            Label118.Visible = True
+
+            Me.Text = "二変量正規母集団の分散共分散行列の対角要素の周辺事後確率分布を推測する"
+
+        ElseIf count = 1 Then
+            count = count + 1
+
+            switch.Text = "JPN/EN"
+            Label15.Font = New Font("MS UI Gothic", 11.25, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label15.Text = "Select one of the following"
+            Label8.Font = New Font("MS UI Gothic", 9, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label8.Text = "No prior information on the bivariate normal population(Random variable:x1,x2, Mean vector(μ1,μ2),Sample size:n,Variance-covariance matrix:∑)"
+            Label9.Font = New Font("MS UI Gothic", 9, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label9.Text = "Prior information on the bivariate normal population is obtained as natural conjugate prior distribution(Mean vector(μo1,μo2),Sample size:no,Variance-covariance matrix:Λo.   DOF: degrees of freedom)"
+            Button4.Text = "Instructions"
+            Button3.Font = New Font("MS UI Gothic", 10, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Button3.Text = "Back to Menu"
+            ButtonVer.Font = New Font("MS UI Gothic", 8, FontStyle.Regular, GraphicsUnit.Point, 128)
+            ButtonVer.Text = "Version information"
+            Button1.Text = "Note"
+            ButtonReSet.Text = "Refresh"
+            ButtonPO.Text = "Print"
+            ' The input captions keep their Japanese box sizes. Only the font drops to 9 pt for the
+            ' longer English text, whose inline notation (no, λo11, ｘ1) replaces the hidden labels.
+            Label14.Font = New Font("MS UI Gothic", 9, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label14.Text = "Sample size of prior distribution: no"
+            Label13.Font = New Font("MS UI Gothic", 9, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label13.Text = "Diagonal element of scale matrix Λo of natural conjugate prior distribution: λo11"
+            Label11.Font = New Font("MS UI Gothic", 9, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label11.Text = "Diagonal element of scale matrix Λo of natural conjugate prior distribution: λo22"
+            Label10.Font = New Font("MS UI Gothic", 9, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label10.Text = "Sample size of observed values: n"
+            Label72.Font = New Font("MS UI Gothic", 9, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label72.Text = "Sum of squared deviations of the observed values on ｘ1"
+            Label73.Font = New Font("MS UI Gothic", 9, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label73.Text = "Sum of squared deviations of the observed values on ｘ2"
+            Label19.Font = New Font("MS UI Gothic", 9, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label19.Text = "Element of the mean vector of natural conjugate priors:μo1"
+            Label71.Font = New Font("MS UI Gothic", 9, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label71.Text = "Element of the mean vector of natural conjugate priors:μo2"
+            Label93.Font = New Font("MS UI Gothic", 9, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label93.Text = "Mean of observed values of ｘ1:ｘ1"
+            Label91.Font = New Font("MS UI Gothic", 9, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label91.Text = "Mean of observed values of ｘ2:ｘ2"
+            ' Only the x position of the bars differs from the Japanese branch.
+            Label120.Location = New Point(166, 552)
+            Label121.Location = New Point(166, 608)
+            Label119.Text = "Move the average range←→"
+            Label49.Text = "Upper limit"
+            Label36.Text = "Change the scale on the horizontal axis ←→"
+            ChuiLabel.Font = New Font("MS UI Gothic", 9, FontStyle.Regular, GraphicsUnit.Point, 128)
+            ChuiLabel.Text = "When calculating the probability, adjust the scale on the horizontal axis of the graph."
+            Label109.Font = New Font("MS UI Gothic", 9, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label109.Text = "On the diagonal elements σ11^2, σ22^2 of the variance-covariance matrix"
+            ' The English probability captions start with ", the probability of", so they read on
+            ' from "... distribution, in the range of" and the two bounds in the same row. The
+            ' captions end 2 pixels short of the lower bound, which would hide the last letter.
+            Label67.Font = New Font("MS UI Gothic", 9, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label67.Text = "Prior distribution, in the range of"
+            Label67.Size = New Size(230, 20)
+            Label66.Font = New Font("MS UI Gothic", 9, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label66.Text = "Prior distribution, in the range of"
+            Label66.Size = New Size(230, 20)
+            Label59.Font = New Font("MS UI Gothic", 9, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label59.Text = "Posterior distribution, in the range of"
+            Label59.Size = New Size(230, 20)
+            Label58.Font = New Font("MS UI Gothic", 9, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label58.Text = "Posterior distribution, in the range of"
+            Label58.Size = New Size(230, 20)
+            Label63.Font = New Font("MS UI Gothic", 9, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label63.Text = "to"
+            Label56.Font = New Font("MS UI Gothic", 9, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label56.Text = "to"
+            Label48.Font = New Font("MS UI Gothic", 9, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label48.Text = "to"
+            Label55.Font = New Font("MS UI Gothic", 9, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label55.Text = "to"
+            Label61.Font = New Font("MS UI Gothic", 10, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label61.Text = ", the probability of σ11^2≒"
+            Label52.Font = New Font("MS UI Gothic", 10, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label52.Text = ", the probability of σ22^2≒"
+            Label46.Font = New Font("MS UI Gothic", 10, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label46.Text = ", the probability of σ11^2≒"
+            Label53.Font = New Font("MS UI Gothic", 10, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label53.Text = ", the probability of σ22^2≒"
+            Label89.Font = New Font("MS UI Gothic", 8.75, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label89.Text = "Prior distribution of σ11^2"
+            Label88.Font = New Font("MS UI Gothic", 8.75, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label88.Text = "Prior distribution of σ22^2"
+            Label1.Font = New Font("MS UI Gothic", 8.75, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label1.Text = "Posterior distribution of σ11^2"
+            Label2.Font = New Font("MS UI Gothic", 8.75, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label2.Text = "Posterior distribution of σ22^2"
+            Label87.Text = "（Pink）"
+            Label86.Font = New Font("MS UI Gothic", 8, FontStyle.Regular, GraphicsUnit.Point, 128)
+            Label86.Text = "（Light blue）"
+            Label3.Text = "(Red）"
+            Label4.Text = "(Blue）"
+            Label26.Text = "(ν，λ): inverse chi square distribution, DOF:ν、Scale:λ)"
+            Label12.Visible = False
+            Label17.Visible = False
+            Label18.Visible = False
+            Label27.Visible = False
+            Label32.Visible = False
+            Label33.Visible = False
+            Label34.Visible = False
+            Label35.Visible = False
+            Label45.Visible = False
+            Label47.Visible = False
+            Label50.Visible = False
+            Label51.Visible = False
+            Label60.Visible = False
+            Label65.Visible = False
+            Label68.Visible = False
+            Label69.Visible = False
+            Label70.Visible = False
+            Label90.Visible = False
+            Label92.Visible = False
+            Label95.Visible = False
+            Label96.Visible = False
+            Label97.Visible = False
+            Label98.Visible = False
+            Label99.Visible = False
+            Label100.Visible = False
+            Label101.Visible = False
+            Label102.Visible = False
+            Label103.Visible = False
+            Label104.Visible = False
+            Label105.Visible = False
+            Label106.Visible = False
+            Label107.Visible = False
+            Label108.Visible = False
+            Label110.Visible = False
+            Label111.Visible = False
+            Label112.Visible = False
+            Label113.Visible = False
+            Label115.Visible = False
+            Label116.Visible = False
+            Label117.Visible = False
+            Label118.Visible = False
+
+            Me.Text = "Inference of the diagonal elements of the variance-covariance matrix of bivariate normal population"
+
+        Else
+            ' No layout is applied here, so the click after this one applies the Japanese layout.
+            count = 0
+        End If
+
+    End Sub
 End Class

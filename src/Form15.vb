@@ -23,10 +23,9 @@ Partial Public Class Form15
     Dim heikin As Double
     Dim myu As Double
     ''' <summary>
-    ''' Like the other arrays without bounds here, this is Nothing until ReDim. ReDim without
-    ''' Preserve clears the old contents.
+    ''' Entry k holds Γ(k/2) for k up to 33, the same table as Form14. Entry 0 is a filler 1.
     ''' </summary>
-    Dim gmA() As Double             ' 入力されたデータのグラフが動く
+    Dim gmA() As Double = {1, 1.772453851, 1, 0.886226925, 1, 1.329340388, 2, 3.32335097, 6, 11.63172839, 24, 52.34277778, 120, 287.8852778, 720, 1871.254305, 5040, 14034.40729, 40320, 119292.462, 362880, 1.133278389E+6, 3.6288E+6, 11899423.08, 39916800, 136843365.4, 479001600, 1710542068, 6227020800, 23092317917, 87178291200, 334839000000, 1307670000000, 20922800000000}             ' 入力されたデータのグラフが動く
     ''' <summary>
     ''' TrackBar.Value is an Integer, so storing it here widens without loss. Writing this Long back
     ''' to a Value needs a narrowing conversion, which overflows beyond the Integer range.
@@ -42,35 +41,35 @@ Partial Public Class Form15
     ''' loop needs its own counter.
     ''' </summary>
     Dim i As Integer
-    Dim X1() As Integer
+    Dim X1(250) As Integer
 
     ' Y座標の変数
     ' チャート用、Pictureboxの座標に使用
     ' XGraph用
     '　　　　　ﾁｬｰﾄ用　　（使用単位)
-    Dim yY1() As Double ' 距離に起因　　（グラフ用)
+    Dim yY1(250) As Double ' 距離に起因　　（グラフ用)
     ''' <summary>
     ''' Converting a Double into these Integer coordinates rounds half to even, so 2.5 becomes 2 and
     ''' 3.5 becomes 4. A value beyond the Integer range of about ±2.1 billion, or NaN, raises
     ''' OverflowException.
     ''' </summary>
-    Dim Y1() As Integer             ' PictureBox座標に使用
+    Dim Y1(250) As Integer             ' PictureBox座標に使用
     Dim maxY1 As Double             ' 最大の座標値を含む　最小はおそらく０で固定
     ' YGraph用
-    Dim yY2() As Double
-    Dim Y2() As Integer
+    Dim yY2(250) As Double
+    Dim Y2(250) As Integer
     Dim maxY2 As Double
     ' 記録用データを記録
-    Dim preyY1() As Double
+    Dim preyY1(250) As Double
     ''' <summary>
     ''' Assigning Y1 straight to preY1 makes both names refer to one array, so later changes to Y1
     ''' would also change the record. Keeping the previous curve needs a separate copy, for example
     ''' Clone or Array.Copy.
     ''' </summary>
-    Dim preY1() As Integer
+    Dim preY1(250) As Integer
     Dim premaxY1 As Double
-    Dim preyY2() As Double
-    Dim preY2() As Integer
+    Dim preyY2(250) As Double
+    Dim preY2(250) As Integer
     Dim premaxY2 As Double
     Dim maxY As Double
     Dim sc As Double                ' 縮尺に使う(単位は1cm:50gammaなど)最終的に目盛に使う
@@ -101,6 +100,10 @@ Partial Public Class Form15
     ''' Components added to this container are disposed together with the form.
     ''' </summary>
     Private components As System.ComponentModel.IContainer
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
 
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
