@@ -24,6 +24,53 @@ Partial Public Class Formln2
 
     Private memoryImage As Bitmap
 
+    Public Sub New()
+        InitializeComponent()
+        ' bes(r, n) = K_{n/2}(r / 100), the modified Bessel function of the second kind that Paint
+        ' reads. Row 0 (x = 0, where K is infinite) stays 0; Paint's clamps keep r at 2 or more.
+        bes = New Decimal(4240, 10) {}
+        For r As Integer = 1 To 4240
+            For k As Integer = 0 To 10
+                bes(r, k) = CDec(BesselK(k, r / 100))
+            Next
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' K_{n/2}(x) for x > 0. Odd n starts from K_{-1/2}(x) = K_{1/2}(x) = sqrt(pi/(2x))e^-x, even n
+    ''' from K_0 and K_1 (Abramowitz and Stegun 9.8.1-9.8.8), and both step up with
+    ''' K_{v+1}(x) = K_{v-1}(x) + (2v/x)K_v(x).
+    ''' </summary>
+    Private Function BesselK(ByVal n As Integer, ByVal x As Double) As Double
+        Dim k0, k1, k2, v, y As Double
+        If n Mod 2 = 1 Then
+            k0 = Math.Sqrt(Math.PI / (2 * x)) * Math.Exp(-x)
+            k1 = k0
+            v = 0.5
+        ElseIf x <= 2 Then
+            y = (x / 3.75) ^ 2
+            Dim i0 As Double = 1 + y * (3.5156229 + y * (3.0899424 + y * (1.2067492 + y * (0.2659732 + y * (0.0360768 + y * 0.0045813)))))
+            Dim i1 As Double = x * (0.5 + y * (0.87890594 + y * (0.51498869 + y * (0.15084934 + y * (0.02658733 + y * (0.00301532 + y * 0.00032411))))))
+            y = x * x / 4
+            k0 = -Math.Log(x / 2) * i0 + (-0.57721566 + y * (0.4227842 + y * (0.23069756 + y * (0.0348859 + y * (0.00262698 + y * (0.0001075 + y * 0.0000074))))))
+            k1 = Math.Log(x / 2) * i1 + (1 / x) * (1 + y * (0.15443144 + y * (-0.67278579 + y * (-0.18156897 + y * (-0.01919402 + y * (-0.00110404 + y * -0.00004686))))))
+            v = 1
+        Else
+            y = 2 / x
+            k0 = Math.Exp(-x) / Math.Sqrt(x) * (1.25331414 + y * (-0.07832358 + y * (0.02189568 + y * (-0.01062446 + y * (0.00587872 + y * (-0.0025154 + y * 0.00053208))))))
+            k1 = Math.Exp(-x) / Math.Sqrt(x) * (1.25331414 + y * (0.23498619 + y * (-0.0365562 + y * (0.01504268 + y * (-0.00780353 + y * (0.00325614 + y * -0.00068245))))))
+            v = 1
+        End If
+        Do While v < n / 2
+            k2 = k0 + 2 * v / x * k1
+            k0 = k1
+            k1 = k2
+            v += 1
+        Loop
+        If n = 0 Then Return k0
+        Return k1
+    End Function
+
     ''' <summary>
     ''' Runs on every repaint and recomputes everything from the controls. n comes from
     ''' NumericUpDown100, and the sliders are scaled by 1/100, so TrackBar1 = 172 gives SS = 1.72.
