@@ -1,5 +1,3 @@
-Imports System.Drawing.Printing
-
 Partial Public Class Form9
     Inherits System.Windows.Forms.Form
 
