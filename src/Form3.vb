@@ -157,11 +157,12 @@ Public Class Form3
             If RadioButton1.Checked = True Then
                 yY2(i) = 0
                 ' Generalized t density with ν = jiyuDo, location heikin and squared scale
-                ' ramuda1/n1. It is evaluated at x = 0.8·i + HScrollBar1.Value - 100, so i =
-                ' 0..250 spans the 200 axis units from Labelleft to Labelright.
+                ' (ramuda1/jiyuDo)/n1, as in the pivot above. It is evaluated at x = 0.8·i +
+                ' HScrollBar1.Value - 100, so i = 0..250 spans the 200 axis units from Labelleft to
+                ' Labelright.
                 yY1(i) = gmA(jiyuDo + 1) _
-                    / ((jiyuDo * Math.PI * ramuda1 / n1) ^ 0.5 * gmA(jiyuDo)) _
-                    * (1 + (0.8 * i + HScrollBar1.Value - 100 - heikin) ^ 2 / (jiyuDo * (ramuda1 / n1))) _
+                    / ((jiyuDo * Math.PI * (ramuda1 / jiyuDo) / n1) ^ 0.5 * gmA(jiyuDo)) _
+                    * (1 + (0.8 * i + HScrollBar1.Value - 100 - heikin) ^ 2 / (jiyuDo * ((ramuda1 / jiyuDo) / n1))) _
                     ^ (-1 * (jiyuDo + 1) / 2)
                 ' Without a prior there is no blue curve: yY2 stays 0 and the pen width is set to
                 ' 0.
@@ -169,21 +170,21 @@ Public Class Form3
                 ' Peak density, reached at x = heikin. It is used to scale the taller curve to 250
                 ' pixels.
                 maxY1 = gmA(jiyuDo + 1) _
-                    / ((jiyuDo * Math.PI * ramuda1 / n1) ^ 0.5 * gmA(jiyuDo))
+                    / ((jiyuDo * Math.PI * (ramuda1 / jiyuDo) / n1) ^ 0.5 * gmA(jiyuDo))
                 bluePen.Width = 0
             Else
                 yY2(i) = gmA(prejiyuDo + 1) _
-                    / ((prejiyuDo * Math.PI * ramuda0 / n0) ^ 0.5 * gmA(prejiyuDo)) _
-                    * (1 + (0.8 * i + HScrollBar1.Value - 100 - preheikin) ^ 2 / (prejiyuDo * (ramuda0 / n0))) _
+                    / ((prejiyuDo * Math.PI * (ramuda0 / prejiyuDo) / n0) ^ 0.5 * gmA(prejiyuDo)) _
+                    * (1 + (0.8 * i + HScrollBar1.Value - 100 - preheikin) ^ 2 / (prejiyuDo * ((ramuda0 / prejiyuDo) / n0))) _
                     ^ (-1 * (prejiyuDo + 1) / 2)
                 yY1(i) = gmA(jiyuDo + 1) _
-                    / ((jiyuDo * Math.PI * ramuda1 / n1) ^ 0.5 * gmA(jiyuDo)) _
-                    * (1 + (0.8 * i + HScrollBar1.Value - 100 - heikin) ^ 2 / (jiyuDo * (ramuda1 / n1))) _
+                    / ((jiyuDo * Math.PI * (ramuda1 / jiyuDo) / n1) ^ 0.5 * gmA(jiyuDo)) _
+                    * (1 + (0.8 * i + HScrollBar1.Value - 100 - heikin) ^ 2 / (jiyuDo * ((ramuda1 / jiyuDo) / n1))) _
                     ^ (-1 * (jiyuDo + 1) / 2)
                 maxY2 = gmA(prejiyuDo + 1) _
-                    / ((prejiyuDo * Math.PI * ramuda0 / n0) ^ 0.5 * gmA(prejiyuDo))
+                    / ((prejiyuDo * Math.PI * (ramuda0 / prejiyuDo) / n0) ^ 0.5 * gmA(prejiyuDo))
                 maxY1 = gmA(jiyuDo + 1) _
-                    / ((jiyuDo * Math.PI * ramuda1 / n1) ^ 0.5 * gmA(jiyuDo))
+                    / ((jiyuDo * Math.PI * (ramuda1 / jiyuDo) / n1) ^ 0.5 * gmA(jiyuDo))
             End If
             ' Two pixels per step: i = 0 gives x pixel 450 (Panel3) and i = 250 gives 950
             ' (Panel4), i.e. 0.4 axis units per pixel.
@@ -215,9 +216,9 @@ Public Class Form3
         Next
         LabelKakushin.Text = Label100.Text
         ' t(ν) is the upper 2.5% point of Student's t with ν degrees of freedom (t(1) = 12.706);
-        ' t(0) is a filler. Half-width = t(ν)·√(λ1/n1). With n0 = n = 2, μ0 = 0, x̄ = 10 and both
-        ' sums of squares 100, ν = 3, λ1 = 300, n1 = 4, so the half-width is 3.1824·√75 ≈ 27.56.
-        LabelKakushin2.Text = Math.Round(t(jiyuDo) * (ramuda1 / n1) ^ 0.5, 4)
+        ' t(0) is a filler. Half-width = t(ν)·√((λ1/ν)/n1). With n0 = n = 2, μ0 = 0, x̄ = 10 and
+        ' both sums of squares 100, ν = 3, λ1 = 300, n1 = 4, so the half-width is 3.1824·√25 ≈ 15.91.
+        LabelKakushin2.Text = Math.Round(t(jiyuDo) * ((ramuda1 / jiyuDo) / n1) ^ 0.5, 4)
         LabelJogen.Text = Math.Round((TrackBarJogen.Value * 0.8 - 100 + HScrollBar1.Value), 2)
         LabelKagen.Text = Math.Round(((TrackBarKagen.Value * 0.8) - 100 + HScrollBar1.Value), 2)
         Label200.Text = Math.Round((TrackBarJogen.Value * 0.8 - 100 + HScrollBar1.Value), 2)
@@ -232,14 +233,14 @@ Public Class Form3
         ' curve point i = k.
         For k = TrackBarKagen.Value To TrackBarJogen.Value
             myuGo1 += 0.8 * (gmA(jiyuDo + 1) _
-                / ((jiyuDo * Math.PI * ramuda1 / n1) ^ 0.5 * gmA(jiyuDo))) _
-                * (1 + (0.8 * k + HScrollBar1.Value - 100 - heikin) ^ 2 / (jiyuDo * (ramuda1 / n1))) _
+                / ((jiyuDo * Math.PI * (ramuda1 / jiyuDo) / n1) ^ 0.5 * gmA(jiyuDo))) _
+                * (1 + (0.8 * k + HScrollBar1.Value - 100 - heikin) ^ 2 / (jiyuDo * ((ramuda1 / jiyuDo) / n1))) _
                 ^ (-1 * (jiyuDo + 1) / 2)
             ' Prior probability, shown only when a prior is selected. In the no-prior branch
             ' prejiyuDo is 0 and this sum is discarded.
             myuGo += 0.8 * (gmA(prejiyuDo + 1) _
-                / ((prejiyuDo * Math.PI * ramuda0 / n0) ^ 0.5 * gmA(prejiyuDo))) _
-                * (1 + (0.8 * k + HScrollBar1.Value - 100 - preheikin) ^ 2 / (prejiyuDo * (ramuda0 / n0))) _
+                / ((prejiyuDo * Math.PI * (ramuda0 / prejiyuDo) / n0) ^ 0.5 * gmA(prejiyuDo))) _
+                * (1 + (0.8 * k + HScrollBar1.Value - 100 - preheikin) ^ 2 / (prejiyuDo * ((ramuda0 / prejiyuDo) / n0))) _
                 ^ (-1 * (prejiyuDo + 1) / 2)
         Next
 

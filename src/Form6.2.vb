@@ -115,7 +115,7 @@ Partial Public Class Form6
             Labelmaeshaku.Text = maeshakuBar.Value
             ' t is indexed by degrees of freedom, so prejiyuDo must lie within its bounds. This
             ' value is the prior interval half-width.
-            LabelmaeKakushin2.Text = Math.Round(t(prejiyuDo) * (maeshaku * (1 / presamSu + 1 / presamSu2)) ^ 0.5, 4)  '前事前 　
+            LabelmaeKakushin2.Text = Math.Round(t(prejiyuDo) * (maeshaku / prejiyuDo * (1 / presamSu + 1 / presamSu2)) ^ 0.5, 4)  '前事前 　
         End If
 
         Labelkansokuheikin.Text = kansokuheikinBar.Value / 10
@@ -146,20 +146,21 @@ Partial Public Class Form6
             If RadioButton1.Checked Then
                 ' Without a prior there is no prior curve, so it sits flat on the baseline.
                 yY2(i) = 0
-                ' This is a Student t density with location Sa and squared scale ramuda1 / n1. It
-                ' integrates to 1 only if gmGM(v) is the gamma ratio of (v+1)/2 to v/2.
-                yY1(i) = gmGM(jiyuDo) / ((jiyuDo * Math.PI * ramuda1 / n1) ^ 0.5) * (1 + (((0.8 * i + HScrollBar1.Value) - 100 - Sa) ^ 2) / (jiyuDo * (ramuda1 / n1))) ^ (-1 * (jiyuDo + 1) / 2)
+                ' This is a Student t density with location Sa and squared scale (ramuda1 / jiyuDo) /
+                ' n1, as in the pivot shown. It integrates to 1 only if gmGM(v) is the gamma ratio of
+                ' (v+1)/2 to v/2.
+                yY1(i) = gmGM(jiyuDo) / ((jiyuDo * Math.PI * (ramuda1 / jiyuDo) / n1) ^ 0.5) * (1 + (((0.8 * i + HScrollBar1.Value) - 100 - Sa) ^ 2) / (jiyuDo * ((ramuda1 / jiyuDo) / n1))) ^ (-1 * (jiyuDo + 1) / 2)
                 maxY2 = 0
                 ' The peak value of the density, reached at x = Sa. It is used only for vertical
                 ' scaling.
-                maxY1 = gmGM(jiyuDo) / ((jiyuDo * Math.PI * ramuda1 / n1) ^ 0.5)
+                maxY1 = gmGM(jiyuDo) / ((jiyuDo * Math.PI * (ramuda1 / jiyuDo) / n1) ^ 0.5)
                 p2.Width = 0
             Else
 
-                yY2(i) = gmGM(prejiyuDo) / ((prejiyuDo * Math.PI * maeshaku / n0) ^ 0.5) * (1 + (((0.8 * i + HScrollBar1.Value) - 100 - (preheikin - preheikin2)) ^ 2) / (prejiyuDo * maeshaku / n0)) ^ (-1 * (prejiyuDo + 1) / 2)
-                yY1(i) = gmGM(jiyuDo) / ((jiyuDo * Math.PI * ramuda1 / n1) ^ 0.5) * (1 + (((0.8 * i + HScrollBar1.Value) - 100 - Sa) ^ 2) / (jiyuDo * (ramuda1 / n1))) ^ (-1 * (jiyuDo + 1) / 2)
-                maxY2 = gmGM(prejiyuDo) / ((prejiyuDo * Math.PI * maeshaku / n0) ^ 0.5)
-                maxY1 = gmGM(jiyuDo) / ((jiyuDo * Math.PI * ramuda1 / n1) ^ 0.5)
+                yY2(i) = gmGM(prejiyuDo) / ((prejiyuDo * Math.PI * (maeshaku / prejiyuDo) / n0) ^ 0.5) * (1 + (((0.8 * i + HScrollBar1.Value) - 100 - (preheikin - preheikin2)) ^ 2) / (prejiyuDo * (maeshaku / prejiyuDo) / n0)) ^ (-1 * (prejiyuDo + 1) / 2)
+                yY1(i) = gmGM(jiyuDo) / ((jiyuDo * Math.PI * (ramuda1 / jiyuDo) / n1) ^ 0.5) * (1 + (((0.8 * i + HScrollBar1.Value) - 100 - Sa) ^ 2) / (jiyuDo * ((ramuda1 / jiyuDo) / n1))) ^ (-1 * (jiyuDo + 1) / 2)
+                maxY2 = gmGM(prejiyuDo) / ((prejiyuDo * Math.PI * (maeshaku / prejiyuDo) / n0) ^ 0.5)
+                maxY1 = gmGM(jiyuDo) / ((jiyuDo * Math.PI * (ramuda1 / jiyuDo) / n1) ^ 0.5)
 
 
             End If
@@ -200,15 +201,15 @@ Partial Public Class Form6
         LabelKakushin.Text = Label100.Text
         If RadioButton1.Checked Then
 
-            ' The half-width is t(df) * sqrt(ramuda1 * (1/n1 + 1/n2)). The two radio buttons are
-            ' exclusive, so exactly one of these branches sets the label.
-            LabelKakushin2.Text = Math.Round(t(jiyuDo) * (ramuda1 * (1 / sampleSu + 1 / sampleSu2)) ^ 0.5, 4)
+            ' The half-width is t(df) * sqrt(ramuda1 / df * (1/n1 + 1/n2)). The two radio buttons
+            ' are exclusive, so exactly one of these branches sets the label.
+            LabelKakushin2.Text = Math.Round(t(jiyuDo) * (ramuda1 / jiyuDo * (1 / sampleSu + 1 / sampleSu2)) ^ 0.5, 4)
 
         End If
         If RadioButton2.Checked Then
 
             ' With a prior, each group's count includes its prior count.
-            LabelKakushin2.Text = Math.Round(t(jiyuDo) * (ramuda1 * ((1 / (presamSu + sampleSu) + 1 / (presamSu2 + sampleSu2)))) ^ 0.5, 4)
+            LabelKakushin2.Text = Math.Round(t(jiyuDo) * (ramuda1 / jiyuDo * ((1 / (presamSu + sampleSu) + 1 / (presamSu2 + sampleSu2)))) ^ 0.5, 4)
 
         End If
         LabelmaeKakushin.Text = Label105.Text '前事前 　
@@ -235,8 +236,8 @@ Partial Public Class Form6
         For j = TrackBarKagen.Value To TrackBarJogen.Value
 
 
-            Sum += 0.8 * (gmGM(jiyuDo) / ((jiyuDo * Math.PI * ramuda1 / n1) ^ 0.5)) * (1 + (((0.8 * j + HScrollBar1.Value - 100 - Sa) ^ 2) / (jiyuDo * (ramuda1 / n1)))) ^ (-1 * (jiyuDo + 1) / 2)
-            Sum0 += 0.8 * (gmGM(prejiyuDo) / ((prejiyuDo * Math.PI * maeshaku / n0) ^ 0.5)) * (1 + (((0.8 * j + HScrollBar1.Value - 100 - (preheikin - preheikin2)) ^ 2) / (prejiyuDo * maeshaku / n0))) ^ (-1 * (prejiyuDo + 1) / 2)
+            Sum += 0.8 * (gmGM(jiyuDo) / ((jiyuDo * Math.PI * (ramuda1 / jiyuDo) / n1) ^ 0.5)) * (1 + (((0.8 * j + HScrollBar1.Value - 100 - Sa) ^ 2) / (jiyuDo * ((ramuda1 / jiyuDo) / n1)))) ^ (-1 * (jiyuDo + 1) / 2)
+            Sum0 += 0.8 * (gmGM(prejiyuDo) / ((prejiyuDo * Math.PI * (maeshaku / prejiyuDo) / n0) ^ 0.5)) * (1 + (((0.8 * j + HScrollBar1.Value - 100 - (preheikin - preheikin2)) ^ 2) / (prejiyuDo * (maeshaku / prejiyuDo) / n0))) ^ (-1 * (prejiyuDo + 1) / 2)
 
         Next
 

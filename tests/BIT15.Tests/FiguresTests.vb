@@ -1,0 +1,51 @@
+''' <summary>
+''' Figures the forms print, checked against the formula each form displays or a hand calculation.
+''' </summary>
+Public Class FiguresTests
+    ' Form3 shows the pivot (μ - x̄)/((λ/ν)/n)^(1/2) ~ t(ν). No prior, n = 5, S = 100: the scale is
+    ' ((100/4)/5)^(1/2) = 2.236, the half-width t(4)·2.236 = 6.2083, and -6.4..6.4 holds about 0.96.
+    ' A prior with n0 = 5, λ0 = 100 has the same pivot scale.
+    <Fact>
+    Sub Form3IntervalAndProbabilityFollowThePivot()
+        UI.Run(Sub()
+                   Dim f = Module1.F3
+                   f.Show()
+                   f.Button15.PerformClick()
+                   f.NumericUpDown1.Value = 5
+                   f.TrackBarJogen.Value = 133
+                   f.TrackBarKagen.Value = 117
+                   UI.Pump()
+                   Assert.Equal(6.2083, CDbl(f.LabelKakushin2.Text), 3)
+                   Assert.InRange(CDbl(f.Labelpost.Text), 0.95, 0.97)
+                   f.NumericUpDown3.Value = 5
+                   f.RadioButton2.Checked = True
+                   UI.Pump()
+                   Assert.InRange(CDbl(f.probValue.Text), 0.95, 0.97)
+                   f.Hide()
+               End Sub)
+    End Sub
+
+    ' Form6 at its defaults: ν = 2, λ = 200, n1 = 1, so the scale is ((200/2)/1)^(1/2) = 10 and the
+    ' half-width t(2)·10 = 43.03; the prior's ν0 = 2, λ0 = 100, n0 = 1 give t(2)·√50 = 30.42.
+    ' Each range covering its interval holds about 0.95.
+    <Fact>
+    Sub Form6IntervalAndProbabilityFollowThePivot()
+        UI.Run(Sub()
+                   Dim f = Module1.F6
+                   f.Show()
+                   f.Button1.PerformClick()
+                   f.TrackBarJogen.Value = 179
+                   f.TrackBarKagen.Value = 71
+                   UI.Pump()
+                   Assert.Equal(43.0266, CDbl(f.LabelKakushin2.Text), 3)
+                   Assert.InRange(CDbl(f.Labelpost.Text), 0.94, 0.96)
+                   f.RadioButton2.Checked = True
+                   f.TrackBarKagen.Value = 87
+                   f.TrackBarJogen.Value = 163
+                   UI.Pump()
+                   Assert.Equal(30.42, CDbl(f.LabelmaeKakushin2.Text), 2)
+                   Assert.InRange(CDbl(f.probValue.Text), 0.94, 0.96)
+                   f.Hide()
+               End Sub)
+    End Sub
+End Class
