@@ -135,8 +135,8 @@ Partial Public Class Form17
 
             ' The divisor has (total count - 5), so the four counts together must exceed 5 for a
             ' positive, finite scale.
-            ramudax = ramudax * (presamSu + sampleSu) * (presamSu2 + sampleSu2) / ((presamSu + sampleSu + presamSu2 + sampleSu2) * (presamSu + sampleSu + presamSu2 + sampleSu2 - 5))  '事後事前
-            ramuday = ramuday * (presamSu + sampleSu) * (presamSu2 + sampleSu2) / ((presamSu + sampleSu + presamSu2 + sampleSu2) * (presamSu + sampleSu + presamSu2 + sampleSu2 - 5))  '事後事前
+            ramudax = ramudax * (presamSu + sampleSu + presamSu2 + sampleSu2) / ((presamSu + sampleSu) * (presamSu2 + sampleSu2) * (presamSu + sampleSu + presamSu2 + sampleSu2 - 5))  '事後事前
+            ramuday = ramuday * (presamSu + sampleSu + presamSu2 + sampleSu2) / ((presamSu + sampleSu) * (presamSu2 + sampleSu2) * (presamSu + sampleSu + presamSu2 + sampleSu2 - 5))  '事後事前
 
             LabelmaeHeikin1x.Text = maeHeikinBar1x.Value / 10
             LabelmaeHeikin1y.Text = maeHeikinBar1y.Value / 10
@@ -151,8 +151,8 @@ Partial Public Class Form17
             Labelmaeshaku2x.Text = maeshakuBar0211.Value
             Labelmaeshaku2y.Text = maeshakuBar0222.Value
 
-            jizenmaeshaku = (maeshaku1x + maeshaku2x) * (presamSu * presamSu2) / ((presamSu + presamSu2) * (prejiyuDo - 2))  '事前事前
-            jizenmaeshaku2 = (maeshaku1y + maeshaku2y) * (presamSu * presamSu2) / ((presamSu + presamSu2) * (prejiyuDo - 2))  '事前事前
+            jizenmaeshaku = (maeshaku1x + maeshaku2x) * (presamSu + presamSu2) / ((presamSu * presamSu2) * (prejiyuDo - 2))  '事前事前
+            jizenmaeshaku2 = (maeshaku1y + maeshaku2y) * (presamSu + presamSu2) / ((presamSu * presamSu2) * (prejiyuDo - 2))  '事前事前
 
             LabelmaeKakushin.Text = Math.Round(Pprheikix, 4)  '事前事前
             LabelmaeKakushin12.Text = Math.Round(Pprheikiy, 4)  '事前事後
@@ -310,8 +310,8 @@ Partial Public Class Form17
 
             ' Needs NumericUpDown1 + NumericUpDown2 above 5. At exactly 5 the divisor is zero, and
             ' below 5 the scale is negative.
-            ramudax = (hhoWa1x + hhoWa2x) / (sampleSu / (NumericUpDown1.Value * NumericUpDown2.Value) * (sampleSu - 5))    '事後事後
-            ramuday = (hhoWa1y + hhoWa2y) / (sampleSu / (NumericUpDown1.Value * NumericUpDown2.Value) * (sampleSu - 5))    '事後事後
+            ramudax = (hhoWa1x + hhoWa2x) / ((NumericUpDown1.Value * NumericUpDown2.Value) / sampleSu * (sampleSu - 5))    '事後事後
+            ramuday = (hhoWa1y + hhoWa2y) / ((NumericUpDown1.Value * NumericUpDown2.Value) / sampleSu * (sampleSu - 5))    '事後事後
 
             Label1001.Text = ramudax
             Label1002.Text = ramuday

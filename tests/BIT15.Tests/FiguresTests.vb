@@ -48,4 +48,31 @@ Public Class FiguresTests
                    f.Hide()
                End Sub)
     End Sub
+
+    ' Form17, no prior, 50 per observation in each group (S = (n - 1)·50): n = 3 a group gives
+    ' (200/(6 - 5))·(6/9) = 133.3 and t(3)·√133.3 = 36.75; n = 25 gives (2400/45)·(50/625) = 4.27
+    ' and t(47)·√4.27 = 4.16. The half-width shrinks as the variance of a difference of means does.
+    <Fact>
+    Sub Form17HalfWidthShrinksWithTheCounts()
+        UI.Run(Sub()
+                   Dim f = Module1.F17
+                   f.Show()
+                   f.ButtonReSet.PerformClick()
+                   UI.Pump()
+                   Assert.InRange(CDbl(f.LabelKakushin2.Text), 36.7, 36.8)
+                   f.NumericUpDown1.Value = 25
+                   f.NumericUpDown2.Value = 25
+                   f.heihouwaBar1x.Value = 1200
+                   f.heihouwaBar2x.Value = 1200
+                   UI.Pump()
+                   Assert.InRange(CDbl(f.LabelKakushin2.Text), 4.1, 4.2)
+                   ' Priors of 3 a group with λ0 = 100 each: (200/(6 - 5))·(6/9) again for the prior,
+                   ' and (2600/51)·(56/(28·28)) = 3.64, t(53)·√3.64 = 3.83 for the posterior.
+                   f.RadioButton2.Checked = True
+                   UI.Pump()
+                   Assert.InRange(CDbl(f.LabelmaeKakushin2.Text), 36.7, 36.8)
+                   Assert.InRange(CDbl(f.LabelKakushin2.Text), 3.78, 3.88)
+                   f.Hide()
+               End Sub)
+    End Sub
 End Class
