@@ -125,8 +125,9 @@ Public Class Formln1
             LabelJogen.Text = TrackBarJogen.Value * 1
         Next i
 
-        ' PriorCount is already summed, so this zero reaches only the drawn curve and the range
-        ' sum.
+        ' Bin 1 is left out of the drawn curve and the range sum, so PriorCount, already summed,
+        ' drops it too.
+        PriorCount = PriorCount - PreHis(1)
         PreHis(1) = 0
         For i = 0 To 500
 

@@ -75,4 +75,18 @@ Public Class FiguresTests
                    f.Hide()
                End Sub)
     End Sub
+
+    ' Formln1 at its defaults (n = 5, z = 1, s² = 1): the range 0 to 500 holds all but the far
+    ' tail, so its probability is near 1.
+    <Fact>
+    Sub Formln1FullRangeIsNearOne()
+        UI.Run(Sub()
+                   Dim f = Module1.Fln1
+                   f.Show()
+                   f.Button5.PerformClick()
+                   UI.Pump()
+                   Assert.InRange(CDbl(f.LabelPost.Text), 0.999, 1)
+                   f.Hide()
+               End Sub)
+    End Sub
 End Class
