@@ -238,10 +238,10 @@ Partial Public Class Form10
         Me.Refresh()
     End Sub
     Private Sub NumericUpDown1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown1.ValueChanged
-        Me.Refresh()
-        ' Keeps n1 + n01 at 19 or less. Changing the other box fires its own handler, which
-        ' refreshes again.
+        ' Keeps n1 + n01 at 19 or less before the repaint. Changing the other box fires its own
+        ' handler, which refreshes too.
         If NumericUpDown1.Value + NumericUpDown01.Value > 19 Then NumericUpDown01.Value = 19 - NumericUpDown1.Value
+        Me.Refresh()
     End Sub
     Private Sub NumericUpDown11_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.Refresh()
@@ -334,19 +334,19 @@ Partial Public Class Form10
     End Sub
 
     Private Sub NumericUpDown01_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown01.ValueChanged
-        Me.Refresh()
         If NumericUpDown1.Value + NumericUpDown01.Value > 19 Then NumericUpDown1.Value = 19 - NumericUpDown01.Value
+        Me.Refresh()
     End Sub
 
     Private Sub NumericUpDown02_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown02.ValueChanged
-        Me.Refresh()
         ' Groups 2 and 3 allow a pair total of 20, while group 1 allows 19.
         If NumericUpDown2.Value + NumericUpDown02.Value > 20 Then NumericUpDown2.Value = 20 - NumericUpDown02.Value
+        Me.Refresh()
     End Sub
 
     Private Sub NumericUpDown2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown2.ValueChanged
-        Me.Refresh()
         If NumericUpDown2.Value + NumericUpDown02.Value > 20 Then NumericUpDown02.Value = 20 - NumericUpDown2.Value
+        Me.Refresh()
 
     End Sub
 
@@ -363,8 +363,8 @@ Partial Public Class Form10
     End Sub
 
     Private Sub NumericUpDown3_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown3.ValueChanged
-        Me.Refresh()
         If NumericUpDown03.Value + NumericUpDown3.Value > 20 Then NumericUpDown03.Value = 20 - NumericUpDown3.Value
+        Me.Refresh()
 
     End Sub
 
@@ -373,8 +373,8 @@ Partial Public Class Form10
     End Sub
 
     Private Sub NumericUpDown03_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown03.ValueChanged
-        Me.Refresh()
         If NumericUpDown3.Value + NumericUpDown03.Value > 20 Then NumericUpDown3.Value = 20 - NumericUpDown03.Value
+        Me.Refresh()
 
     End Sub
 

@@ -337,13 +337,13 @@ Partial Public Class Form11
     End Sub
 
     Private Sub NumericUpDown1_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown1.ValueChanged
-        Refresh()
         ' The current plus earlier count for group 1 is capped at 18, and the other control
         ' absorbs the excess. Setting it raises that control's own ValueChanged, which finds the
         ' sum at the cap and stops. Its Minimum must allow the new value or the assignment throws.
         If NumericUpDown1.Value + NumericUpDown01.Value > 18 Then
             NumericUpDown01.Value = 18 - NumericUpDown1.Value
         End If
+        Refresh()
     End Sub
 
     Private Sub maeshakuBar_ValueChanged(sender As Object, e As EventArgs)
@@ -433,11 +433,11 @@ Partial Public Class Form11
     End Sub
 
     Private Sub NumericUpDown2_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown2.ValueChanged
-        Refresh()
         ' Groups 2 and 3 cap the combined count at 19, group 1 at 18.
         If NumericUpDown02.Value + NumericUpDown2.Value > 19 Then
             NumericUpDown02.Value = 19 - NumericUpDown2.Value
         End If
+        Refresh()
     End Sub
 
     Private Sub NumericUpDown4_ValueChanged(sender As Object, e As EventArgs)
@@ -453,33 +453,33 @@ Partial Public Class Form11
     End Sub
 
     Private Sub NumericUpDown3_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown3.ValueChanged
-        Refresh()
         If NumericUpDown3.Value + NumericUpDown03.Value > 19 Then
             NumericUpDown03.Value = 19 - NumericUpDown3.Value
         End If
+        Refresh()
     End Sub
 
     Private Sub NumericUpDown03_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown03.ValueChanged
-        Refresh()
         ' Mirror of the check in NumericUpDown3_ValueChanged, but here the current count gives
         ' way.
         If NumericUpDown03.Value + NumericUpDown3.Value > 19 Then
             NumericUpDown3.Value = 19 - NumericUpDown03.Value
         End If
+        Refresh()
     End Sub
 
     Private Sub NumericUpDown01_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown01.ValueChanged
-        Refresh()
         If NumericUpDown01.Value + NumericUpDown1.Value > 18 Then
             NumericUpDown1.Value = 18 - NumericUpDown01.Value
         End If
+        Refresh()
     End Sub
 
     Private Sub NumericUpDown02_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown02.ValueChanged
-        Refresh()
         If NumericUpDown02.Value + NumericUpDown2.Value > 19 Then
             NumericUpDown2.Value = 19 - NumericUpDown02.Value
         End If
+        Refresh()
     End Sub
 
     Private Sub kansokuheikinBar_ValueChanged(sender As Object, e As EventArgs) Handles kansokuheikinBar.ValueChanged

@@ -89,4 +89,30 @@ Public Class FiguresTests
                    f.Hide()
                End Sub)
     End Sub
+
+    ' A count typed (not spun) past the cap: the partner box gives way before the repaint, whose
+    ' gamma table is indexed by the summed counts. Form10 caps n1 + n01 at 19, Form11 at 18; the
+    ' other groups sit at their caps. A Paint error goes to Application.ThreadException.
+    <Fact>
+    Sub Form11TypedCountPastTheCapDraws()
+        UI.Run(Sub()
+                   Dim thrown As Exception = Nothing
+                   Dim h As Threading.ThreadExceptionEventHandler = Sub(o, ev) thrown = ev.Exception
+                   AddHandler Application.ThreadException, h
+                   Dim f = Module1.F11
+                   f.Show()
+                   f.Button5.PerformClick()
+                   f.RadioButton2.Checked = True
+                   f.NumericUpDown2.Value = 17
+                   f.NumericUpDown3.Value = 17
+                   f.NumericUpDown1.Value = 16
+                   f.NumericUpDown01.Value = 16
+                   UI.Pump()
+                   RemoveHandler Application.ThreadException, h
+                   Assert.Null(thrown)
+                   Assert.Equal(18D, f.NumericUpDown1.Value + f.NumericUpDown01.Value)
+                   f.Button5.PerformClick()
+                   f.Hide()
+               End Sub)
+    End Sub
 End Class
