@@ -406,6 +406,8 @@ Partial Public Class Form15
         ' The upper limit in x units is the step count times sc. For example, 100 steps at sc =
         ' 0.04 gives 4.
         LabelJogen.Text = TrackBarJogen.Value * sc
+        Label201.Text = TrackBarJogen.Value * sc
+        Label203.Text = TrackBarJogen.Value * sc
     End Sub
 
     Private Sub Sagyo_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.Closing

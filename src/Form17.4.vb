@@ -34,12 +34,11 @@ Partial Public Class Form17
     End Sub
 
     ''' <summary>
-    ''' Restores every parameter to its default. This first Refresh paints with the old values; the
-    ''' repaints that show the new values come from the ValueChanged handlers fired by the
-    ''' assignments below.
+    ''' Restores every parameter to its default. The assignments below repaint through the
+    ''' ValueChanged handlers they fire, but HScrollBar1 has only a Scroll handler, so the last
+    ''' Refresh brings the axis and curves back to the new shift.
     ''' </summary>
     Private Sub ButtonReSet_Click(sender As System.Object, e As System.EventArgs) Handles ButtonReSet.Click
-        Me.Refresh()
         ' Setting Checked raises CheckedChanged, not Click, so RadioButton1_Click does not run
         ' here.
         RadioButton1.Checked = True
@@ -118,6 +117,7 @@ Partial Public Class Form17
         NumericUpDown1.Value = 3
         NumericUpDown02.Value = 3
         NumericUpDown2.Value = 3
+        Me.Refresh()
     End Sub
 
     Private Sub TabControl1_TabIndexChanged(sender As System.Object, e As System.EventArgs) Handles TabControl1.TabIndexChanged

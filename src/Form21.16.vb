@@ -46,7 +46,7 @@ Partial Public Class Form21     '蜈ｬ髢狗ｴ
         LabelkyoBunsan.Text = (10)
         LabelX.Text = (0)
         LabelHanniL1.Text = (-100)
-        LabelHanniU1.Text = (1000)
+        LabelHanniU1.Text = (100)
         keisanLabel.Text = (1000)
         LabelKagen.Text = (-100)
         LabelJogen.Text = (100)

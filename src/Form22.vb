@@ -188,6 +188,8 @@ Public Class Form22
 
         If sci = 6 Then sc = 2
         If sci = 7 Then sc = 4
+        LabelJogen.Text = TrackBarJogen.Value * sc
+        Label201.Text = TrackBarJogen.Value * sc
     End Sub
 #End Region
 #Region "Sagyo_Closing"
@@ -394,7 +396,7 @@ L0:
         LabelkyoBunsan.Text = 100
         LabelbunsanX.Text = 1
         keisanLabel.Text = 10
-        LabelJogen.Text = 100
+        LabelJogen.Text = 0
         TrackBarJogen.Value = 0
         ' Setting these Values raises ValueChanged, which repaints; Paint then rewrites the labels
         ' it owns from the bar values.

@@ -10,6 +10,7 @@ Public Class FiguresTests
         UI.Run(Sub()
                    Dim f = Module1.F3
                    f.Show()
+                   UI.Pump()
                    f.Button15.PerformClick()
                    f.NumericUpDown1.Value = 5
                    f.TrackBarJogen.Value = 133
@@ -33,16 +34,18 @@ Public Class FiguresTests
         UI.Run(Sub()
                    Dim f = Module1.F6
                    f.Show()
+                   UI.Pump()
                    f.Button1.PerformClick()
                    f.TrackBarJogen.Value = 179
                    f.TrackBarKagen.Value = 71
-                   UI.Pump()
+                   ' The bound handlers write 0 into the sums after their repaint; repaint again.
+                   f.Refresh()
                    Assert.Equal(43.0266, CDbl(f.LabelKakushin2.Text), 3)
                    Assert.InRange(CDbl(f.Labelpost.Text), 0.94, 0.96)
                    f.RadioButton2.Checked = True
                    f.TrackBarKagen.Value = 87
                    f.TrackBarJogen.Value = 163
-                   UI.Pump()
+                   f.Refresh()
                    Assert.Equal(30.42, CDbl(f.LabelmaeKakushin2.Text), 2)
                    Assert.InRange(CDbl(f.probValue.Text), 0.94, 0.96)
                    f.Hide()
@@ -57,6 +60,7 @@ Public Class FiguresTests
         UI.Run(Sub()
                    Dim f = Module1.F17
                    f.Show()
+                   UI.Pump()
                    f.ButtonReSet.PerformClick()
                    UI.Pump()
                    Assert.InRange(CDbl(f.LabelKakushin2.Text), 36.7, 36.8)
@@ -83,6 +87,7 @@ Public Class FiguresTests
         UI.Run(Sub()
                    Dim f = Module1.Fln1
                    f.Show()
+                   UI.Pump()
                    f.Button5.PerformClick()
                    UI.Pump()
                    Assert.InRange(CDbl(f.LabelPost.Text), 0.999, 1)
@@ -101,6 +106,7 @@ Public Class FiguresTests
                    AddHandler Application.ThreadException, h
                    Dim f = Module1.F11
                    f.Show()
+                   UI.Pump()
                    f.Button5.PerformClick()
                    f.RadioButton2.Checked = True
                    f.NumericUpDown2.Value = 17
@@ -112,6 +118,61 @@ Public Class FiguresTests
                    Assert.Null(thrown)
                    Assert.Equal(18D, f.NumericUpDown1.Value + f.NumericUpDown01.Value)
                    f.Button5.PerformClick()
+                   f.Hide()
+               End Sub)
+    End Sub
+
+    ' Form22: after a scale change both bound labels read the bar times the new step (125 · 4 =
+    ' 500), and a reset from the defaults leaves them at its bar's 0.
+    <Fact>
+    Sub Form22BoundLabelsFollowScaleAndReset()
+        UI.Run(Sub()
+                   Dim f = Module1.F22
+                   f.Show()
+                   UI.Pump()
+                   f.ButtonReSet.PerformClick()
+                   f.TrackBarJogen.Value = 125
+                   f.yokoScaleBar.Value = 7
+                   UI.Pump()
+                   Assert.Equal("500", f.LabelJogen.Text)
+                   Assert.Equal("500", f.Label201.Text)
+                   f.ButtonReSet.PerformClick()
+                   f.ButtonReSet.PerformClick()
+                   Assert.Equal("0", f.LabelJogen.Text)
+                   f.Hide()
+               End Sub)
+    End Sub
+
+    ' Form21: a reset from the defaults leaves the upper range label at the bar's 100.
+    <Fact>
+    Sub Form21ResetUpperRangeLabel()
+        UI.Run(Sub()
+                   Dim f = Module1.F21
+                   f.Show()
+                   UI.Pump()
+                   f.ButtonReSet.PerformClick()
+                   f.ButtonReSet.PerformClick()
+                   UI.Pump()
+                   Assert.Equal("100", f.LabelHanniU1.Text)
+                   f.Hide()
+               End Sub)
+    End Sub
+
+    ' Form17: after the axis is shifted to 50, a reset brings the axis and bounds back to 0 ± 100.
+    <Fact>
+    Sub Form17ResetBringsTheAxisBack()
+        UI.Run(Sub()
+                   Dim f = Module1.F17
+                   f.Show()
+                   UI.Pump()
+                   f.ButtonReSet.PerformClick()
+                   f.HScrollBar1.Value = 50
+                   f.Refresh()
+                   Assert.Equal("50", f.Labelmid.Text)
+                   f.ButtonReSet.PerformClick()
+                   UI.Pump()
+                   Assert.Equal("0", f.Labelmid.Text)
+                   Assert.Equal("100", f.LabelHanniU1.Text)
                    f.Hide()
                End Sub)
     End Sub
