@@ -17,56 +17,56 @@ Partial Public Class Form21
         ' and -0.5 become 0, 0.51 becomes 1, and 1.5 and 2.5 both become 2. A value that is NaN or
         ' outside the Int32 range throws OverflowException here, and the label is left untouched.
         ' Only indexes 0 to 249 are checked, and later elements are ignored.
-        If CInt(yY1(0)) = 0 And CInt(yY1(1)) = 0 And CInt(yY1(2)) = 0 And CInt(yY1(3)) = 0 And CInt(yY1(4)) = 0 _
-            And CInt(yY1(5)) = 0 And CInt(yY1(6)) = 0 And CInt(yY1(7)) = 0 And CInt(yY1(8)) = 0 And CInt(yY1(9)) = 0 _
-            And CInt(yY1(10)) = 0 And CInt(yY1(11)) = 0 And CInt(yY1(12)) = 0 And CInt(yY1(13)) = 0 And CInt(yY1(14)) = 0 _
-            And CInt(yY1(15)) = 0 And CInt(yY1(16)) = 0 And CInt(yY1(17)) = 0 And CInt(yY1(18)) = 0 And CInt(yY1(19)) = 0 _
-            And CInt(yY1(20)) = 0 And CInt(yY1(21)) = 0 And CInt(yY1(22)) = 0 And CInt(yY1(23)) = 0 And CInt(yY1(24)) = 0 _
-            And CInt(yY1(25)) = 0 And CInt(yY1(26)) = 0 And CInt(yY1(27)) = 0 And CInt(yY1(28)) = 0 And CInt(yY1(29)) = 0 _
-            And CInt(yY1(30)) = 0 And CInt(yY1(31)) = 0 And CInt(yY1(32)) = 0 And CInt(yY1(33)) = 0 And CInt(yY1(34)) = 0 _
-            And CInt(yY1(35)) = 0 And CInt(yY1(36)) = 0 And CInt(yY1(37)) = 0 And CInt(yY1(38)) = 0 And CInt(yY1(39)) = 0 _
-            And CInt(yY1(40)) = 0 And CInt(yY1(41)) = 0 And CInt(yY1(42)) = 0 And CInt(yY1(43)) = 0 And CInt(yY1(44)) = 0 _
-            And CInt(yY1(45)) = 0 And CInt(yY1(46)) = 0 And CInt(yY1(47)) = 0 And CInt(yY1(48)) = 0 And CInt(yY1(49)) = 0 _
-            And CInt(yY1(50)) = 0 And CInt(yY1(51)) = 0 And CInt(yY1(52)) = 0 And CInt(yY1(53)) = 0 And CInt(yY1(54)) = 0 _
-            And CInt(yY1(55)) = 0 And CInt(yY1(56)) = 0 And CInt(yY1(57)) = 0 And CInt(yY1(58)) = 0 And CInt(yY1(59)) = 0 _
-            And CInt(yY1(60)) = 0 And CInt(yY1(61)) = 0 And CInt(yY1(62)) = 0 And CInt(yY1(63)) = 0 And CInt(yY1(64)) = 0 _
-            And CInt(yY1(65)) = 0 And CInt(yY1(66)) = 0 And CInt(yY1(67)) = 0 And CInt(yY1(68)) = 0 And CInt(yY1(69)) = 0 _
-            And CInt(yY1(70)) = 0 And CInt(yY1(71)) = 0 And CInt(yY1(72)) = 0 And CInt(yY1(73)) = 0 And CInt(yY1(74)) = 0 _
-            And CInt(yY1(75)) = 0 And CInt(yY1(76)) = 0 And CInt(yY1(77)) = 0 And CInt(yY1(78)) = 0 And CInt(yY1(79)) = 0 _
-            And CInt(yY1(80)) = 0 And CInt(yY1(81)) = 0 And CInt(yY1(82)) = 0 And CInt(yY1(83)) = 0 And CInt(yY1(84)) = 0 _
-            And CInt(yY1(85)) = 0 And CInt(yY1(86)) = 0 And CInt(yY1(87)) = 0 And CInt(yY1(88)) = 0 And CInt(yY1(89)) = 0 _
-            And CInt(yY1(90)) = 0 And CInt(yY1(91)) = 0 And CInt(yY1(92)) = 0 And CInt(yY1(93)) = 0 And CInt(yY1(94)) = 0 _
-            And CInt(yY1(95)) = 0 And CInt(yY1(96)) = 0 And CInt(yY1(97)) = 0 And CInt(yY1(98)) = 0 And CInt(yY1(99)) = 0 _
-            And CInt(yY1(100)) = 0 And CInt(yY1(101)) = 0 And CInt(yY1(102)) = 0 And CInt(yY1(103)) = 0 And CInt(yY1(104)) = 0 _
-            And CInt(yY1(105)) = 0 And CInt(yY1(106)) = 0 And CInt(yY1(107)) = 0 And CInt(yY1(108)) = 0 And CInt(yY1(109)) = 0 _
-            And CInt(yY1(110)) = 0 And CInt(yY1(111)) = 0 And CInt(yY1(112)) = 0 And CInt(yY1(113)) = 0 And CInt(yY1(114)) = 0 _
-            And CInt(yY1(115)) = 0 And CInt(yY1(116)) = 0 And CInt(yY1(117)) = 0 And CInt(yY1(118)) = 0 And CInt(yY1(119)) = 0 _
-            And CInt(yY1(120)) = 0 And CInt(yY1(121)) = 0 And CInt(yY1(122)) = 0 And CInt(yY1(123)) = 0 And CInt(yY1(124)) = 0 _
-            And CInt(yY1(125)) = 0 And CInt(yY1(126)) = 0 And CInt(yY1(127)) = 0 And CInt(yY1(128)) = 0 And CInt(yY1(129)) = 0 _
-            And CInt(yY1(130)) = 0 And CInt(yY1(131)) = 0 And CInt(yY1(132)) = 0 And CInt(yY1(133)) = 0 And CInt(yY1(134)) = 0 _
-            And CInt(yY1(135)) = 0 And CInt(yY1(136)) = 0 And CInt(yY1(137)) = 0 And CInt(yY1(138)) = 0 And CInt(yY1(139)) = 0 _
-            And CInt(yY1(140)) = 0 And CInt(yY1(141)) = 0 And CInt(yY1(142)) = 0 And CInt(yY1(143)) = 0 And CInt(yY1(144)) = 0 _
-            And CInt(yY1(145)) = 0 And CInt(yY1(146)) = 0 And CInt(yY1(147)) = 0 And CInt(yY1(148)) = 0 And CInt(yY1(149)) = 0 _
-            And CInt(yY1(150)) = 0 And CInt(yY1(151)) = 0 And CInt(yY1(152)) = 0 And CInt(yY1(153)) = 0 And CInt(yY1(154)) = 0 _
-            And CInt(yY1(155)) = 0 And CInt(yY1(156)) = 0 And CInt(yY1(157)) = 0 And CInt(yY1(158)) = 0 And CInt(yY1(159)) = 0 _
-            And CInt(yY1(160)) = 0 And CInt(yY1(161)) = 0 And CInt(yY1(162)) = 0 And CInt(yY1(163)) = 0 And CInt(yY1(164)) = 0 _
-            And CInt(yY1(165)) = 0 And CInt(yY1(166)) = 0 And CInt(yY1(167)) = 0 And CInt(yY1(168)) = 0 And CInt(yY1(169)) = 0 _
-            And CInt(yY1(170)) = 0 And CInt(yY1(171)) = 0 And CInt(yY1(172)) = 0 And CInt(yY1(173)) = 0 And CInt(yY1(174)) = 0 _
-            And CInt(yY1(175)) = 0 And CInt(yY1(176)) = 0 And CInt(yY1(177)) = 0 And CInt(yY1(178)) = 0 And CInt(yY1(179)) = 0 _
-            And CInt(yY1(180)) = 0 And CInt(yY1(181)) = 0 And CInt(yY1(182)) = 0 And CInt(yY1(183)) = 0 And CInt(yY1(184)) = 0 _
-            And CInt(yY1(185)) = 0 And CInt(yY1(186)) = 0 And CInt(yY1(187)) = 0 And CInt(yY1(188)) = 0 And CInt(yY1(189)) = 0 _
-            And CInt(yY1(190)) = 0 And CInt(yY1(191)) = 0 And CInt(yY1(192)) = 0 And CInt(yY1(193)) = 0 And CInt(yY1(194)) = 0 _
-            And CInt(yY1(195)) = 0 And CInt(yY1(196)) = 0 And CInt(yY1(197)) = 0 And CInt(yY1(198)) = 0 And CInt(yY1(199)) = 0 _
-            And CInt(yY1(200)) = 0 And CInt(yY1(201)) = 0 And CInt(yY1(202)) = 0 And CInt(yY1(203)) = 0 And CInt(yY1(204)) = 0 _
-            And CInt(yY1(205)) = 0 And CInt(yY1(206)) = 0 And CInt(yY1(207)) = 0 And CInt(yY1(208)) = 0 And CInt(yY1(209)) = 0 _
-            And CInt(yY1(210)) = 0 And CInt(yY1(211)) = 0 And CInt(yY1(212)) = 0 And CInt(yY1(213)) = 0 And CInt(yY1(214)) = 0 _
-            And CInt(yY1(215)) = 0 And CInt(yY1(216)) = 0 And CInt(yY1(217)) = 0 And CInt(yY1(218)) = 0 And CInt(yY1(219)) = 0 _
-            And CInt(yY1(220)) = 0 And CInt(yY1(221)) = 0 And CInt(yY1(222)) = 0 And CInt(yY1(223)) = 0 And CInt(yY1(224)) = 0 _
-            And CInt(yY1(225)) = 0 And CInt(yY1(226)) = 0 And CInt(yY1(227)) = 0 And CInt(yY1(228)) = 0 And CInt(yY1(229)) = 0 _
-            And CInt(yY1(230)) = 0 And CInt(yY1(231)) = 0 And CInt(yY1(232)) = 0 And CInt(yY1(233)) = 0 And CInt(yY1(234)) = 0 _
-            And CInt(yY1(235)) = 0 And CInt(yY1(236)) = 0 And CInt(yY1(237)) = 0 And CInt(yY1(238)) = 0 And CInt(yY1(239)) = 0 _
-            And CInt(yY1(240)) = 0 And CInt(yY1(241)) = 0 And CInt(yY1(242)) = 0 And CInt(yY1(243)) = 0 And CInt(yY1(244)) = 0 _
-            And CInt(yY1(245)) = 0 And CInt(yY1(246)) = 0 And CInt(yY1(247)) = 0 And CInt(yY1(248)) = 0 And CInt(yY1(249)) = 0 Then
+        If CInt(yY1(0) * 250 / maxY1) = 0 And CInt(yY1(1) * 250 / maxY1) = 0 And CInt(yY1(2) * 250 / maxY1) = 0 And CInt(yY1(3) * 250 / maxY1) = 0 And CInt(yY1(4) * 250 / maxY1) = 0 _
+            And CInt(yY1(5) * 250 / maxY1) = 0 And CInt(yY1(6) * 250 / maxY1) = 0 And CInt(yY1(7) * 250 / maxY1) = 0 And CInt(yY1(8) * 250 / maxY1) = 0 And CInt(yY1(9) * 250 / maxY1) = 0 _
+            And CInt(yY1(10) * 250 / maxY1) = 0 And CInt(yY1(11) * 250 / maxY1) = 0 And CInt(yY1(12) * 250 / maxY1) = 0 And CInt(yY1(13) * 250 / maxY1) = 0 And CInt(yY1(14) * 250 / maxY1) = 0 _
+            And CInt(yY1(15) * 250 / maxY1) = 0 And CInt(yY1(16) * 250 / maxY1) = 0 And CInt(yY1(17) * 250 / maxY1) = 0 And CInt(yY1(18) * 250 / maxY1) = 0 And CInt(yY1(19) * 250 / maxY1) = 0 _
+            And CInt(yY1(20) * 250 / maxY1) = 0 And CInt(yY1(21) * 250 / maxY1) = 0 And CInt(yY1(22) * 250 / maxY1) = 0 And CInt(yY1(23) * 250 / maxY1) = 0 And CInt(yY1(24) * 250 / maxY1) = 0 _
+            And CInt(yY1(25) * 250 / maxY1) = 0 And CInt(yY1(26) * 250 / maxY1) = 0 And CInt(yY1(27) * 250 / maxY1) = 0 And CInt(yY1(28) * 250 / maxY1) = 0 And CInt(yY1(29) * 250 / maxY1) = 0 _
+            And CInt(yY1(30) * 250 / maxY1) = 0 And CInt(yY1(31) * 250 / maxY1) = 0 And CInt(yY1(32) * 250 / maxY1) = 0 And CInt(yY1(33) * 250 / maxY1) = 0 And CInt(yY1(34) * 250 / maxY1) = 0 _
+            And CInt(yY1(35) * 250 / maxY1) = 0 And CInt(yY1(36) * 250 / maxY1) = 0 And CInt(yY1(37) * 250 / maxY1) = 0 And CInt(yY1(38) * 250 / maxY1) = 0 And CInt(yY1(39) * 250 / maxY1) = 0 _
+            And CInt(yY1(40) * 250 / maxY1) = 0 And CInt(yY1(41) * 250 / maxY1) = 0 And CInt(yY1(42) * 250 / maxY1) = 0 And CInt(yY1(43) * 250 / maxY1) = 0 And CInt(yY1(44) * 250 / maxY1) = 0 _
+            And CInt(yY1(45) * 250 / maxY1) = 0 And CInt(yY1(46) * 250 / maxY1) = 0 And CInt(yY1(47) * 250 / maxY1) = 0 And CInt(yY1(48) * 250 / maxY1) = 0 And CInt(yY1(49) * 250 / maxY1) = 0 _
+            And CInt(yY1(50) * 250 / maxY1) = 0 And CInt(yY1(51) * 250 / maxY1) = 0 And CInt(yY1(52) * 250 / maxY1) = 0 And CInt(yY1(53) * 250 / maxY1) = 0 And CInt(yY1(54) * 250 / maxY1) = 0 _
+            And CInt(yY1(55) * 250 / maxY1) = 0 And CInt(yY1(56) * 250 / maxY1) = 0 And CInt(yY1(57) * 250 / maxY1) = 0 And CInt(yY1(58) * 250 / maxY1) = 0 And CInt(yY1(59) * 250 / maxY1) = 0 _
+            And CInt(yY1(60) * 250 / maxY1) = 0 And CInt(yY1(61) * 250 / maxY1) = 0 And CInt(yY1(62) * 250 / maxY1) = 0 And CInt(yY1(63) * 250 / maxY1) = 0 And CInt(yY1(64) * 250 / maxY1) = 0 _
+            And CInt(yY1(65) * 250 / maxY1) = 0 And CInt(yY1(66) * 250 / maxY1) = 0 And CInt(yY1(67) * 250 / maxY1) = 0 And CInt(yY1(68) * 250 / maxY1) = 0 And CInt(yY1(69) * 250 / maxY1) = 0 _
+            And CInt(yY1(70) * 250 / maxY1) = 0 And CInt(yY1(71) * 250 / maxY1) = 0 And CInt(yY1(72) * 250 / maxY1) = 0 And CInt(yY1(73) * 250 / maxY1) = 0 And CInt(yY1(74) * 250 / maxY1) = 0 _
+            And CInt(yY1(75) * 250 / maxY1) = 0 And CInt(yY1(76) * 250 / maxY1) = 0 And CInt(yY1(77) * 250 / maxY1) = 0 And CInt(yY1(78) * 250 / maxY1) = 0 And CInt(yY1(79) * 250 / maxY1) = 0 _
+            And CInt(yY1(80) * 250 / maxY1) = 0 And CInt(yY1(81) * 250 / maxY1) = 0 And CInt(yY1(82) * 250 / maxY1) = 0 And CInt(yY1(83) * 250 / maxY1) = 0 And CInt(yY1(84) * 250 / maxY1) = 0 _
+            And CInt(yY1(85) * 250 / maxY1) = 0 And CInt(yY1(86) * 250 / maxY1) = 0 And CInt(yY1(87) * 250 / maxY1) = 0 And CInt(yY1(88) * 250 / maxY1) = 0 And CInt(yY1(89) * 250 / maxY1) = 0 _
+            And CInt(yY1(90) * 250 / maxY1) = 0 And CInt(yY1(91) * 250 / maxY1) = 0 And CInt(yY1(92) * 250 / maxY1) = 0 And CInt(yY1(93) * 250 / maxY1) = 0 And CInt(yY1(94) * 250 / maxY1) = 0 _
+            And CInt(yY1(95) * 250 / maxY1) = 0 And CInt(yY1(96) * 250 / maxY1) = 0 And CInt(yY1(97) * 250 / maxY1) = 0 And CInt(yY1(98) * 250 / maxY1) = 0 And CInt(yY1(99) * 250 / maxY1) = 0 _
+            And CInt(yY1(100) * 250 / maxY1) = 0 And CInt(yY1(101) * 250 / maxY1) = 0 And CInt(yY1(102) * 250 / maxY1) = 0 And CInt(yY1(103) * 250 / maxY1) = 0 And CInt(yY1(104) * 250 / maxY1) = 0 _
+            And CInt(yY1(105) * 250 / maxY1) = 0 And CInt(yY1(106) * 250 / maxY1) = 0 And CInt(yY1(107) * 250 / maxY1) = 0 And CInt(yY1(108) * 250 / maxY1) = 0 And CInt(yY1(109) * 250 / maxY1) = 0 _
+            And CInt(yY1(110) * 250 / maxY1) = 0 And CInt(yY1(111) * 250 / maxY1) = 0 And CInt(yY1(112) * 250 / maxY1) = 0 And CInt(yY1(113) * 250 / maxY1) = 0 And CInt(yY1(114) * 250 / maxY1) = 0 _
+            And CInt(yY1(115) * 250 / maxY1) = 0 And CInt(yY1(116) * 250 / maxY1) = 0 And CInt(yY1(117) * 250 / maxY1) = 0 And CInt(yY1(118) * 250 / maxY1) = 0 And CInt(yY1(119) * 250 / maxY1) = 0 _
+            And CInt(yY1(120) * 250 / maxY1) = 0 And CInt(yY1(121) * 250 / maxY1) = 0 And CInt(yY1(122) * 250 / maxY1) = 0 And CInt(yY1(123) * 250 / maxY1) = 0 And CInt(yY1(124) * 250 / maxY1) = 0 _
+            And CInt(yY1(125) * 250 / maxY1) = 0 And CInt(yY1(126) * 250 / maxY1) = 0 And CInt(yY1(127) * 250 / maxY1) = 0 And CInt(yY1(128) * 250 / maxY1) = 0 And CInt(yY1(129) * 250 / maxY1) = 0 _
+            And CInt(yY1(130) * 250 / maxY1) = 0 And CInt(yY1(131) * 250 / maxY1) = 0 And CInt(yY1(132) * 250 / maxY1) = 0 And CInt(yY1(133) * 250 / maxY1) = 0 And CInt(yY1(134) * 250 / maxY1) = 0 _
+            And CInt(yY1(135) * 250 / maxY1) = 0 And CInt(yY1(136) * 250 / maxY1) = 0 And CInt(yY1(137) * 250 / maxY1) = 0 And CInt(yY1(138) * 250 / maxY1) = 0 And CInt(yY1(139) * 250 / maxY1) = 0 _
+            And CInt(yY1(140) * 250 / maxY1) = 0 And CInt(yY1(141) * 250 / maxY1) = 0 And CInt(yY1(142) * 250 / maxY1) = 0 And CInt(yY1(143) * 250 / maxY1) = 0 And CInt(yY1(144) * 250 / maxY1) = 0 _
+            And CInt(yY1(145) * 250 / maxY1) = 0 And CInt(yY1(146) * 250 / maxY1) = 0 And CInt(yY1(147) * 250 / maxY1) = 0 And CInt(yY1(148) * 250 / maxY1) = 0 And CInt(yY1(149) * 250 / maxY1) = 0 _
+            And CInt(yY1(150) * 250 / maxY1) = 0 And CInt(yY1(151) * 250 / maxY1) = 0 And CInt(yY1(152) * 250 / maxY1) = 0 And CInt(yY1(153) * 250 / maxY1) = 0 And CInt(yY1(154) * 250 / maxY1) = 0 _
+            And CInt(yY1(155) * 250 / maxY1) = 0 And CInt(yY1(156) * 250 / maxY1) = 0 And CInt(yY1(157) * 250 / maxY1) = 0 And CInt(yY1(158) * 250 / maxY1) = 0 And CInt(yY1(159) * 250 / maxY1) = 0 _
+            And CInt(yY1(160) * 250 / maxY1) = 0 And CInt(yY1(161) * 250 / maxY1) = 0 And CInt(yY1(162) * 250 / maxY1) = 0 And CInt(yY1(163) * 250 / maxY1) = 0 And CInt(yY1(164) * 250 / maxY1) = 0 _
+            And CInt(yY1(165) * 250 / maxY1) = 0 And CInt(yY1(166) * 250 / maxY1) = 0 And CInt(yY1(167) * 250 / maxY1) = 0 And CInt(yY1(168) * 250 / maxY1) = 0 And CInt(yY1(169) * 250 / maxY1) = 0 _
+            And CInt(yY1(170) * 250 / maxY1) = 0 And CInt(yY1(171) * 250 / maxY1) = 0 And CInt(yY1(172) * 250 / maxY1) = 0 And CInt(yY1(173) * 250 / maxY1) = 0 And CInt(yY1(174) * 250 / maxY1) = 0 _
+            And CInt(yY1(175) * 250 / maxY1) = 0 And CInt(yY1(176) * 250 / maxY1) = 0 And CInt(yY1(177) * 250 / maxY1) = 0 And CInt(yY1(178) * 250 / maxY1) = 0 And CInt(yY1(179) * 250 / maxY1) = 0 _
+            And CInt(yY1(180) * 250 / maxY1) = 0 And CInt(yY1(181) * 250 / maxY1) = 0 And CInt(yY1(182) * 250 / maxY1) = 0 And CInt(yY1(183) * 250 / maxY1) = 0 And CInt(yY1(184) * 250 / maxY1) = 0 _
+            And CInt(yY1(185) * 250 / maxY1) = 0 And CInt(yY1(186) * 250 / maxY1) = 0 And CInt(yY1(187) * 250 / maxY1) = 0 And CInt(yY1(188) * 250 / maxY1) = 0 And CInt(yY1(189) * 250 / maxY1) = 0 _
+            And CInt(yY1(190) * 250 / maxY1) = 0 And CInt(yY1(191) * 250 / maxY1) = 0 And CInt(yY1(192) * 250 / maxY1) = 0 And CInt(yY1(193) * 250 / maxY1) = 0 And CInt(yY1(194) * 250 / maxY1) = 0 _
+            And CInt(yY1(195) * 250 / maxY1) = 0 And CInt(yY1(196) * 250 / maxY1) = 0 And CInt(yY1(197) * 250 / maxY1) = 0 And CInt(yY1(198) * 250 / maxY1) = 0 And CInt(yY1(199) * 250 / maxY1) = 0 _
+            And CInt(yY1(200) * 250 / maxY1) = 0 And CInt(yY1(201) * 250 / maxY1) = 0 And CInt(yY1(202) * 250 / maxY1) = 0 And CInt(yY1(203) * 250 / maxY1) = 0 And CInt(yY1(204) * 250 / maxY1) = 0 _
+            And CInt(yY1(205) * 250 / maxY1) = 0 And CInt(yY1(206) * 250 / maxY1) = 0 And CInt(yY1(207) * 250 / maxY1) = 0 And CInt(yY1(208) * 250 / maxY1) = 0 And CInt(yY1(209) * 250 / maxY1) = 0 _
+            And CInt(yY1(210) * 250 / maxY1) = 0 And CInt(yY1(211) * 250 / maxY1) = 0 And CInt(yY1(212) * 250 / maxY1) = 0 And CInt(yY1(213) * 250 / maxY1) = 0 And CInt(yY1(214) * 250 / maxY1) = 0 _
+            And CInt(yY1(215) * 250 / maxY1) = 0 And CInt(yY1(216) * 250 / maxY1) = 0 And CInt(yY1(217) * 250 / maxY1) = 0 And CInt(yY1(218) * 250 / maxY1) = 0 And CInt(yY1(219) * 250 / maxY1) = 0 _
+            And CInt(yY1(220) * 250 / maxY1) = 0 And CInt(yY1(221) * 250 / maxY1) = 0 And CInt(yY1(222) * 250 / maxY1) = 0 And CInt(yY1(223) * 250 / maxY1) = 0 And CInt(yY1(224) * 250 / maxY1) = 0 _
+            And CInt(yY1(225) * 250 / maxY1) = 0 And CInt(yY1(226) * 250 / maxY1) = 0 And CInt(yY1(227) * 250 / maxY1) = 0 And CInt(yY1(228) * 250 / maxY1) = 0 And CInt(yY1(229) * 250 / maxY1) = 0 _
+            And CInt(yY1(230) * 250 / maxY1) = 0 And CInt(yY1(231) * 250 / maxY1) = 0 And CInt(yY1(232) * 250 / maxY1) = 0 And CInt(yY1(233) * 250 / maxY1) = 0 And CInt(yY1(234) * 250 / maxY1) = 0 _
+            And CInt(yY1(235) * 250 / maxY1) = 0 And CInt(yY1(236) * 250 / maxY1) = 0 And CInt(yY1(237) * 250 / maxY1) = 0 And CInt(yY1(238) * 250 / maxY1) = 0 And CInt(yY1(239) * 250 / maxY1) = 0 _
+            And CInt(yY1(240) * 250 / maxY1) = 0 And CInt(yY1(241) * 250 / maxY1) = 0 And CInt(yY1(242) * 250 / maxY1) = 0 And CInt(yY1(243) * 250 / maxY1) = 0 And CInt(yY1(244) * 250 / maxY1) = 0 _
+            And CInt(yY1(245) * 250 / maxY1) = 0 And CInt(yY1(246) * 250 / maxY1) = 0 And CInt(yY1(247) * 250 / maxY1) = 0 And CInt(yY1(248) * 250 / maxY1) = 0 And CInt(yY1(249) * 250 / maxY1) = 0 Then
             ' This only ever sets the label to visible. Hiding it is left to the second check
             ' below.
             LabelAt.Visible = True
@@ -75,56 +75,56 @@ Partial Public Class Form21
         ' overflow rule applies. This check is not the negation of the one above. If some value
         ' rounds below zero and none rounds above zero (for example, one value is -0.6 and the
         ' rest are 0), neither branch runs and the label keeps its previous visibility.
-        If CInt(yY1(0)) > 0 Or CInt(yY1(1)) > 0 Or CInt(yY1(2)) > 0 Or CInt(yY1(3)) > 0 Or CInt(yY1(4)) > 0 Or _
-            CInt(yY1(5)) > 0 Or CInt(yY1(6)) > 0 Or CInt(yY1(7)) > 0 Or CInt(yY1(8)) > 0 Or CInt(yY1(9)) > 0 Or _
-            CInt(yY1(10)) > 0 Or CInt(yY1(11)) > 0 Or CInt(yY1(12)) > 0 Or CInt(yY1(13)) > 0 Or CInt(yY1(14)) > 0 Or _
-            CInt(yY1(15)) > 0 Or CInt(yY1(16)) > 0 Or CInt(yY1(17)) > 0 Or CInt(yY1(18)) > 0 Or CInt(yY1(19)) > 0 Or _
-            CInt(yY1(20)) > 0 Or CInt(yY1(21)) > 0 Or CInt(yY1(22)) > 0 Or CInt(yY1(23)) > 0 Or CInt(yY1(24)) > 0 Or _
-            CInt(yY1(25)) > 0 Or CInt(yY1(26)) > 0 Or CInt(yY1(27)) > 0 Or CInt(yY1(28)) > 0 Or CInt(yY1(29)) > 0 Or _
-            CInt(yY1(30)) > 0 Or CInt(yY1(31)) > 0 Or CInt(yY1(32)) > 0 Or CInt(yY1(33)) > 0 Or CInt(yY1(34)) > 0 Or _
-            CInt(yY1(35)) > 0 Or CInt(yY1(36)) > 0 Or CInt(yY1(37)) > 0 Or CInt(yY1(38)) > 0 Or CInt(yY1(39)) > 0 Or _
-            CInt(yY1(40)) > 0 Or CInt(yY1(41)) > 0 Or CInt(yY1(42)) > 0 Or CInt(yY1(43)) > 0 Or CInt(yY1(44)) > 0 Or _
-            CInt(yY1(45)) > 0 Or CInt(yY1(46)) > 0 Or CInt(yY1(47)) > 0 Or CInt(yY1(48)) > 0 Or CInt(yY1(49)) > 0 Or _
-            CInt(yY1(50)) > 0 Or CInt(yY1(51)) > 0 Or CInt(yY1(52)) > 0 Or CInt(yY1(53)) > 0 Or CInt(yY1(54)) > 0 Or _
-            CInt(yY1(55)) > 0 Or CInt(yY1(56)) > 0 Or CInt(yY1(57)) > 0 Or CInt(yY1(58)) > 0 Or CInt(yY1(59)) > 0 Or _
-            CInt(yY1(60)) > 0 Or CInt(yY1(61)) > 0 Or CInt(yY1(62)) > 0 Or CInt(yY1(63)) > 0 Or CInt(yY1(64)) > 0 Or _
-            CInt(yY1(65)) > 0 Or CInt(yY1(66)) > 0 Or CInt(yY1(67)) > 0 Or CInt(yY1(68)) > 0 Or CInt(yY1(69)) > 0 Or _
-            CInt(yY1(70)) > 0 Or CInt(yY1(71)) > 0 Or CInt(yY1(72)) > 0 Or CInt(yY1(73)) > 0 Or CInt(yY1(74)) > 0 Or _
-            CInt(yY1(75)) > 0 Or CInt(yY1(76)) > 0 Or CInt(yY1(77)) > 0 Or CInt(yY1(78)) > 0 Or CInt(yY1(79)) > 0 Or _
-            CInt(yY1(80)) > 0 Or CInt(yY1(81)) > 0 Or CInt(yY1(82)) > 0 Or CInt(yY1(83)) > 0 Or CInt(yY1(84)) > 0 Or _
-            CInt(yY1(85)) > 0 Or CInt(yY1(86)) > 0 Or CInt(yY1(87)) > 0 Or CInt(yY1(88)) > 0 Or CInt(yY1(89)) > 0 Or _
-            CInt(yY1(90)) > 0 Or CInt(yY1(91)) > 0 Or CInt(yY1(92)) > 0 Or CInt(yY1(93)) > 0 Or CInt(yY1(94)) > 0 Or _
-            CInt(yY1(95)) > 0 Or CInt(yY1(96)) > 0 Or CInt(yY1(97)) > 0 Or CInt(yY1(98)) > 0 Or CInt(yY1(99)) > 0 Or _
-            CInt(yY1(100)) > 0 Or CInt(yY1(101)) > 0 Or CInt(yY1(102)) > 0 Or CInt(yY1(103)) > 0 Or CInt(yY1(104)) > 0 Or _
-            CInt(yY1(105)) > 0 Or CInt(yY1(106)) > 0 Or CInt(yY1(107)) > 0 Or CInt(yY1(108)) > 0 Or CInt(yY1(109)) > 0 Or _
-            CInt(yY1(110)) > 0 Or CInt(yY1(111)) > 0 Or CInt(yY1(112)) > 0 Or CInt(yY1(113)) > 0 Or CInt(yY1(114)) > 0 Or _
-            CInt(yY1(115)) > 0 Or CInt(yY1(116)) > 0 Or CInt(yY1(117)) > 0 Or CInt(yY1(118)) > 0 Or CInt(yY1(119)) > 0 Or _
-            CInt(yY1(120)) > 0 Or CInt(yY1(121)) > 0 Or CInt(yY1(122)) > 0 Or CInt(yY1(123)) > 0 Or CInt(yY1(124)) > 0 Or _
-            CInt(yY1(125)) > 0 Or CInt(yY1(126)) > 0 Or CInt(yY1(127)) > 0 Or CInt(yY1(128)) > 0 Or CInt(yY1(129)) > 0 Or _
-            CInt(yY1(130)) > 0 Or CInt(yY1(131)) > 0 Or CInt(yY1(132)) > 0 Or CInt(yY1(133)) > 0 Or CInt(yY1(134)) > 0 Or _
-            CInt(yY1(135)) > 0 Or CInt(yY1(136)) > 0 Or CInt(yY1(137)) > 0 Or CInt(yY1(138)) > 0 Or CInt(yY1(139)) > 0 Or _
-            CInt(yY1(140)) > 0 Or CInt(yY1(141)) > 0 Or CInt(yY1(142)) > 0 Or CInt(yY1(143)) > 0 Or CInt(yY1(144)) > 0 Or _
-            CInt(yY1(145)) > 0 Or CInt(yY1(146)) > 0 Or CInt(yY1(147)) > 0 Or CInt(yY1(148)) > 0 Or CInt(yY1(149)) > 0 Or _
-            CInt(yY1(150)) > 0 Or CInt(yY1(151)) > 0 Or CInt(yY1(152)) > 0 Or CInt(yY1(153)) > 0 Or CInt(yY1(154)) > 0 Or _
-            CInt(yY1(155)) > 0 Or CInt(yY1(156)) > 0 Or CInt(yY1(157)) > 0 Or CInt(yY1(158)) > 0 Or CInt(yY1(159)) > 0 Or _
-            CInt(yY1(160)) > 0 Or CInt(yY1(161)) > 0 Or CInt(yY1(162)) > 0 Or CInt(yY1(163)) > 0 Or CInt(yY1(164)) > 0 Or _
-            CInt(yY1(165)) > 0 Or CInt(yY1(166)) > 0 Or CInt(yY1(167)) > 0 Or CInt(yY1(168)) > 0 Or CInt(yY1(169)) > 0 Or _
-            CInt(yY1(170)) > 0 Or CInt(yY1(171)) > 0 Or CInt(yY1(172)) > 0 Or CInt(yY1(173)) > 0 Or CInt(yY1(174)) > 0 Or _
-            CInt(yY1(175)) > 0 Or CInt(yY1(176)) > 0 Or CInt(yY1(177)) > 0 Or CInt(yY1(178)) > 0 Or CInt(yY1(179)) > 0 Or _
-            CInt(yY1(180)) > 0 Or CInt(yY1(181)) > 0 Or CInt(yY1(182)) > 0 Or CInt(yY1(183)) > 0 Or CInt(yY1(184)) > 0 Or _
-            CInt(yY1(185)) > 0 Or CInt(yY1(186)) > 0 Or CInt(yY1(187)) > 0 Or CInt(yY1(188)) > 0 Or CInt(yY1(189)) > 0 Or _
-            CInt(yY1(190)) > 0 Or CInt(yY1(191)) > 0 Or CInt(yY1(192)) > 0 Or CInt(yY1(193)) > 0 Or CInt(yY1(194)) > 0 Or _
-            CInt(yY1(195)) > 0 Or CInt(yY1(196)) > 0 Or CInt(yY1(197)) > 0 Or CInt(yY1(198)) > 0 Or CInt(yY1(199)) > 0 Or _
-            CInt(yY1(200)) > 0 Or CInt(yY1(201)) > 0 Or CInt(yY1(202)) > 0 Or CInt(yY1(203)) > 0 Or CInt(yY1(204)) > 0 Or _
-            CInt(yY1(205)) > 0 Or CInt(yY1(206)) > 0 Or CInt(yY1(207)) > 0 Or CInt(yY1(208)) > 0 Or CInt(yY1(209)) > 0 Or _
-            CInt(yY1(210)) > 0 Or CInt(yY1(211)) > 0 Or CInt(yY1(212)) > 0 Or CInt(yY1(213)) > 0 Or CInt(yY1(214)) > 0 Or _
-            CInt(yY1(215)) > 0 Or CInt(yY1(216)) > 0 Or CInt(yY1(217)) > 0 Or CInt(yY1(218)) > 0 Or CInt(yY1(219)) > 0 Or _
-            CInt(yY1(220)) > 0 Or CInt(yY1(221)) > 0 Or CInt(yY1(222)) > 0 Or CInt(yY1(223)) > 0 Or CInt(yY1(224)) > 0 Or _
-            CInt(yY1(225)) > 0 Or CInt(yY1(226)) > 0 Or CInt(yY1(227)) > 0 Or CInt(yY1(228)) > 0 Or CInt(yY1(229)) > 0 Or _
-            CInt(yY1(230)) > 0 Or CInt(yY1(231)) > 0 Or CInt(yY1(232)) > 0 Or CInt(yY1(233)) > 0 Or CInt(yY1(234)) > 0 Or _
-            CInt(yY1(235)) > 0 Or CInt(yY1(236)) > 0 Or CInt(yY1(237)) > 0 Or CInt(yY1(238)) > 0 Or CInt(yY1(239)) > 0 Or _
-            CInt(yY1(240)) > 0 Or CInt(yY1(241)) > 0 Or CInt(yY1(242)) > 0 Or CInt(yY1(243)) > 0 Or CInt(yY1(244)) > 0 Or _
-            CInt(yY1(245)) > 0 Or CInt(yY1(246)) > 0 Or CInt(yY1(247)) > 0 Or CInt(yY1(248)) > 0 Or CInt(yY1(249)) > 0 Then
+        If CInt(yY1(0) * 250 / maxY1) > 0 Or CInt(yY1(1) * 250 / maxY1) > 0 Or CInt(yY1(2) * 250 / maxY1) > 0 Or CInt(yY1(3) * 250 / maxY1) > 0 Or CInt(yY1(4) * 250 / maxY1) > 0 Or _
+            CInt(yY1(5) * 250 / maxY1) > 0 Or CInt(yY1(6) * 250 / maxY1) > 0 Or CInt(yY1(7) * 250 / maxY1) > 0 Or CInt(yY1(8) * 250 / maxY1) > 0 Or CInt(yY1(9) * 250 / maxY1) > 0 Or _
+            CInt(yY1(10) * 250 / maxY1) > 0 Or CInt(yY1(11) * 250 / maxY1) > 0 Or CInt(yY1(12) * 250 / maxY1) > 0 Or CInt(yY1(13) * 250 / maxY1) > 0 Or CInt(yY1(14) * 250 / maxY1) > 0 Or _
+            CInt(yY1(15) * 250 / maxY1) > 0 Or CInt(yY1(16) * 250 / maxY1) > 0 Or CInt(yY1(17) * 250 / maxY1) > 0 Or CInt(yY1(18) * 250 / maxY1) > 0 Or CInt(yY1(19) * 250 / maxY1) > 0 Or _
+            CInt(yY1(20) * 250 / maxY1) > 0 Or CInt(yY1(21) * 250 / maxY1) > 0 Or CInt(yY1(22) * 250 / maxY1) > 0 Or CInt(yY1(23) * 250 / maxY1) > 0 Or CInt(yY1(24) * 250 / maxY1) > 0 Or _
+            CInt(yY1(25) * 250 / maxY1) > 0 Or CInt(yY1(26) * 250 / maxY1) > 0 Or CInt(yY1(27) * 250 / maxY1) > 0 Or CInt(yY1(28) * 250 / maxY1) > 0 Or CInt(yY1(29) * 250 / maxY1) > 0 Or _
+            CInt(yY1(30) * 250 / maxY1) > 0 Or CInt(yY1(31) * 250 / maxY1) > 0 Or CInt(yY1(32) * 250 / maxY1) > 0 Or CInt(yY1(33) * 250 / maxY1) > 0 Or CInt(yY1(34) * 250 / maxY1) > 0 Or _
+            CInt(yY1(35) * 250 / maxY1) > 0 Or CInt(yY1(36) * 250 / maxY1) > 0 Or CInt(yY1(37) * 250 / maxY1) > 0 Or CInt(yY1(38) * 250 / maxY1) > 0 Or CInt(yY1(39) * 250 / maxY1) > 0 Or _
+            CInt(yY1(40) * 250 / maxY1) > 0 Or CInt(yY1(41) * 250 / maxY1) > 0 Or CInt(yY1(42) * 250 / maxY1) > 0 Or CInt(yY1(43) * 250 / maxY1) > 0 Or CInt(yY1(44) * 250 / maxY1) > 0 Or _
+            CInt(yY1(45) * 250 / maxY1) > 0 Or CInt(yY1(46) * 250 / maxY1) > 0 Or CInt(yY1(47) * 250 / maxY1) > 0 Or CInt(yY1(48) * 250 / maxY1) > 0 Or CInt(yY1(49) * 250 / maxY1) > 0 Or _
+            CInt(yY1(50) * 250 / maxY1) > 0 Or CInt(yY1(51) * 250 / maxY1) > 0 Or CInt(yY1(52) * 250 / maxY1) > 0 Or CInt(yY1(53) * 250 / maxY1) > 0 Or CInt(yY1(54) * 250 / maxY1) > 0 Or _
+            CInt(yY1(55) * 250 / maxY1) > 0 Or CInt(yY1(56) * 250 / maxY1) > 0 Or CInt(yY1(57) * 250 / maxY1) > 0 Or CInt(yY1(58) * 250 / maxY1) > 0 Or CInt(yY1(59) * 250 / maxY1) > 0 Or _
+            CInt(yY1(60) * 250 / maxY1) > 0 Or CInt(yY1(61) * 250 / maxY1) > 0 Or CInt(yY1(62) * 250 / maxY1) > 0 Or CInt(yY1(63) * 250 / maxY1) > 0 Or CInt(yY1(64) * 250 / maxY1) > 0 Or _
+            CInt(yY1(65) * 250 / maxY1) > 0 Or CInt(yY1(66) * 250 / maxY1) > 0 Or CInt(yY1(67) * 250 / maxY1) > 0 Or CInt(yY1(68) * 250 / maxY1) > 0 Or CInt(yY1(69) * 250 / maxY1) > 0 Or _
+            CInt(yY1(70) * 250 / maxY1) > 0 Or CInt(yY1(71) * 250 / maxY1) > 0 Or CInt(yY1(72) * 250 / maxY1) > 0 Or CInt(yY1(73) * 250 / maxY1) > 0 Or CInt(yY1(74) * 250 / maxY1) > 0 Or _
+            CInt(yY1(75) * 250 / maxY1) > 0 Or CInt(yY1(76) * 250 / maxY1) > 0 Or CInt(yY1(77) * 250 / maxY1) > 0 Or CInt(yY1(78) * 250 / maxY1) > 0 Or CInt(yY1(79) * 250 / maxY1) > 0 Or _
+            CInt(yY1(80) * 250 / maxY1) > 0 Or CInt(yY1(81) * 250 / maxY1) > 0 Or CInt(yY1(82) * 250 / maxY1) > 0 Or CInt(yY1(83) * 250 / maxY1) > 0 Or CInt(yY1(84) * 250 / maxY1) > 0 Or _
+            CInt(yY1(85) * 250 / maxY1) > 0 Or CInt(yY1(86) * 250 / maxY1) > 0 Or CInt(yY1(87) * 250 / maxY1) > 0 Or CInt(yY1(88) * 250 / maxY1) > 0 Or CInt(yY1(89) * 250 / maxY1) > 0 Or _
+            CInt(yY1(90) * 250 / maxY1) > 0 Or CInt(yY1(91) * 250 / maxY1) > 0 Or CInt(yY1(92) * 250 / maxY1) > 0 Or CInt(yY1(93) * 250 / maxY1) > 0 Or CInt(yY1(94) * 250 / maxY1) > 0 Or _
+            CInt(yY1(95) * 250 / maxY1) > 0 Or CInt(yY1(96) * 250 / maxY1) > 0 Or CInt(yY1(97) * 250 / maxY1) > 0 Or CInt(yY1(98) * 250 / maxY1) > 0 Or CInt(yY1(99) * 250 / maxY1) > 0 Or _
+            CInt(yY1(100) * 250 / maxY1) > 0 Or CInt(yY1(101) * 250 / maxY1) > 0 Or CInt(yY1(102) * 250 / maxY1) > 0 Or CInt(yY1(103) * 250 / maxY1) > 0 Or CInt(yY1(104) * 250 / maxY1) > 0 Or _
+            CInt(yY1(105) * 250 / maxY1) > 0 Or CInt(yY1(106) * 250 / maxY1) > 0 Or CInt(yY1(107) * 250 / maxY1) > 0 Or CInt(yY1(108) * 250 / maxY1) > 0 Or CInt(yY1(109) * 250 / maxY1) > 0 Or _
+            CInt(yY1(110) * 250 / maxY1) > 0 Or CInt(yY1(111) * 250 / maxY1) > 0 Or CInt(yY1(112) * 250 / maxY1) > 0 Or CInt(yY1(113) * 250 / maxY1) > 0 Or CInt(yY1(114) * 250 / maxY1) > 0 Or _
+            CInt(yY1(115) * 250 / maxY1) > 0 Or CInt(yY1(116) * 250 / maxY1) > 0 Or CInt(yY1(117) * 250 / maxY1) > 0 Or CInt(yY1(118) * 250 / maxY1) > 0 Or CInt(yY1(119) * 250 / maxY1) > 0 Or _
+            CInt(yY1(120) * 250 / maxY1) > 0 Or CInt(yY1(121) * 250 / maxY1) > 0 Or CInt(yY1(122) * 250 / maxY1) > 0 Or CInt(yY1(123) * 250 / maxY1) > 0 Or CInt(yY1(124) * 250 / maxY1) > 0 Or _
+            CInt(yY1(125) * 250 / maxY1) > 0 Or CInt(yY1(126) * 250 / maxY1) > 0 Or CInt(yY1(127) * 250 / maxY1) > 0 Or CInt(yY1(128) * 250 / maxY1) > 0 Or CInt(yY1(129) * 250 / maxY1) > 0 Or _
+            CInt(yY1(130) * 250 / maxY1) > 0 Or CInt(yY1(131) * 250 / maxY1) > 0 Or CInt(yY1(132) * 250 / maxY1) > 0 Or CInt(yY1(133) * 250 / maxY1) > 0 Or CInt(yY1(134) * 250 / maxY1) > 0 Or _
+            CInt(yY1(135) * 250 / maxY1) > 0 Or CInt(yY1(136) * 250 / maxY1) > 0 Or CInt(yY1(137) * 250 / maxY1) > 0 Or CInt(yY1(138) * 250 / maxY1) > 0 Or CInt(yY1(139) * 250 / maxY1) > 0 Or _
+            CInt(yY1(140) * 250 / maxY1) > 0 Or CInt(yY1(141) * 250 / maxY1) > 0 Or CInt(yY1(142) * 250 / maxY1) > 0 Or CInt(yY1(143) * 250 / maxY1) > 0 Or CInt(yY1(144) * 250 / maxY1) > 0 Or _
+            CInt(yY1(145) * 250 / maxY1) > 0 Or CInt(yY1(146) * 250 / maxY1) > 0 Or CInt(yY1(147) * 250 / maxY1) > 0 Or CInt(yY1(148) * 250 / maxY1) > 0 Or CInt(yY1(149) * 250 / maxY1) > 0 Or _
+            CInt(yY1(150) * 250 / maxY1) > 0 Or CInt(yY1(151) * 250 / maxY1) > 0 Or CInt(yY1(152) * 250 / maxY1) > 0 Or CInt(yY1(153) * 250 / maxY1) > 0 Or CInt(yY1(154) * 250 / maxY1) > 0 Or _
+            CInt(yY1(155) * 250 / maxY1) > 0 Or CInt(yY1(156) * 250 / maxY1) > 0 Or CInt(yY1(157) * 250 / maxY1) > 0 Or CInt(yY1(158) * 250 / maxY1) > 0 Or CInt(yY1(159) * 250 / maxY1) > 0 Or _
+            CInt(yY1(160) * 250 / maxY1) > 0 Or CInt(yY1(161) * 250 / maxY1) > 0 Or CInt(yY1(162) * 250 / maxY1) > 0 Or CInt(yY1(163) * 250 / maxY1) > 0 Or CInt(yY1(164) * 250 / maxY1) > 0 Or _
+            CInt(yY1(165) * 250 / maxY1) > 0 Or CInt(yY1(166) * 250 / maxY1) > 0 Or CInt(yY1(167) * 250 / maxY1) > 0 Or CInt(yY1(168) * 250 / maxY1) > 0 Or CInt(yY1(169) * 250 / maxY1) > 0 Or _
+            CInt(yY1(170) * 250 / maxY1) > 0 Or CInt(yY1(171) * 250 / maxY1) > 0 Or CInt(yY1(172) * 250 / maxY1) > 0 Or CInt(yY1(173) * 250 / maxY1) > 0 Or CInt(yY1(174) * 250 / maxY1) > 0 Or _
+            CInt(yY1(175) * 250 / maxY1) > 0 Or CInt(yY1(176) * 250 / maxY1) > 0 Or CInt(yY1(177) * 250 / maxY1) > 0 Or CInt(yY1(178) * 250 / maxY1) > 0 Or CInt(yY1(179) * 250 / maxY1) > 0 Or _
+            CInt(yY1(180) * 250 / maxY1) > 0 Or CInt(yY1(181) * 250 / maxY1) > 0 Or CInt(yY1(182) * 250 / maxY1) > 0 Or CInt(yY1(183) * 250 / maxY1) > 0 Or CInt(yY1(184) * 250 / maxY1) > 0 Or _
+            CInt(yY1(185) * 250 / maxY1) > 0 Or CInt(yY1(186) * 250 / maxY1) > 0 Or CInt(yY1(187) * 250 / maxY1) > 0 Or CInt(yY1(188) * 250 / maxY1) > 0 Or CInt(yY1(189) * 250 / maxY1) > 0 Or _
+            CInt(yY1(190) * 250 / maxY1) > 0 Or CInt(yY1(191) * 250 / maxY1) > 0 Or CInt(yY1(192) * 250 / maxY1) > 0 Or CInt(yY1(193) * 250 / maxY1) > 0 Or CInt(yY1(194) * 250 / maxY1) > 0 Or _
+            CInt(yY1(195) * 250 / maxY1) > 0 Or CInt(yY1(196) * 250 / maxY1) > 0 Or CInt(yY1(197) * 250 / maxY1) > 0 Or CInt(yY1(198) * 250 / maxY1) > 0 Or CInt(yY1(199) * 250 / maxY1) > 0 Or _
+            CInt(yY1(200) * 250 / maxY1) > 0 Or CInt(yY1(201) * 250 / maxY1) > 0 Or CInt(yY1(202) * 250 / maxY1) > 0 Or CInt(yY1(203) * 250 / maxY1) > 0 Or CInt(yY1(204) * 250 / maxY1) > 0 Or _
+            CInt(yY1(205) * 250 / maxY1) > 0 Or CInt(yY1(206) * 250 / maxY1) > 0 Or CInt(yY1(207) * 250 / maxY1) > 0 Or CInt(yY1(208) * 250 / maxY1) > 0 Or CInt(yY1(209) * 250 / maxY1) > 0 Or _
+            CInt(yY1(210) * 250 / maxY1) > 0 Or CInt(yY1(211) * 250 / maxY1) > 0 Or CInt(yY1(212) * 250 / maxY1) > 0 Or CInt(yY1(213) * 250 / maxY1) > 0 Or CInt(yY1(214) * 250 / maxY1) > 0 Or _
+            CInt(yY1(215) * 250 / maxY1) > 0 Or CInt(yY1(216) * 250 / maxY1) > 0 Or CInt(yY1(217) * 250 / maxY1) > 0 Or CInt(yY1(218) * 250 / maxY1) > 0 Or CInt(yY1(219) * 250 / maxY1) > 0 Or _
+            CInt(yY1(220) * 250 / maxY1) > 0 Or CInt(yY1(221) * 250 / maxY1) > 0 Or CInt(yY1(222) * 250 / maxY1) > 0 Or CInt(yY1(223) * 250 / maxY1) > 0 Or CInt(yY1(224) * 250 / maxY1) > 0 Or _
+            CInt(yY1(225) * 250 / maxY1) > 0 Or CInt(yY1(226) * 250 / maxY1) > 0 Or CInt(yY1(227) * 250 / maxY1) > 0 Or CInt(yY1(228) * 250 / maxY1) > 0 Or CInt(yY1(229) * 250 / maxY1) > 0 Or _
+            CInt(yY1(230) * 250 / maxY1) > 0 Or CInt(yY1(231) * 250 / maxY1) > 0 Or CInt(yY1(232) * 250 / maxY1) > 0 Or CInt(yY1(233) * 250 / maxY1) > 0 Or CInt(yY1(234) * 250 / maxY1) > 0 Or _
+            CInt(yY1(235) * 250 / maxY1) > 0 Or CInt(yY1(236) * 250 / maxY1) > 0 Or CInt(yY1(237) * 250 / maxY1) > 0 Or CInt(yY1(238) * 250 / maxY1) > 0 Or CInt(yY1(239) * 250 / maxY1) > 0 Or _
+            CInt(yY1(240) * 250 / maxY1) > 0 Or CInt(yY1(241) * 250 / maxY1) > 0 Or CInt(yY1(242) * 250 / maxY1) > 0 Or CInt(yY1(243) * 250 / maxY1) > 0 Or CInt(yY1(244) * 250 / maxY1) > 0 Or _
+            CInt(yY1(245) * 250 / maxY1) > 0 Or CInt(yY1(246) * 250 / maxY1) > 0 Or CInt(yY1(247) * 250 / maxY1) > 0 Or CInt(yY1(248) * 250 / maxY1) > 0 Or CInt(yY1(249) * 250 / maxY1) > 0 Then
             ' This is the only place the notice is hidden. It runs as soon as one value rounds to
             ' 1 or more (0.51 is enough).
             LabelAt.Visible = False

@@ -48,7 +48,7 @@ Partial Public Class Form21
     Dim yY2(250) As Double    '背景漸近分散曲線分m2
     Dim Y1(250) As Integer    '背景漸近分散曲線分m1（描画用）
     Dim Y2(250) As Integer    '背景漸近分散曲線分m2（描画用）
-    Dim maxY1 As Double
+    Dim maxY1 As Double = 1    ' Paint's starting value; the handlers divide by it before the first paint
     Dim maxY2 As Double
     Dim preyY1(250) As Double   '背景漸近分散曲線分m1小さい方
     Dim preyY2(250) As Double   '背景漸近分散曲線分m2小さい方

@@ -176,4 +176,24 @@ Public Class FiguresTests
                    f.Hide()
                End Sub)
     End Sub
+
+    ' Form21, mode a, n = 20: with ȳ moved to 20 the curve is drawn in view, so the slider's
+    ' handler keeps the "shift the axis" notice hidden; with ȳ at 300 the curve lies far off the
+    ' axis and the notice shows. Read straight after the move, as the handler leaves it.
+    <Fact>
+    Sub Form21NoticeFollowsTheDrawnCurve()
+        UI.Run(Sub()
+                   Dim f = Module1.F21
+                   f.Show()
+                   UI.Pump()
+                   f.ButtonReSet.PerformClick()
+                   f.NumericUpDown1.Value = 20
+                   f.kansokuheikinBar2.Value = 20
+                   Assert.False(f.LabelAt.Visible)
+                   f.kansokuheikinBar2.Value = 300
+                   Assert.True(f.LabelAt.Visible)
+                   f.ButtonReSet.PerformClick()
+                   f.Hide()
+               End Sub)
+    End Sub
 End Class
