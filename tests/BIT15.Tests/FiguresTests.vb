@@ -99,6 +99,30 @@ Public Class FiguresTests
     ' gamma table is indexed by the summed counts. Form10 caps n1 + n01 at 19, Form11 at 18; the
     ' other groups sit at their caps. A Paint error goes to Application.ThreadException.
     <Fact>
+    Sub Form10TypedCountPastTheCapDraws()
+        UI.Run(Sub()
+                   Dim thrown As Exception = Nothing
+                   Dim h As Threading.ThreadExceptionEventHandler = Sub(o, ev) thrown = ev.Exception
+                   AddHandler Application.ThreadException, h
+                   Dim f = Module1.F10
+                   f.Show()
+                   UI.Pump()
+                   f.Button5.PerformClick()
+                   f.RadioButton2.Checked = True
+                   f.NumericUpDown2.Value = 18
+                   f.NumericUpDown3.Value = 18
+                   f.NumericUpDown1.Value = 17
+                   f.NumericUpDown01.Value = 17
+                   UI.Pump()
+                   RemoveHandler Application.ThreadException, h
+                   Assert.Null(thrown)
+                   Assert.Equal(19D, f.NumericUpDown1.Value + f.NumericUpDown01.Value)
+                   f.Button5.PerformClick()
+                   f.Hide()
+               End Sub)
+    End Sub
+
+    <Fact>
     Sub Form11TypedCountPastTheCapDraws()
         UI.Run(Sub()
                    Dim thrown As Exception = Nothing
@@ -139,6 +163,25 @@ Public Class FiguresTests
                    f.ButtonReSet.PerformClick()
                    f.ButtonReSet.PerformClick()
                    Assert.Equal("0", f.LabelJogen.Text)
+                   f.Hide()
+               End Sub)
+    End Sub
+
+    ' Form15: after a scale change the posterior rows' bounds read the bar times the new step (133 ·
+    ' 0.04 = 5.32), as LabelJogen does.
+    <Fact>
+    Sub Form15BoundLabelsFollowScale()
+        UI.Run(Sub()
+                   Dim f = Module1.F15
+                   f.Show()
+                   UI.Pump()
+                   f.ButtonReSet.PerformClick()
+                   f.TrackBarJogen.Value = 133
+                   f.yokoScaleBar.Value = 2
+                   UI.Pump()
+                   Assert.Equal("5.32", f.Label201.Text)
+                   Assert.Equal("5.32", f.Label203.Text)
+                   f.ButtonReSet.PerformClick()
                    f.Hide()
                End Sub)
     End Sub
