@@ -682,7 +682,7 @@ L0:
                 Label13.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
                 Label13.Text = "　　　　σo^2 (prior)"
                 Label14.Font = New System.Drawing.Font("MS UI Gothic", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-                Label14.Text = "　　　　μo2　(prior)"
+                Label14.Text = "　　　　μo1　(prior)"
                 Label15.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
                 Label15.Text = "Select one of the following"
                 Label26.Text = "N(μ, σ^2) is normal distribution. μ：mean, σ^2：variance）"
@@ -724,7 +724,7 @@ L0:
                 Label55.Text = "to"
 
                 Label61.Font = New System.Drawing.Font("MS UI Gothic", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-                Label61.Text = "　　　　μo1　(prior)　"
+                Label61.Text = "　　　　μo2　(prior)　"
                 Label63.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
                 Label63.Text = "Mean of observed values of"
                 Label63a.Text = "②：x2"
