@@ -74,7 +74,7 @@ Partial Public Class Form6
             Label50.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
             Label50.Text = "σ　の尺度母数λ"
             Label57.Font = New System.Drawing.Font("MS UI Gothic", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-            Label57.Text = "　①の観測値の偏差平方和S"
+            Label57.Text = "　②の観測値の偏差平方和S"
             Label62.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
             Label62.Text = "2つの正規母集団①②についての事前情報が得られていない場合"
             Label9.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))

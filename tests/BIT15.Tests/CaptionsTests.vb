@@ -19,4 +19,19 @@ Public Class CaptionsTests
                    f.Hide()
                End Sub)
     End Sub
+
+    ' Form6, Japanese: Label57 is the second population's sum of squares.
+    <Fact>
+    Sub Form6JapaneseSecondSumOfSquaresCaption()
+        UI.Run(Sub()
+                   Dim f = Module1.F6
+                   f.Show()
+                   UI.Pump()
+                   f.switch.PerformClick()
+                   Assert.Equal("　②の観測値の偏差平方和S", f.Label57.Text)
+                   f.switch.PerformClick()
+                   f.switch.PerformClick()
+                   f.Hide()
+               End Sub)
+    End Sub
 End Class
