@@ -640,9 +640,7 @@ Partial Public Class Form10
             Label27.Visible = True
             Label34.Visible = True
             Label35.Visible = True
-            Label42.Visible = True
             Label43.Visible = True
-            Label44.Visible = True
             Label47.Visible = True
             Label52.Visible = True
             Label54.Visible = True
@@ -839,9 +837,7 @@ Partial Public Class Form10
             Label27.Visible = False
             Label34.Visible = False
             Label35.Visible = False
-            Label42.Visible = False
             Label43.Visible = False
-            Label44.Visible = False
             Label47.Visible = False
             Label52.Visible = False
             Label54.Visible = False

@@ -576,7 +576,6 @@ Partial Public Class Form11
             Label35.Visible = True
             Label43.Visible = True
             Label43.Visible = True
-            Label44.Visible = True
             Label46.Visible = True
             Label47.Visible = True
             Label54.Visible = True
@@ -801,7 +800,6 @@ Partial Public Class Form11
             Label35.Visible = False
             Label43.Visible = False
             Label43.Visible = False
-            Label44.Visible = False
             Label46.Visible = False
             Label47.Visible = False
             Label54.Visible = False

@@ -34,4 +34,38 @@ Public Class CaptionsTests
                    f.Hide()
                End Sub)
     End Sub
+
+    ' Form10 and Form11: the scale's tick label Label42 (Form10's "100") and the origin's "0"
+    ' (Label44) stay shown in English and after the switch back to Japanese.
+    <Fact>
+    Sub Form10Form11AxisLabelsShowInBothLanguages()
+        UI.Run(Sub()
+                   Dim f10 = Module1.F10
+                   f10.Show()
+                   UI.Pump()
+                   f10.switch.PerformClick()
+                   f10.switch.PerformClick()
+                   Assert.True(f10.Label42.Visible)
+                   Assert.True(f10.Label44.Visible)
+                   f10.switch.PerformClick()
+                   f10.switch.PerformClick()
+                   Assert.True(f10.Label42.Visible)
+                   Assert.True(f10.Label44.Visible)
+                   f10.switch.PerformClick()
+                   f10.switch.PerformClick()
+                   f10.Hide()
+                   Dim f11 = Module1.F11
+                   f11.Show()
+                   UI.Pump()
+                   f11.switch.PerformClick()
+                   f11.switch.PerformClick()
+                   Assert.True(f11.Label44.Visible)
+                   f11.switch.PerformClick()
+                   f11.switch.PerformClick()
+                   Assert.True(f11.Label44.Visible)
+                   f11.switch.PerformClick()
+                   f11.switch.PerformClick()
+                   f11.Hide()
+               End Sub)
+    End Sub
 End Class
