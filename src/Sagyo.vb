@@ -301,7 +301,7 @@ Public Class Sagyo
             TabPage2.Text = "2 populations, N1(μ1, σ1^2) and N2(μ2, σ2^2) (μ1, μ2: mean, σ1^2, σ2^2: variance)"
             ' Tabs 3 to 5 get English headers here and in switchP4/switchP5, but not in switchP1
             ' or switchP2.
-            TabPage3.Text = "3 normal populations8) ; N1(θ1, σ1^2) , N1(θ2, σ2^2) and N3(θ3, σ3^2)"
+            TabPage3.Text = "3 normal populations ; N1(θ1, σ1^2) , N2(θ2, σ2^2) and N3(θ3, σ3^2)"
             TabPage4.Text = "bivariate normal distributions"
             TabPage5.Text = "2 bivariate normal distributions"
             Label3.Text = "select a tool from the following"
@@ -349,7 +349,7 @@ Public Class Sagyo
             switchP4.Text = "JPN/EN"
             TabPage1.Text = "1 normal population N(μ, σ^2)   (μ: mean, σ^2: variance )"
             TabPage2.Text = "2 populations, N1(μ1, σ1^2) and N2(μ2, σ2^2) (μ1, μ2: mean, σ1^2, σ2^2: variance)"
-            TabPage3.Text = "3 normal populations8) ; N1(θ1, σ1^2) , N1(θ2, σ2^2) and N3(θ3, σ3^2)"
+            TabPage3.Text = "3 normal populations ; N1(θ1, σ1^2) , N2(θ2, σ2^2) and N3(θ3, σ3^2)"
             TabPage4.Text = "bivariate normal distributions"
             TabPage5.Text = "2 bivariate normal distributions"
             Label4.Text = "select a tool from the following"
@@ -388,7 +388,7 @@ Public Class Sagyo
             switchP5.Text = "JPN/EN"
             TabPage1.Text = "1 normal population N(μ, σ^2)   (μ: mean, σ^2: variance )"
             TabPage2.Text = "2 populations, N1(μ1, σ1^2) and N2(μ2, σ2^2) (μ1, μ2: mean, σ1^2, σ2^2: variance)"
-            TabPage3.Text = "3 normal populations8) ; N1(θ1, σ1^2) , N1(θ2, σ2^2) and N3(θ3, σ3^2)"
+            TabPage3.Text = "3 normal populations ; N1(θ1, σ1^2) , N2(θ2, σ2^2) and N3(θ3, σ3^2)"
             TabPage4.Text = "bivariate normal distributions"
             TabPage5.Text = "2 bivariate normal distributions"
             LabelExtra1.Text = "select a tool from the following"

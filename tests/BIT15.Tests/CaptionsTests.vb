@@ -68,4 +68,24 @@ Public Class CaptionsTests
                    f11.Hide()
                End Sub)
     End Sub
+
+    ' Menu, English: tabs 3 to 5 each write the third tab's header; it names N1, N2 and N3.
+    <Fact>
+    Sub MenuEnglishThirdTabHeader()
+        UI.Run(Sub()
+                   Dim m = Module1.Sagyo
+                   m.Show()
+                   UI.Pump()
+                   For Each sw In {m.switchP3, m.switchP4, m.switchP5}
+                       m.TabControl1.SelectedTab = CType(sw.Parent, TabPage)
+                       UI.Pump()
+                       sw.PerformClick()
+                       sw.PerformClick()
+                       Assert.Equal("3 normal populations ; N1(θ1, σ1^2) , N2(θ2, σ2^2) and N3(θ3, σ3^2)", m.TabPage3.Text)
+                       sw.PerformClick()
+                   Next
+                   m.TabControl1.SelectedTab = m.TabPage1
+                   m.Hide()
+               End Sub)
+    End Sub
 End Class
