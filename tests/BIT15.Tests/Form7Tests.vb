@@ -61,4 +61,19 @@ Public Class Form7Tests
                    f.Hide()
                End Sub)
     End Sub
+
+    <Fact>
+    Sub PrintCaptureGivesForm7sPixels()
+        UI.Run(Sub()
+                   Dim f = Module1.F7
+                   f.Show()
+                   UI.Pump()
+                   Dim p = f.PanelJogen.Location
+                   Using b = f.CaptureControl(f)
+                       Assert.Equal(f.ClientSize, b.Size)
+                       Assert.Equal(Color.LimeGreen.ToArgb(), b.GetPixel(p.X, p.Y + 10).ToArgb())
+                   End Using
+                   f.Hide()
+               End Sub)
+    End Sub
 End Class
