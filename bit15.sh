@@ -5,7 +5,12 @@ set -e
 here=$(cd "$(dirname "$0")" && pwd)
 export MONO_IOMAP=all MONO_MWF_SCALING=disable FONTCONFIG_FILE="$here/stubs/fonts.conf"
 if [ -z "$DISPLAY" ]; then
-  exec xvfb-run -a -s "-screen 0 1280x1024x24" bash "$0" "$@"
+  # Xvfb picks a free display and writes its number once it takes connections.
+  num=$(mktemp)
+  Xvfb -displayfd 3 -screen 0 1280x1024x24 -nolisten tcp 3>"$num" >/dev/null 2>&1 &
+  trap "kill $! 2>/dev/null" EXIT
+  for i in $(seq 100); do [ -s "$num" ] && break; sleep 0.1; done
+  export DISPLAY=:$(head -n 1 "$num")
 fi
 case "$1" in
   start)

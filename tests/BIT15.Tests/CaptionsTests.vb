@@ -9,7 +9,7 @@ Public Class CaptionsTests
     Sub Form5EnglishPriorMeanCaptions()
         UI.Run(Sub()
                    Dim f = Module1.F5
-                   f.Show()
+                   UI.Show(f)
                    UI.Pump()
                    f.switch.PerformClick()
                    f.switch.PerformClick()
@@ -25,7 +25,7 @@ Public Class CaptionsTests
     Sub Form6JapaneseSecondSumOfSquaresCaption()
         UI.Run(Sub()
                    Dim f = Module1.F6
-                   f.Show()
+                   UI.Show(f)
                    UI.Pump()
                    f.switch.PerformClick()
                    Assert.Equal("　②の観測値の偏差平方和S", f.Label57.Text)
@@ -41,7 +41,7 @@ Public Class CaptionsTests
     Sub Form10Form11AxisLabelsShowInBothLanguages()
         UI.Run(Sub()
                    Dim f10 = Module1.F10
-                   f10.Show()
+                   UI.Show(f10)
                    UI.Pump()
                    f10.switch.PerformClick()
                    f10.switch.PerformClick()
@@ -55,7 +55,7 @@ Public Class CaptionsTests
                    f10.switch.PerformClick()
                    f10.Hide()
                    Dim f11 = Module1.F11
-                   f11.Show()
+                   UI.Show(f11)
                    UI.Pump()
                    f11.switch.PerformClick()
                    f11.switch.PerformClick()
@@ -74,7 +74,7 @@ Public Class CaptionsTests
     Sub MenuEnglishThirdTabHeader()
         UI.Run(Sub()
                    Dim m = Module1.Sagyo
-                   m.Show()
+                   UI.Show(m)
                    UI.Pump()
                    For Each sw In {m.switchP3, m.switchP4, m.switchP5}
                        m.TabControl1.SelectedTab = CType(sw.Parent, TabPage)

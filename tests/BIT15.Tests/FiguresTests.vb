@@ -9,7 +9,7 @@ Public Class FiguresTests
     Sub Form3IntervalAndProbabilityFollowThePivot()
         UI.Run(Sub()
                    Dim f = Module1.F3
-                   f.Show()
+                   UI.Show(f)
                    UI.Pump()
                    f.Button15.PerformClick()
                    f.NumericUpDown1.Value = 5
@@ -33,7 +33,7 @@ Public Class FiguresTests
     Sub Form6IntervalAndProbabilityFollowThePivot()
         UI.Run(Sub()
                    Dim f = Module1.F6
-                   f.Show()
+                   UI.Show(f)
                    UI.Pump()
                    f.Button1.PerformClick()
                    f.TrackBarJogen.Value = 179
@@ -59,7 +59,7 @@ Public Class FiguresTests
     Sub Form17HalfWidthShrinksWithTheCounts()
         UI.Run(Sub()
                    Dim f = Module1.F17
-                   f.Show()
+                   UI.Show(f)
                    UI.Pump()
                    f.ButtonReSet.PerformClick()
                    UI.Pump()
@@ -86,7 +86,7 @@ Public Class FiguresTests
     Sub Formln1FullRangeIsNearOne()
         UI.Run(Sub()
                    Dim f = Module1.Fln1
-                   f.Show()
+                   UI.Show(f)
                    UI.Pump()
                    f.Button5.PerformClick()
                    UI.Pump()
@@ -105,7 +105,7 @@ Public Class FiguresTests
                    Dim h As Threading.ThreadExceptionEventHandler = Sub(o, ev) thrown = ev.Exception
                    AddHandler Application.ThreadException, h
                    Dim f = Module1.F10
-                   f.Show()
+                   UI.Show(f)
                    UI.Pump()
                    f.Button5.PerformClick()
                    f.RadioButton2.Checked = True
@@ -129,7 +129,7 @@ Public Class FiguresTests
                    Dim h As Threading.ThreadExceptionEventHandler = Sub(o, ev) thrown = ev.Exception
                    AddHandler Application.ThreadException, h
                    Dim f = Module1.F11
-                   f.Show()
+                   UI.Show(f)
                    UI.Pump()
                    f.Button5.PerformClick()
                    f.RadioButton2.Checked = True
@@ -152,7 +152,7 @@ Public Class FiguresTests
     Sub Form22BoundLabelsFollowScaleAndReset()
         UI.Run(Sub()
                    Dim f = Module1.F22
-                   f.Show()
+                   UI.Show(f)
                    UI.Pump()
                    f.ButtonReSet.PerformClick()
                    f.TrackBarJogen.Value = 125
@@ -173,7 +173,7 @@ Public Class FiguresTests
     Sub Form15BoundLabelsFollowScale()
         UI.Run(Sub()
                    Dim f = Module1.F15
-                   f.Show()
+                   UI.Show(f)
                    UI.Pump()
                    f.ButtonReSet.PerformClick()
                    f.TrackBarJogen.Value = 133
@@ -191,7 +191,7 @@ Public Class FiguresTests
     Sub Form21ResetUpperRangeLabel()
         UI.Run(Sub()
                    Dim f = Module1.F21
-                   f.Show()
+                   UI.Show(f)
                    UI.Pump()
                    f.ButtonReSet.PerformClick()
                    f.ButtonReSet.PerformClick()
@@ -206,7 +206,7 @@ Public Class FiguresTests
     Sub Form17ResetBringsTheAxisBack()
         UI.Run(Sub()
                    Dim f = Module1.F17
-                   f.Show()
+                   UI.Show(f)
                    UI.Pump()
                    f.ButtonReSet.PerformClick()
                    f.HScrollBar1.Value = 50
@@ -227,7 +227,7 @@ Public Class FiguresTests
     Sub Form21NoticeFollowsTheDrawnCurve()
         UI.Run(Sub()
                    Dim f = Module1.F21
-                   f.Show()
+                   UI.Show(f)
                    UI.Pump()
                    f.ButtonReSet.PerformClick()
                    f.NumericUpDown1.Value = 20

@@ -7,7 +7,7 @@ Public Class Form10Form15Formln2Tests
     Sub Form10OpensAndUpperLimitGivesPosteriorProbability()
         UI.Run(Sub()
                    Dim f = Module1.F10
-                   f.Show()
+                   UI.Show(f)
                    f.Button5.PerformClick()
                    UI.Pump()
                    Assert.True(f.TrackBarJogen.Visible)
@@ -26,7 +26,7 @@ Public Class Form10Form15Formln2Tests
     Sub Form15OpensAndUpperLimitGivesPosteriorProbability()
         UI.Run(Sub()
                    Dim f = Module1.F15
-                   f.Show()
+                   UI.Show(f)
                    f.ButtonReSet.PerformClick()
                    UI.Pump()
                    Assert.True(f.TrackBarJogen.Visible)
@@ -41,7 +41,7 @@ Public Class Form10Form15Formln2Tests
     Sub Form15SwitchGivesEnglishOnSecondStep()
         UI.Run(Sub()
                    Dim f = Module1.F15
-                   f.Show()
+                   UI.Show(f)
                    f.switch.PerformClick()
                    Assert.Equal("以下の2つのうちいずれかを選択してください", f.Label15.Text)
                    f.switch.PerformClick()
@@ -60,7 +60,7 @@ Public Class Form10Form15Formln2Tests
     Sub Formln2OpensAndWideRangeProbabilityIsNearOne()
         UI.Run(Sub()
                    Dim f = Module1.Fln2
-                   f.Show()
+                   UI.Show(f)
                    f.Button5.PerformClick()
                    UI.Pump()
                    Assert.True(f.TrackBarJogen.Visible)
@@ -78,12 +78,11 @@ Public Class Form10Form15Formln2Tests
     Sub Formln2CurvePeakSitsAtPosteriorMode()
         UI.Run(Sub()
                    Dim f = Module1.Fln2
-                   f.Show()
+                   UI.Show(f)
                    f.Button5.PerformClick()
                    f.NumericUpDown100.Value = 7
                    f.TrackBar2.Value = 400
-                   f.Activate()
-                   UI.Pump()
+                   UI.ShowAtOrigin(f)
                    f.Refresh()
                    Dim top As Integer = Integer.MaxValue
                    Dim cols As New List(Of Integer)

@@ -3,7 +3,7 @@ Public Class Form7Tests
     Sub MovingHScrollBar1MovesTheAxisLabels()
         UI.Run(Sub()
                    Dim f = Module1.F7
-                   f.Show()
+                   UI.Show(f)
                    UI.Pump()
                    f.HScrollBar1.Value = If(f.HScrollBar1.Value = 50, 60, 50)
                    Dim v = f.HScrollBar1.Value
@@ -18,7 +18,7 @@ Public Class Form7Tests
     Sub ChoosingRadioButton2FillsThePriorFigures()
         UI.Run(Sub()
                    Dim f = Module1.F7
-                   f.Show()
+                   UI.Show(f)
                    UI.Pump()
                    f.RadioButton1.Checked = True
                    f.Refresh()
@@ -36,7 +36,7 @@ Public Class Form7Tests
     Sub ResetPutsBackTheDefaults()
         UI.Run(Sub()
                    Dim f = Module1.F7
-                   f.Show()
+                   UI.Show(f)
                    UI.Pump()
                    f.RadioButton2.Checked = True
                    f.HScrollBar1.Value = 40
@@ -66,8 +66,7 @@ Public Class Form7Tests
     Sub PrintCaptureGivesForm7sPixels()
         UI.Run(Sub()
                    Dim f = Module1.F7
-                   f.Show()
-                   UI.Pump()
+                   UI.ShowAtOrigin(f)
                    Dim p = f.PanelJogen.Location
                    Using b = f.CaptureControl(f)
                        Assert.Equal(f.ClientSize, b.Size)

@@ -23,7 +23,7 @@ Public Class Form8Tests
     Sub PosteriorFiguresFollowFormulaBlock()
         UI.Run(Sub()
                    Dim f = Module1.F8
-                   f.Show()
+                   UI.Show(f)
                    SetInputs(f)
                    ' ν1 = 10 - 1 + 5, ν2 = 8 - 1 + 6; λ1 = 40 + 20, λ2 = 25 + 30.
                    Assert.Equal("14", f.LabelJigojiyudo.Text)
@@ -45,7 +45,7 @@ Public Class Form8Tests
     Sub ProbabilityUpToBoundIsFDistributions()
         UI.Run(Sub()
                    Dim f = Module1.F8
-                   f.Show()
+                   UI.Show(f)
                    SetInputs(f)
                    ' P(F(14,13) <= 1) and P(F(5,6) <= 1), from the regularized incomplete beta
                    ' function (mpmath), checked by numeric integration of the density.
@@ -59,7 +59,7 @@ Public Class Form8Tests
     Sub NoPriorShowsStarsForPriorFigures()
         UI.Run(Sub()
                    Dim f = Module1.F8
-                   f.Show()
+                   UI.Show(f)
                    SetInputs(f)
                    f.RadioButton1.Checked = True
                    UI.Pump()
@@ -81,7 +81,7 @@ Public Class Form8Tests
                    Dim h As Threading.ThreadExceptionEventHandler = Sub(s, a) err = a.Exception
                    AddHandler Application.ThreadException, h
                    Try
-                       f.Show()
+                       UI.Show(f)
                        f.RadioButton2.Checked = True
                        f.NumericUpDown2.Value = 25
                        f.NumericUpDown1.Value = 26
@@ -104,7 +104,7 @@ Public Class Form8Tests
     Sub BoundFollowsUpperBarAndScale()
         UI.Run(Sub()
                    Dim f = Module1.F8
-                   f.Show()
+                   UI.Show(f)
                    f.yokoScaleBar.Value = 3
                    f.TrackBarJogen.Value = 100
                    UI.Pump()

@@ -3,7 +3,7 @@ Public Class Form9Tests
     Sub ThirdObservedMeanBarRedrawsAtOnce()
         UI.Run(Sub()
                    Dim f = Module1.F9
-                   f.Show()
+                   UI.Show(f)
                    UI.Pump()
                    f.RadioButton1.Checked = True
                    f.kansokuheikinBar3.Value = 235
@@ -17,7 +17,7 @@ Public Class Form9Tests
     Sub HScrollBarShiftsAxisAtOnce()
         UI.Run(Sub()
                    Dim f = Module1.F9
-                   f.Show()
+                   UI.Show(f)
                    UI.Pump()
                    f.HScrollBar1.Value = 40
                    Assert.Equal("40", f.Labelmid.Text)
@@ -30,7 +30,7 @@ Public Class Form9Tests
     Sub UntickingCurveBoxesBlanksTheirAreas()
         UI.Run(Sub()
                    Dim f = Module1.F9
-                   f.Show()
+                   UI.Show(f)
                    UI.Pump()
                    f.RadioButton2.PerformClick()
                    f.CheckBox1.Checked = True
@@ -51,7 +51,7 @@ Public Class Form9Tests
     Sub ChoosingThePriorRecomputesAndNoPriorDisablesPriorBoxes()
         UI.Run(Sub()
                    Dim f = Module1.F9
-                   f.Show()
+                   UI.Show(f)
                    UI.Pump()
                    f.RadioButton2.PerformClick()
                    Assert.Equal((f.maeHeikinBar3.Value / 10).ToString(), f.LabelmaeHeikin3.Text)
@@ -67,7 +67,7 @@ Public Class Form9Tests
     Sub ResetRestoresDefaults()
         UI.Run(Sub()
                    Dim f = Module1.F9
-                   f.Show()
+                   UI.Show(f)
                    UI.Pump()
                    f.RadioButton2.PerformClick()
                    f.CheckBox2.Checked = False
@@ -104,8 +104,7 @@ Public Class Form9Tests
     Sub PrintCaptureGivesForm9sPixels()
         UI.Run(Sub()
                    Dim f = Module1.F9
-                   f.Show()
-                   UI.Pump()
+                   UI.ShowAtOrigin(f)
                    Dim p = f.PanelJogen.Location
                    Using b = f.CaptureControl(f)
                        Assert.Equal(f.ClientSize, b.Size)

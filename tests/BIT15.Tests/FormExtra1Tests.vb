@@ -6,7 +6,7 @@ Public Class FormExtra1Tests
     Sub PosteriorFollowsTheSliders()
         UI.Run(Sub()
                    Dim f = Module1.FEX
-                   f.Show()
+                   UI.Show(f)
                    f.Button5.PerformClick()
                    f.RadioButton2.Checked = True
                    f.maeSeikoBar.Value = 2
@@ -32,7 +32,7 @@ Public Class FormExtra1Tests
     Sub RadioButtonsChooseThePrior()
         UI.Run(Sub()
                    Dim f = Module1.FEX
-                   f.Show()
+                   UI.Show(f)
                    f.Button5.PerformClick()
                    f.maeSeikoBar.Value = 3
                    f.maeSippaiBar.Value = 4
@@ -55,7 +55,7 @@ Public Class FormExtra1Tests
     Sub ModeAtAnEndOrNone()
         UI.Run(Sub()
                    Dim f = Module1.FEX
-                   f.Show()
+                   UI.Show(f)
                    f.Button5.PerformClick()
                    f.SippaiBar.Value = 3
                    UI.Pump()

@@ -8,8 +8,7 @@ Public Class PrintTests
     Sub CaptureControlCopiesTheShownFormsPixels()
         UI.Run(Sub()
                    Dim f = Module1.F6
-                   f.Show()
-                   UI.Pump()
+                   UI.ShowAtOrigin(f)
                    Dim p = f.PanelJogen.Location
                    Using b = f.CaptureControl(f)
                        Assert.Equal(f.ClientSize, b.Size)
@@ -23,8 +22,7 @@ Public Class PrintTests
     Sub PrintPageDrawsTheCaptureAtThreeQuartersFrom35()
         UI.Run(Sub()
                    Dim f = Module1.F6
-                   f.Show()
-                   UI.Pump()
+                   UI.ShowAtOrigin(f)
                    Using b = f.CaptureControl(f), page As New Bitmap(1000, 800), g = Graphics.FromImage(page)
                        f.Hide()
                        g.Clear(Color.Magenta)

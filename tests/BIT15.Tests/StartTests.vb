@@ -13,6 +13,8 @@ Public Class StartTests
                                               Module1.Sagyo.Close()
                                           End If
                                       End Sub
+                   ' A menu as new as at the program's start (other tests show and hide the shared one).
+                   Module1.Sagyo = New Sagyo()
                    t.Start()
                    Module1.main()
                    ' Closing the main form disposed the shared menu; later tests get a new one.

@@ -30,12 +30,30 @@ Module UI
                          Catch ex As Exception
                              err = ex
                          Finally
+                             ' A failed test must not leave its form on screen for the next one.
+                             For Each f In Application.OpenForms.Cast(Of Form).ToList()
+                                 f.Hide()
+                             Next
                              done.Set()
                          End Try
                      End Sub)
             done.Wait()
         End Using
         If err IsNot Nothing Then Throw New Exception(err.Message, err)
+    End Sub
+
+    ''' <summary>Shows the form and lets it take its place on screen before the test clicks it.</summary>
+    Sub Show(f As Form)
+        f.Show()
+        Pump()
+    End Sub
+
+    ''' <summary>Shows the form at the screen's top left, so that all of it can be read off the screen.</summary>
+    Sub ShowAtOrigin(f As Form)
+        Show(f)
+        f.Location = Point.Empty
+        f.Activate()
+        Pump()
     End Sub
 
     ''' <summary>Lets the form handle its pending messages (paints, layout).</summary>
