@@ -25,11 +25,11 @@ Public Class versionDA
         Me.Label1.Location = New System.Drawing.Point(40, 20)
         Me.Label1.Size = New System.Drawing.Size(200, 16)
         Me.Label1.Text = "Bayesian Inference Tool"
-        Me.Label4.Location = New System.Drawing.Point(40, 48)
-        Me.Label4.Size = New System.Drawing.Size(200, 12)
+        Me.Label4.Location = New System.Drawing.Point(40, 46)
+        Me.Label4.Size = New System.Drawing.Size(200, 16)
         Me.Label4.Text = "ver.1.0   3  Feb. 2008"
-        Me.Label3.Location = New System.Drawing.Point(40, 64)
-        Me.Label3.Size = New System.Drawing.Size(200, 12)
+        Me.Label3.Location = New System.Drawing.Point(40, 66)
+        Me.Label3.Size = New System.Drawing.Size(200, 16)
         Me.Label3.Text = "ver.1.6   22  Aug. 2022"
         Me.Button1.Location = New System.Drawing.Point(100, 92)
         Me.Button1.Size = New System.Drawing.Size(80, 24)
