@@ -45,6 +45,12 @@ Module UI
     ''' <summary>Shows the form and lets it take its place on screen before the test clicks it.</summary>
     Sub Show(f As Form)
         f.Show()
+        ' The focus arrives late under Mono, and a radio button that gets it checks itself.
+        For k = 1 To 50
+            If f.ContainsFocus Then Exit For
+            Application.DoEvents()
+            Thread.Sleep(10)
+        Next
         Pump()
     End Sub
 
