@@ -1,6 +1,3 @@
-Imports System.Drawing.Printing
-Imports System.Reflection
-
 Public Class PrintTests
     Private Const Hidden As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
 

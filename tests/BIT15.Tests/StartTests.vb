@@ -3,7 +3,7 @@ Public Class StartTests
     Sub MainShowsSplashThenMenu()
         UI.Run(Sub()
                    Dim shown As Boolean = False
-                   Dim t As New Timer With {.Interval = 200}
+                   Dim t As New Windows.Forms.Timer With {.Interval = 200}
                    AddHandler t.Tick, Sub()
                                           If Module1.PortalGamen.Visible Then
                                               Module1.PortalGamen.Button1.PerformClick()
@@ -27,7 +27,7 @@ Public Class StartTests
     Sub QuitOnSplashEndsWithoutMenu()
         UI.Run(Sub()
                    Dim shown As Boolean = False
-                   Dim t As New Timer With {.Interval = 200}
+                   Dim t As New Windows.Forms.Timer With {.Interval = 200}
                    AddHandler t.Tick, Sub()
                                           If Module1.PortalGamen.Visible Then
                                               Module1.PortalGamen.Button2.PerformClick()

@@ -1,5 +1,3 @@
-Imports System.Threading
-
 ''' <summary>
 ''' Runs test code on one long-lived STA thread, the thread that first touches Module1 and so
 ''' creates and owns every form, as the program's own main thread does.
@@ -30,8 +28,13 @@ Module UI
                          Catch ex As Exception
                              err = ex
                          Finally
-                             ' A failed test must not leave its form on screen for the next one.
+                             ' A failed test must not leave its form on screen for the next one. Nor
+                             ' disabled: under Mono a ShowDialog disables every open form (hidden ones
+                             ' too) and enables them again only when the dialog raises FormClosed, which
+                             ' a dialog ended by hiding (the splash's Button1) never does; PerformClick
+                             ' on a disabled form's button does nothing.
                              For Each f In Application.OpenForms.Cast(Of Form).ToList()
+                                 f.Enabled = True
                                  f.Hide()
                              Next
                              done.Set()
@@ -45,12 +48,6 @@ Module UI
     ''' <summary>Shows the form and lets it take its place on screen before the test clicks it.</summary>
     Sub Show(f As Form)
         f.Show()
-        ' The focus arrives late under Mono, and a radio button that gets it checks itself.
-        For k = 1 To 50
-            If f.ContainsFocus Then Exit For
-            Application.DoEvents()
-            Thread.Sleep(10)
-        Next
         Pump()
     End Sub
 
