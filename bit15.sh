@@ -8,9 +8,11 @@ if [ -z "$DISPLAY" ]; then
   # Xvfb picks a free display and writes its number once it takes connections.
   num=$(mktemp)
   Xvfb -displayfd 3 -screen 0 1280x1024x24 -nolisten tcp 3>"$num" >/dev/null 2>&1 &
-  trap "kill $! 2>/dev/null" EXIT
+  # Waits for Xvfb to be gone, so that a next run's server never loses its socket to this one.
+  trap "kill $! 2>/dev/null; wait $! 2>/dev/null" EXIT
   for i in $(seq 100); do [ -s "$num" ] && break; sleep 0.1; done
   export DISPLAY=:$(head -n 1 "$num")
+  echo "bit15.sh: display $DISPLAY" >&2
 fi
 case "$1" in
   start)
