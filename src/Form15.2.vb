@@ -478,7 +478,6 @@ Partial Public Class Form15
         Label54.Text = TrackBarJogen.Value * sc
         ' Without a prior, the prior-side values are hidden.
         If RadioButton1.Checked = True Then
-            probValue.Text = "***"
             Label62.Text = "***"
             Label54.Text = "***"
         End If

@@ -552,9 +552,9 @@ Partial Public Class Form17
             Label50.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
             Label50.Text = "Diagonal element of Λo1 of natural conjugate prior distribution of X1: λo122"
             Label126.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-            Label126.Text = "Sample size of observed values of X2 =(x2 ,y2): no2"
+            Label126.Text = "Sample size of prior distribution of X2 =(x2 ,y2): no2"
             Label115.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-            Label115.Text = "Sample size of observed values of X1 =(x1 ,y1): no1"
+            Label115.Text = "Sample size of prior distribution of X1 =(x1 ,y1): no1"
             Label107.Text = "ｙの事前差の分散="
             Label107.Visible = False
             Label106.Text = "xの事前差の分散="

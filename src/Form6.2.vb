@@ -324,25 +324,11 @@ Partial Public Class Form6
         ' A panel's x = 450 + 2 * index, which is the same pixel as X(index) on the curve.
         PanelKagen.Location = New Point(450 + TrackBarKagen.Value * 2, 50)
         PanelJogen.Location = New Point(450 + TrackBarJogen.Value * 2, 50)
-
-        Dim Sum As Double = 0
-        Dim Sum0 As Double = 0
-
-        Labelpost.Text = Math.Round(Sum, 4) '事後 　 
-        If Not RadioButton1.Checked Then probValue.Text = Math.Round(Sum0, 4) '事前 　
-        If RadioButton1.Checked Then probValue.Text = "***" '事前 　
     End Sub
     Private Sub TrackBarJogen_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBarKagen.ValueChanged
         Me.Refresh()
         PanelJogen.Location = New Point(450 + TrackBarJogen.Value * 2, 50)
         PanelKagen.Location = New Point(450 + TrackBarKagen.Value * 2, 50)
-
-        Dim Sum As Double = 0
-        Dim Sum0 As Double = 0
-
-        Labelpost.Text = Math.Round(Sum, 4) '事後 　 
-        If Not RadioButton1.Checked Then probValue.Text = Math.Round(Sum0, 4) '事前 　
-        If RadioButton1.Checked Then probValue.Text = "***" '事前 　
 
     End Sub
     Private Sub TrackBarJogen_Scroll(sender As Object, e As EventArgs) Handles TrackBarJogen.Scroll

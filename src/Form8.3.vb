@@ -285,16 +285,14 @@ Partial Public Class Form8
             LabelHanbun.TabIndex = 165
             LabelHanbun.Text = "0.5"
             LabelHanbun.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-            ' The result readouts Label203, LabelPost, Label201 and probValue are all reset to "0"
-            ' here. The English branch resets only Label201 and Label203. So probValue and
-            ' LabelPost keep their numbers when switching to English but lose them when switching
-            ' to Japanese.
+            ' The probability readouts LabelPost and probValue are reset to "0" here, and Paint
+            ' writes them again. The bound labels Label201, Label203 and LabelJogen keep the upper
+            ' bar's value in both branches.
             Label203.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
             Label203.Location = New System.Drawing.Point(695, 510)
             Label203.Name = "Label203"
             Label203.Size = New System.Drawing.Size(48, 18)
             Label203.TabIndex = 215
-            Label203.Text = "0"
             Label203.TextAlign = System.Drawing.ContentAlignment.MiddleRight
             LabelPost.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
             LabelPost.Location = New System.Drawing.Point(912, 530)
@@ -308,7 +306,6 @@ Partial Public Class Form8
             Label201.Name = "Label201"
             Label201.Size = New System.Drawing.Size(48, 18)
             Label201.TabIndex = 209
-            Label201.Text = "0"
             Label201.TextAlign = System.Drawing.ContentAlignment.MiddleRight
             probValue.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
             probValue.Location = New System.Drawing.Point(912, 458)
@@ -338,7 +335,6 @@ Partial Public Class Form8
             LabelJogen.Name = "LabelJogen"
             LabelJogen.Size = New System.Drawing.Size(32, 16)
             LabelJogen.TabIndex = 219
-            LabelJogen.Text = "0"
             LabelJogen.TextAlign = System.Drawing.ContentAlignment.MiddleRight
             Label49.Location = New System.Drawing.Point(459, 328)
             Label49.Name = "Label49"
@@ -1446,16 +1442,14 @@ Partial Public Class Form8
             Label203.Location = New System.Drawing.Point(700, 510)
             Label203.Size = New System.Drawing.Size(48, 18)
             Label203.TabIndex = 215
-            Label203.Text = "0"
             Label203.TextAlign = System.Drawing.ContentAlignment.MiddleRight
-            ' The prior readout moves from 695 to 750 and is reset to "0", while Label203 above
+            ' The prior readout moves from 695 to 750, while Label203 above
             ' moves only from 695 to 700. The Japanese branch puts both back at 695.
             Label201.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
             Label201.Location = New System.Drawing.Point(750, 438)
             Label201.Name = "Label201"
             Label201.Size = New System.Drawing.Size(48, 18)
             Label201.TabIndex = 209
-            Label201.Text = "0"
             Label201.TextAlign = System.Drawing.ContentAlignment.MiddleRight
 
 

@@ -49,6 +49,13 @@ Partial Public Class Form9
 
             ButtonVer.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
             ButtonVer.Text = "バージョン情報"
+            Button8.Text = "note"
+            CheckBox1.Text = "①の平均の周辺事後分布のグラフを表示"
+            CheckBox2.Text = "②の平均の周辺事後分布のグラフを表示"
+            CheckBox3.Text = "③の平均の周辺事後分布のグラフを表示"
+            CheckBox4.Text = "①の平均の事前分布①´のグラフを表示"
+            CheckBox5.Text = "②の平均の事前分布②´のグラフを表示"
+            CheckBox6.Text = "③の平均の事前分布③´のグラフを表示"
 
             Label2.Text = "2つの正規母集団の平均の差δの事後分布："
 

@@ -88,4 +88,40 @@ Public Class CaptionsTests
                    m.Hide()
                End Sub)
     End Sub
+
+    ' Form9: after English, the Japanese step gives the curve boxes and the note button their
+    ' designer's texts back.
+    <Fact>
+    Sub Form9JapaneseAfterEnglishCurveBoxes()
+        UI.Run(Sub()
+                   Dim f = Module1.F9
+                   UI.Show(f)
+                   UI.Pump()
+                   For k = 1 To 4
+                       f.switch.PerformClick()
+                   Next
+                   Assert.Equal("①の平均の周辺事後分布のグラフを表示", f.CheckBox1.Text)
+                   Assert.Equal("③の平均の事前分布③´のグラフを表示", f.CheckBox6.Text)
+                   Assert.Equal("note", f.Button8.Text)
+                   f.switch.PerformClick()
+                   f.switch.PerformClick()
+                   f.Hide()
+               End Sub)
+    End Sub
+
+    ' Form17, English: the prior tab's sample sizes no1 and no2 are the prior's.
+    <Fact>
+    Sub Form17EnglishPriorSampleSizeCaptions()
+        UI.Run(Sub()
+                   Dim f = Module1.F17
+                   UI.Show(f)
+                   UI.Pump()
+                   f.switch.PerformClick()
+                   f.switch.PerformClick()
+                   Assert.Equal("Sample size of prior distribution of X1 =(x1 ,y1): no1", f.Label115.Text)
+                   Assert.Equal("Sample size of prior distribution of X2 =(x2 ,y2): no2", f.Label126.Text)
+                   f.switch.PerformClick()
+                   f.Hide()
+               End Sub)
+    End Sub
 End Class

@@ -38,16 +38,33 @@ Public Class FiguresTests
                    f.Button1.PerformClick()
                    f.TrackBarJogen.Value = 179
                    f.TrackBarKagen.Value = 71
-                   ' The bound handlers write 0 into the sums after their repaint; repaint again.
-                   f.Refresh()
                    Assert.Equal(43.0266, CDbl(f.LabelKakushin2.Text), 3)
                    Assert.InRange(CDbl(f.Labelpost.Text), 0.94, 0.96)
                    f.RadioButton2.Checked = True
                    f.TrackBarKagen.Value = 87
                    f.TrackBarJogen.Value = 163
-                   f.Refresh()
                    Assert.Equal(30.42, CDbl(f.LabelmaeKakushin2.Text), 2)
                    Assert.InRange(CDbl(f.probValue.Text), 0.94, 0.96)
+                   f.Hide()
+               End Sub)
+    End Sub
+
+    ' Form6 at its defaults: the range -100..100 holds 0.9902 of the posterior t (pixel sum); one
+    ' step of the lower bar leaves 0.9901. The bound handlers leave Paint's sums as they are, with
+    ' no repaint after them, also when 初期表示 puts the bar back.
+    <Fact>
+    Sub Form6RangeBarsKeepThePaintedProbability()
+        UI.Run(Sub()
+                   Dim f = Module1.F6
+                   UI.Show(f)
+                   f.Button1.PerformClick()
+                   UI.Pump()
+                   f.TrackBarKagen.Value = 1
+                   UI.Pump()
+                   Assert.Equal("0.9901", f.Labelpost.Text)
+                   f.Button1.PerformClick()
+                   UI.Pump()
+                   Assert.Equal("0.9902", f.Labelpost.Text)
                    f.Hide()
                End Sub)
     End Sub

@@ -33,6 +33,8 @@ Public Class Form10Form15Formln2Tests
                    f.TrackBarJogen.Value = 250
                    UI.Pump()
                    Assert.Equal("0.3178", f.LabelPost.Text)
+                   ' σ11² has the same posterior, and its row stays shown without a prior.
+                   Assert.Equal("0.3178", f.probValue.Text)
                    f.Hide()
                End Sub)
     End Sub

@@ -118,4 +118,27 @@ Public Class Form8Tests
                    f.Hide()
                End Sub)
     End Sub
+
+    ' The language switch leaves the bound labels at the upper bar's value: scale 4 (sc = 0.2), bar
+    ' at 5, bound 5・0.2 = 1 in Japanese and in English.
+    <Fact>
+    Sub SwitchKeepsTheBoundLabels()
+        UI.Run(Sub()
+                   Dim f = Module1.F8
+                   UI.Show(f)
+                   f.Button5.PerformClick()
+                   f.yokoScaleBar.Value = 4
+                   f.TrackBarJogen.Value = 5
+                   UI.Pump()
+                   For k = 1 To 3
+                       f.switch.PerformClick()
+                       UI.Pump()
+                       For Each l In {f.LabelJogen, f.Label201, f.Label203}
+                           Assert.Equal("1", l.Text)
+                       Next
+                   Next
+                   f.Button5.PerformClick()
+                   f.Hide()
+               End Sub)
+    End Sub
 End Class
