@@ -109,20 +109,32 @@ Public Class RegressionProportionsTests
     ' The splash's red line counts its clicks 0, 1, 2: the second click turns the texts English,
     ' the third only resets the count, the fourth shows Japanese again. The count then stays at 1
     ' (no click brings it back to 0 with Japanese shown); no other test clicks or reads these labels.
+    ' The splash is shown modally, as main shows it (a splash once shown modelessly hangs a later
+    ' ShowDialog under Mono); Enter ends it.
     <Fact>
     Sub SplashNoticeClicksTurnItEnglish()
         UI.Run(Sub()
                    Dim p = Module1.PortalGamen
-                   UI.Show(p)
+                   Dim texts As New List(Of String)
                    Dim click = Sub() GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(p.Label6, {EventArgs.Empty})
-                   click()
-                   click()
-                   Assert.Equal("※Click this string and display the sentences of this screen in Japanese.", p.Label6.Text)
-                   Assert.StartsWith("Since the developer", p.Label5.Text)
-                   click()
-                   click()
-                   Assert.Equal("※この画面の文言を英語表示にする際は、何回かこの文字列をクリックしてください", p.Label6.Text)
-                   p.Hide()
+                   Dim t As New Windows.Forms.Timer With {.Interval = 200}
+                   AddHandler t.Tick, Sub()
+                                          If Not p.Visible Then Return
+                                          t.Stop()
+                                          click()
+                                          click()
+                                          texts.Add(p.Label6.Text)
+                                          texts.Add(p.Label5.Text)
+                                          click()
+                                          click()
+                                          texts.Add(p.Label6.Text)
+                                          p.Button1.PerformClick()
+                                      End Sub
+                   t.Start()
+                   p.ShowDialog()
+                   Assert.Equal("※Click this string and display the sentences of this screen in Japanese.", texts(0))
+                   Assert.StartsWith("Since the developer", texts(1))
+                   Assert.Equal("※この画面の文言を英語表示にする際は、何回かこの文字列をクリックしてください", texts(2))
                End Sub)
     End Sub
 End Class
