@@ -201,6 +201,10 @@ Public Class Form1
             myGraph2.DrawLine(myPen2, match_x(j), match_y2(j), match_x(j + 1), match_y2(j + 1))
             myGraph.DrawLine(myPen, x(j), s(j), x(j + 1), s(j + 1))
         Next
+        myPen.Dispose()
+        myPen2.Dispose()
+        myGraph.Dispose()
+        myGraph2.Dispose()
 
         LabelKakushin.Text = LabelJigoheikin.Text
         ' Half-width of the 95% interval, which is 1.96 posterior standard deviations. Example:
@@ -272,13 +276,14 @@ Public Class Form1
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        If File.Exists("BIT_manual.pdf") = False Then
+        Dim manualPath As String = Path.Combine(Application.StartupPath, "BIT_manual.pdf")
+        If File.Exists(manualPath) = False Then
             MessageBox.Show("正しくインストールされてないか、または誤って削除された可能性があります", "ファイルが見つかりません")
             Exit Sub
         End If
-        ' File.Exists and Process.Start both resolve the relative name against the current working
-        ' directory. Process.Start opens the file with the program associated with .pdf.
-        System.Diagnostics.Process.Start("BIT_manual.pdf")
+        ' File.Exists and Process.Start both use the full path of the manual in the program's
+        ' folder. Process.Start opens the file with the program associated with .pdf.
+        System.Diagnostics.Process.Start(manualPath)
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -357,6 +362,10 @@ Public Class Form1
             myGraph.DrawLine(myPen, x(j), y2(j), x(j + 1), y2(j + 1))
             myGraph2.DrawLine(myPen2, z(j), match_z(j), z(j + 1), match_z(j + 1))
         Next
+        myPen.Dispose()
+        myPen2.Dispose()
+        myGraph.Dispose()
+        myGraph2.Dispose()
 
 
         Dim k As Integer
@@ -400,7 +409,7 @@ Public Class Form1
         Dim match_z(250) As Integer
 
         LabelKakushin.Text = LabelJigoheikin.Text
-        LabelKakushin2.Text = ((postbunsan ^ 0.5) * 1.96)
+        LabelKakushin2.Text = Math.Round((postbunsan ^ 0.5) * 1.96, 4)
 
         LabelJogen.Text = Math.Round((TrackBarJogen.Value * 0.8) - 100 + HScrollBar1.Value, 2)
         LabelKagen.Text = Math.Round((TrackBarKagen.Value * 0.8) - 100 + HScrollBar1.Value, 2)
@@ -445,7 +454,7 @@ Public Class Form1
         Dim match_z(250) As Integer
 
         LabelKakushin.Text = LabelJigoheikin.Text
-        LabelKakushin2.Text = ((postbunsan ^ 0.5) * 1.96)
+        LabelKakushin2.Text = Math.Round((postbunsan ^ 0.5) * 1.96, 4)
 
 
         LabelJogen.Text = Math.Round((TrackBarJogen.Value * 0.8) - 100 + HScrollBar1.Value, 2)
