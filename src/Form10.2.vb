@@ -230,6 +230,10 @@ Partial Public Class Form10
             g.DrawLine(p2, X1(i), Y1(i), X1(i + 1), Y1(i + 1))
             g2.DrawLine(p, X1(i), Y2(i), X1(i + 1), Y2(i + 1))
         Next i
+        p.Dispose()
+        p2.Dispose()
+        g.Dispose()
+        g2.Dispose()
 
     End Sub
 #Region "heihouwaBarセクタ"
@@ -511,11 +515,13 @@ Partial Public Class Form10
 #End Region
 
     Private Sub ButtonPO_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonPO.Click
-        ' Any error while capturing or printing ends the handler without a message.
+        ' Any error while capturing or printing releases the capture and shows a message.
         On Error GoTo ex
         PrintForm(Me)
-
+        Exit Sub
 ex:
+        If memoryImage IsNot Nothing Then memoryImage.Dispose()
+        MessageBox.Show(Err.Description, "印刷できませんでした")
     End Sub
 
 End Class
