@@ -4,7 +4,7 @@ Partial Public Class Form10
     ''' <summary>
     ''' Switches the form between the Japanese and English layouts, with count as the state. When
     ''' count is 0 it applies Japanese and becomes 1. When count is 1 it applies English and becomes
-    ''' 2. Any other value only resets count to 0. The Japanese branch sets Location, Size, Font and
+    ''' 2. Any other value resets count to 0 and applies Japanese. The Japanese branch sets Location, Size, Font and
     ''' Text. The English branch mostly sets Font and Text, so it relies on the positions already in
     ''' place.
     ''' </summary>
@@ -881,9 +881,10 @@ Partial Public Class Form10
             Panel5.Visible = True
             Me.Text = "Inference of the variance of three normal populations (where the three groups' variances are unknown but their equality is known."
         Else
-            ' Runs when count is 2 or any other value. It only resets count to 0 and leaves the
-            ' English layout on screen, so the next click applies the Japanese layout.
+            ' Runs when count is 2 or any other value. It resets count to 0 and applies the
+            ' Japanese layout at once.
             count = 0
+            switch_Click(sender, e)
         End If
     End Sub
 
