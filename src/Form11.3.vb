@@ -103,7 +103,7 @@ Partial Public Class Form11
 
         Dim myGraphics As Graphics = CreateGraphics()
         Dim myPen As New Pen(System.Drawing.Color.Blue, 0)
-        CreateGraphics()
+        CreateGraphics().Dispose()
         Dim redPen As Pen = New Pen(System.Drawing.Color.Red, 2)
 
         Labelkansokuheikin.Text = kansokuheikinBar.Value / 10
@@ -329,6 +329,9 @@ Partial Public Class Form11
         If RadioButton2.Checked Then
             LabelFchi.Text = System.Math.Round(Fchi, 4)
         End If
+        redPen.Dispose()
+        myPen.Dispose()
+        myGraphics.Dispose()
 
     End Sub
 
