@@ -2,6 +2,9 @@ Option Explicit On
 Partial Public Class Form11
     Inherits System.Windows.Forms.Form
 
+    ' Label3's font before the English layout first replaces it.
+    Private label3JapaneseFont As System.Drawing.Font
+
 
     ''' <summary>
     ''' Switches the whole screen between a Japanese and an English layout. The two layouts place
@@ -359,6 +362,7 @@ Partial Public Class Form11
             Label3.Location = New System.Drawing.Point(460, 543)
             Label3.Size = New System.Drawing.Size(250, 16)
             Label3.Text = "グラフ曲線"
+            If label3JapaneseFont IsNot Nothing Then Label3.Font = label3JapaneseFont
             Label6.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
             Label6.Location = New System.Drawing.Point(679, 646)
             Label6.Size = New System.Drawing.Size(44, 20)
@@ -600,6 +604,7 @@ Partial Public Class Form11
             Label138.Visible = True
             Label142.Visible = True
             Label143.Visible = True
+            Label144.Visible = True
             Label149.Visible = True
             Label150.Visible = True
             Label152.Visible = True
@@ -726,6 +731,7 @@ Partial Public Class Form11
 
             Label60.Font = New System.Drawing.Font("MS UI Gothic", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
             Label60.Text = "sample size×(Each mean of observed values－Each element of mean vector of marginal posterior distribution of mean)"
+            If label3JapaneseFont Is Nothing Then label3JapaneseFont = Label3.Font
             Label3.Font = New System.Drawing.Font("MS UI Gothic", 8.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
             Label3.Text = "The graph screen displays a curve of F(p)."
 
@@ -824,6 +830,7 @@ Partial Public Class Form11
             Label138.Visible = False
             Label142.Visible = False
             Label143.Visible = False
+            Label144.Visible = False
             Label149.Visible = False
             Label150.Visible = False
             Label152.Visible = False
