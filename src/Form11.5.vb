@@ -126,16 +126,20 @@ Partial Public Class Form11
         'PrintDialogで印刷するドキュメントを指定
         ppd.Document = pd
 
-        '印刷ダイアログを表示する
-        If ppd.ShowDialog() = DialogResult.OK Then
-            'OKボタンがクリックされたとき
-            '印刷する
-            pd.Print()
+        Try
+            '印刷ダイアログを表示する
+            If ppd.ShowDialog() = DialogResult.OK Then
+                'OKボタンがクリックされたとき
+                '印刷する
+                pd.Print()
 
-        End If
-
-        'リソースを解放する
-        Me.memoryImage.Dispose()
+            End If
+        Finally
+            'リソースを解放する
+            Me.memoryImage.Dispose()
+            ppd.Dispose()
+            pd.Dispose()
+        End Try
 
     End Sub
 
@@ -184,11 +188,13 @@ Partial Public Class Form11
 
     '印刷
     Private Sub ButtonPO_Click(sender As Object, e As EventArgs) Handles ButtonPO.Click
-        ' Any error in capture or printing jumps to L0 and ends the click without a message.
+        ' Any error in capture or printing jumps to L0, which shows the error message.
         On Error GoTo L0
 
         PrintForm(Me)
+        Exit Sub
 L0:
+        MessageBox.Show(Err.Description)
 
     End Sub
 
