@@ -343,6 +343,9 @@ Partial Public Class Form12
             g.DrawLine(pn, X1(i), Y1(i), X1(i + 1), Y1(i + 1))
 
         Next
+        pn.Dispose()
+        b.Dispose()
+        g.Dispose()
 
     End Sub
 
