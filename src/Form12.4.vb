@@ -1162,7 +1162,7 @@ Partial Public Class Form12
 
             ' "x1 of ①" and the other English captions start with x at the left edge of their
             ' 180-pixel boxes, so the overbar moves from x 211 to 182.
-            Label35.Location = New System.Drawing.Point(182, 435)
+            Label35.Location = New System.Drawing.Point(182, 439)
             Label35.Name = "Label35"
             Label35.Size = New System.Drawing.Size(16, 6)
             Label35.TabIndex = 825
