@@ -13,10 +13,11 @@ Partial Public Class Form12
         e.Graphics.DrawImage(memoryImage, 35, 35, w, h)
     End Sub
     Private Sub ButtonPO_Click(sender As System.Object, e As System.EventArgs) Handles ButtonPO.Click
-        ' Any printing error jumps to L0 and ends the handler without a message.
+        ' Any printing error jumps to L0 and shows a message.
         On Error GoTo L0
         PrintForm(Me)
-
+        Exit Sub
 L0:
+        MsgBox(Err.Description)
     End Sub
 End Class
