@@ -123,6 +123,8 @@ Partial Public Class Form13
 
         M2 = M1 / SUM2
         probValue.Text = Math.Round(M2, 4)
+        redpen.Dispose()
+        g.Dispose()
     End Sub
 
 	Private Sub heihouwaBar_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -200,19 +202,26 @@ Partial Public Class Form13
         memoryImage = CaptureControl(frm)
 
         '印刷する
-        Dim pd As New System.Drawing.Printing.PrintDocument()
-        ' The handler reads memoryImage, so the capture must exist before Print and be disposed
-        ' only after it.
-        AddHandler pd.PrintPage, AddressOf PrintDocument1_PrintPage
-        Dim dlg As New PrintDialog()
-        dlg.Document = pd
-        '印刷ダイアログを表示する
-        If dlg.ShowDialog() = DialogResult.OK Then
-            '印刷する
-            pd.Print()
-        End If
-        '後始末
-        memoryImage.Dispose()
+        Dim pd As System.Drawing.Printing.PrintDocument = Nothing
+        Dim dlg As PrintDialog = Nothing
+        Try
+            pd = New System.Drawing.Printing.PrintDocument()
+            ' The handler reads memoryImage, so the capture must exist before Print and be disposed
+            ' only after it.
+            AddHandler pd.PrintPage, AddressOf PrintDocument1_PrintPage
+            dlg = New PrintDialog()
+            dlg.Document = pd
+            '印刷ダイアログを表示する
+            If dlg.ShowDialog() = DialogResult.OK Then
+                '印刷する
+                pd.Print()
+            End If
+        Finally
+            '後始末
+            memoryImage.Dispose()
+            If dlg IsNot Nothing Then dlg.Dispose()
+            If pd IsNot Nothing Then pd.Dispose()
+        End Try
     End Sub
 
     Public Function CaptureControl(ByVal ctrl As Control) As Bitmap
@@ -256,8 +265,8 @@ Partial Public Class Form13
     End Sub
 
     Private Sub switch_Click(sender As Object, e As EventArgs) Handles switch.Click
-        ' count cycles through 0, 1 and 2. 0 applies Japanese, 1 applies English, and 2 only
-        ' resets to 0, so that click leaves the text unchanged.
+        ' count alternates between 0 and 1. 0 applies Japanese and 1 applies English, so every
+        ' click switches the text.
         If count = 0 Then
             count += 1
             ' 表示スイッチ表示切替
@@ -318,18 +327,20 @@ Partial Public Class Form13
             'コラム画面の文字フォントの変更や文字の置き換え
             Me.Text = "Inference on the correlation coefficient of  bivariate normal distributions"
             'フォーム画面のスイッチを押したらタイトルが変わります。
-            count += 1
+            count = 0
         Else
             count = 0
         End If
     End Sub
 
     Private Sub ButtonPO_Click(sender As Object, e As EventArgs) Handles ButtonPO.Click
-        ' Any error during capture, dialog or printing jumps to L0 and ends the handler without a
-        ' message.
+        ' Any error during capture, dialog or printing jumps to L0, which shows the error to the
+        ' user.
         On Error GoTo L0
         PrintForm(Me)
+        Exit Sub
 L0:
+        MsgBox(Err.Description, MsgBoxStyle.OkOnly Or MsgBoxStyle.Exclamation, Nothing)
     End Sub
 
 End Class
