@@ -195,8 +195,8 @@ Partial Public Class Form14
                 End If
 
                 ' A zero-length line plots a single sample point.
-                g1.DrawLine(kariPen1, X2(i), preY2(i), X2(i), preY2(i))
-                g.DrawLine(kariPen0, X1(i), preY1(i), X1(i), preY1(i))
+                g1.DrawLine(kariPen1, X1(i), preY1(i), X1(i), preY1(i))
+                g.DrawLine(kariPen0, X2(i), preY2(i), X2(i), preY2(i))
 
 
                 i += 1
@@ -340,8 +340,8 @@ Partial Public Class Form14
 
         Do Until i > 250
 
-            g2.DrawLine(kariPen2, X2(i), Y2(i), X2(i), Y2(i))
-            g0.DrawLine(kariPen1, X1(i), Y1(i), X1(i), Y1(i))
+            g2.DrawLine(kariPen2, X1(i), Y1(i), X1(i), Y1(i))
+            g0.DrawLine(kariPen00, X2(i), Y2(i), X2(i), Y2(i))
             i += 1
         Loop
 
@@ -351,6 +351,15 @@ Partial Public Class Form14
             g0.DrawLine(kariPen00, X2(ii), Y2(ii), X2(ii + 1), Y2(ii + 1))
             ii += 1
         Loop
+
+        kariPen1.Dispose()
+        kariPen2.Dispose()
+        kariPen0.Dispose()
+        kariPen00.Dispose()
+        g1.Dispose()
+        g2.Dispose()
+        g.Dispose()
+        g0.Dispose()
 
 
         LabelJogen.Text = Math.Round(TrackBarJogen.Value * 0.8 - 100 + HScrollBar1.Value, 2)
