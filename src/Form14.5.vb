@@ -14,13 +14,16 @@ Partial Public Class Form14
         Dim ppd As PrintDialog = New PrintDialog() With {
             .Document = pd
         }
-        If ppd.ShowDialog() = DialogResult.OK Then
-            pd.Print()
-        End If
+        Try
+            If ppd.ShowDialog() = DialogResult.OK Then
+                pd.Print()
+            End If
+        Finally
+            memoryImage.Dispose()
+        End Try
 
         ' Print raises PrintPage before returning, so the bitmap is disposed only after use,
         ' whether or not the dialog was confirmed.
-        memoryImage.Dispose()
     End Sub
 
     Public Function CaptureControl(ctrl As Control) As Bitmap
@@ -49,12 +52,12 @@ Partial Public Class Form14
 
     Private Sub ButtonPO_Click(sender As Object, e As EventArgs) Handles ButtonPO.Click
 
-        ' Any error, including a failed print, ends the handler silently.
+        ' Any error, including a failed print, ends the handler with a message to the user.
         On Error GoTo err1
         PrintForm(Me)
         Exit Sub
 err1:
-
+        MessageBox.Show(Err.Description)
     End Sub
 
 End Class
