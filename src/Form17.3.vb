@@ -415,6 +415,15 @@ Partial Public Class Form17
         LabelHanniU2.Text = Math.Round(TrackBarJogen.Value * 0.8 - 100 + HScrollBar1.Value, 2)    '事後確率
         LabelHanniL2.Text = Math.Round(TrackBarKagen.Value * 0.8 - 100 + HScrollBar1.Value, 2)    '事後確率
 
+        pen1.Dispose()
+        pen2.Dispose()
+        pen3.Dispose()
+        pen4.Dispose()
+        g1.Dispose()
+        g2.Dispose()
+        g3.Dispose()
+        g4.Dispose()
+
     End Sub
 
     Private Sub maebunsanBar_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
