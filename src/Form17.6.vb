@@ -39,13 +39,17 @@ Partial Public Class Form17
         dialog.Document = pd
 
         ' On cancel nothing prints, but the image is still disposed below.
-        If dialog.ShowDialog() = DialogResult.OK Then
-            '印刷の実行
-            pd.Print()
-        End If
-
-        'リソースを解放する
-        memoryImage.Dispose()
+        Try
+            If dialog.ShowDialog() = DialogResult.OK Then
+                '印刷の実行
+                pd.Print()
+            End If
+        Finally
+            'リソースを解放する
+            memoryImage.Dispose()
+            pd.Dispose()
+            dialog.Dispose()
+        End Try
     End Sub
     ''' <summary>
     ''' コントロールのイメージを作成する
@@ -94,9 +98,11 @@ Partial Public Class Form17
     End Sub
 
     Private Sub ButtonPO_Click(sender As Object, e As EventArgs) Handles ButtonPO.Click
-        ' Any error in PrintForm jumps to L0 and the click ends without a message.
+        ' Any error in PrintForm jumps to L0 and the click ends with an error message.
         On Error GoTo L0
         PrintForm(Me)
+        Exit Sub
 L0:
+        MessageBox.Show(Err.Description)
     End Sub
 End Class
