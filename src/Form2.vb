@@ -259,6 +259,10 @@ Public Class Form2
             g.DrawLine(HP2, X1(i), Y1(i), X1(i + 1), Y1(i + 1))
             G2.DrawLine(HP, X1(i), Y2(i), X1(i + 1), Y2(i + 1))
         Next i
+        HP.Dispose()
+        HP2.Dispose()
+        g.Dispose()
+        G2.Dispose()
 
     End Sub
 
@@ -267,21 +271,21 @@ Public Class Form2
     End Sub
 
     Private Sub NumericUpDown2_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDown2.ValueChanged
-        Refresh()
         ' Both boxes allow up to 27, and this clamp keeps n + ν0 at 28 or less. That way the
         ' posterior degrees of freedom in Paint never index past gmA. Setting the other box raises
         ' its own ValueChanged and another repaint.
         If NumericUpDown1.Value + NumericUpDown2.Value > 28 Then
             NumericUpDown1.Value = 28 - NumericUpDown2.Value
         End If
+        Refresh()
     End Sub
 
     Private Sub NumericUpDown1_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDown1.ValueChanged
-        Refresh()
         ' Same rule as in NumericUpDown2_ValueChanged, applied from the other box.
         If NumericUpDown1.Value + NumericUpDown2.Value > 28 Then
             NumericUpDown2.Value = 28 - NumericUpDown1.Value
         End If
+        Refresh()
     End Sub
 
     Private Sub maeshakuBar_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles maeshakuBar.ValueChanged
@@ -508,8 +512,8 @@ L0:
 
     Dim count As Integer = 0
     Private Sub switch_Click(sender As Object, e As EventArgs) Handles switch.Click
-        ' count cycles 0 → 1 → 2 → 0. A value of 0 applies the Japanese texts and 1 the English
-        ' ones. A value of 2 only resets, so that click leaves the screen unchanged.
+        ' count alternates between 0 and 1. A value of 0 applies the Japanese texts and 1 the
+        ' English ones. Any other value only resets it to 0.
         If count = 0 Then
 
             count += 1
@@ -660,7 +664,7 @@ L0:
             Label47.Visible = False
 
             Me.Text = "Inference of σ^2 with a known μ (μ: mean, σ^2: variance )"
-            count += 1
+            count = 0
         Else
             count = 0
         End If
