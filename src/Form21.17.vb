@@ -51,12 +51,15 @@ Partial Public Class Form21
         AddHandler pd.PrintPage, AddressOf PrintDocument1_PrintPage
         Dim dlg As New PrintDialog
         dlg.Document = pd
-        If dlg.ShowDialog = DialogResult.OK Then
-            pd.Print()
-        End If
-        ' Print runs synchronously, so every PrintPage call has finished by this point. The
-        ' snapshot is disposed whether the user printed or cancelled.
-        memoryImage.Dispose()
+        Try
+            If dlg.ShowDialog = DialogResult.OK Then
+                pd.Print()
+            End If
+        Finally
+            ' Print runs synchronously, so every PrintPage call has finished by this point. The
+            ' snapshot is disposed whether the user printed or cancelled.
+            memoryImage.Dispose()
+        End Try
     End Sub
 
     ''' <summary>
@@ -108,10 +111,12 @@ Partial Public Class Form21
     End Sub
 
     Private Sub ButtonPO_Click(sender As Object, e As EventArgs) Handles ButtonPO.Click
-        ' Any failure jumps to the label and the sub ends without a message. This includes a
+        ' Any failure jumps to the label, which shows the error message. This includes a
         ' minimized form, whose zero-size client area makes the Bitmap constructor throw.
         On Error GoTo L0
         PrintForm(Me)
+        Exit Sub
 L0:
+        MessageBox.Show(Err.Description)
     End Sub
 End Class
