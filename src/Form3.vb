@@ -214,6 +214,10 @@ Public Class Form3
             g.DrawLine(redPen, X1(i), Y1(i), X1(i + 1), Y1(i + 1))
             g2.DrawLine(bluePen, X2(i), Y2(i), X2(i + 1), Y2(i + 1))
         Next
+        redPen.Dispose()
+        bluePen.Dispose()
+        g.Dispose()
+        g2.Dispose()
         LabelKakushin.Text = Label100.Text
         ' t(ν) is the upper 2.5% point of Student's t with ν degrees of freedom (t(1) = 12.706);
         ' t(0) is a filler. Half-width = t(ν)·√((λ1/ν)/n1). With n0 = n = 2, μ0 = 0, x̄ = 10 and
@@ -254,15 +258,15 @@ Public Class Form3
     End Sub
 
     Private Sub NumericUpDown1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown1.ValueChanged
-        Me.Refresh()
         ' The cap n + n0 ≤ 31 keeps jiyuDo = n + n0 - 1 at no more than 30, so gmA(jiyuDo + 1) and
         ' t(jiyuDo) stay inside their tables. Each spinner alone allows up to 29. Lowering the
-        ' other spinner fires its own ValueChanged and repaints again.
+        ' other spinner fires its own ValueChanged, which repaints too.
         If NumericUpDown1.Value + NumericUpDown3.Value > 31 Then NumericUpDown3.Value = 31 - NumericUpDown1.Value
+        Me.Refresh()
     End Sub
     Private Sub NumericUpDown3_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown3.ValueChanged
-        Me.Refresh()
         If NumericUpDown1.Value + NumericUpDown3.Value > 31 Then NumericUpDown1.Value = 31 - NumericUpDown3.Value
+        Me.Refresh()
     End Sub
 
     Private Sub maeHeikinBar_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles maeHeikinBar.ValueChanged
@@ -424,8 +428,8 @@ Public Class Form3
 
     Private Sub switch_Click(sender As Object, e As EventArgs) Handles switch.Click
 
-        ' count runs 0 → 1 → 2 → 0. At 0 the Japanese texts are applied and at 1 the English
-        ' texts. At 2 only the counter is reset, so the current texts stay.
+        ' count runs 0 → 1 → 0. At 0 the Japanese texts are applied and at 1 the English
+        ' texts. Any other value only resets the counter.
         If count = 0 Then
             count += 1
             switch.Text = "日/英"
@@ -607,7 +611,7 @@ Public Class Form3
             Label52.Text = "＝観測値の標本不偏分散×(nー1)"
 
             Me.Text = "Inference of μ with unknown μ and σ^2 " & " (μ: mean, σ^2: variance )"
-            count += 1
+            count = 0
         Else
             count = 0
         End If
@@ -648,12 +652,15 @@ Public Class Form3
     End Sub
 
     Private Sub ButtonPO_Click(sender As Object, e As EventArgs) Handles ButtonPO.Click
-        ' Any error from capture, dialog or printing ends the click without a message.
+        ' Any error from capture, dialog or printing ends the click with a message.
         On Error GoTo L0
 
         Call PrintForm(Me)
+        Exit Sub
 
 L0:
+        MessageBox.Show(Err.Description)
+        If memoryImage IsNot Nothing Then memoryImage.Dispose()
 
     End Sub
 End Class
