@@ -56,7 +56,7 @@ Public Class Form4
     ''' <summary>
     ''' Language toggle state for switch_Click: 0, 1 or 2.
     ''' </summary>
-    Dim count As Integer = 0
+    Dim count As Integer = 1
 
     '印刷使う変数
     Private memoryImage As Bitmap
@@ -256,6 +256,10 @@ Public Class Form4
             gr.DrawLine(e2, X1(i), Y1(i), X1(i + 1), Y1(i + 1))
             h.DrawLine(p, X1(i), Y2(i), X1(i + 1), Y2(i + 1))
         Next
+        p.Dispose()
+        e2.Dispose()
+        h.Dispose()
+        gr.Dispose()
     End Sub
 
 
@@ -392,6 +396,10 @@ Public Class Form4
         Dim p As New System.Drawing.Pen(Drawing.Color.Blue, 1)
         Dim h As System.Drawing.Graphics = Me.CreateGraphics()
         Dim e2 As New System.Drawing.Pen(Drawing.Color.Red, 1)
+        p.Dispose()
+        e2.Dispose()
+        h.Dispose()
+        gr.Dispose()
         Label19.Text = heihouwaBar.Value
         Label17.Text = maeshakuBar.Value
         maejiyuDo = NumericUpDown1.Value
@@ -450,15 +458,16 @@ Public Class Form4
 
     Private Sub Button4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
 
-        ' The relative path is resolved against the process's current directory, not the
-        ' executable's folder.
-        If Not System.IO.File.Exists("BIT_manual.pdf") Then
+        ' The manual is looked up in the executable's folder, not the process's current
+        ' directory.
+        Dim manualPath As String = System.IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf")
+        If Not System.IO.File.Exists(manualPath) Then
             MessageBox.Show("正しくインストールされてないか、または誤って削除された可能性があります", "ファイルが見つかりません")
             Return
         End If
 
         ' Process.Start on a document opens it with the shell's associated viewer.
-        Dim myprocess As System.Diagnostics.Process = System.Diagnostics.Process.Start("BIT_manual.pdf")
+        Dim myprocess As System.Diagnostics.Process = System.Diagnostics.Process.Start(manualPath)
 
     End Sub
 
@@ -652,15 +661,19 @@ Public Class Form4
         ppd.Document = pd
 
 
-        '印刷ダイアログを表示
-        If ppd.ShowDialog() = DialogResult.OK Then
-            ' Print runs synchronously and raises PrintPage before it returns, so memoryImage is
-            ' still alive for the handler and can be disposed right after.
-            pd.Print()
-        End If
-
-        '後始末
-        Me.memoryImage.Dispose()
+        Try
+            '印刷ダイアログを表示
+            If ppd.ShowDialog() = DialogResult.OK Then
+                ' Print runs synchronously and raises PrintPage before it returns, so memoryImage is
+                ' still alive for the handler and can be disposed right after.
+                pd.Print()
+            End If
+        Finally
+            '後始末
+            Me.memoryImage.Dispose()
+            ppd.Dispose()
+            pd.Dispose()
+        End Try
     End Sub
     ''' <summary>
     ''' Copies what is currently on screen in the control's client area. This includes the curves
@@ -703,20 +716,21 @@ Public Class Form4
     End Sub
 
     Private Sub ButtonPO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPO.Click
-        ' Any error from the capture, the dialog or printing jumps to L0 and is dropped, so a
-        ' failed print shows no message.
+        ' Any error from the capture, the dialog or printing jumps to L0 and is shown to the
+        ' user.
         On Error GoTo L0
         PrintForm(Me)
+        Exit Sub
 
 L0:
+        MessageBox.Show(Err.Description)
 
     End Sub
 #End Region
     ''' <summary>
-    ''' Clicks move count through 0, 1 and 2. At 0 the Japanese texts are applied; the first click
-    ''' after startup therefore reapplies the texts the designer already set. At 1 the English texts
-    ''' are applied. At 2 count only goes back to 0, so one click from English changes nothing
-    ''' visible and the next click restores Japanese.
+    ''' Clicks move count between 0 and 1. At 0 the Japanese texts are applied and count becomes 1.
+    ''' At 1 the English texts are applied and count goes back to 0. count starts at 1, so the first
+    ''' click after startup applies English.
     ''' </summary>
     Private Sub switch_Click(ByVal sender As Object, ByVal e As EventArgs) Handles switch.Click
         If count = 0 Then
@@ -1039,7 +1053,7 @@ L0:
                 Label71.Visible = False
                 Label73.Visible = False
                 Me.Text = "Inference of σ^2 with unknown μ and σ^2  (μ: mean, σ ^ 2: variance )"
-                count += 1
+                count = 0
             Else
                 ' No texts change on this click; the next click applies Japanese.
                 count = 0
