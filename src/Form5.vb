@@ -225,6 +225,10 @@ Partial Public Class Form5
             g.DrawLine(Pen, datax(i), yy(i), datax(i + 1), yy(i + 1))
             g2.DrawLine(Pen2, datax2(i), yy2(i), datax2(i + 1), yy2(i + 1))
         Next i
+        Pen.Dispose()
+        Pen2.Dispose()
+        g.Dispose()
+        g2.Dispose()
 
         LabelKakushin.Text = LabelJigoheikin.Text
         ' The half-width of the 95% interval is 1.96 posterior standard deviations. A variance of
@@ -530,8 +534,8 @@ L0:
     End Sub
     ''' <summary>
     ''' The language cycle works as follows. At 0, the Japanese texts are set and count moves to 1.
-    ''' At 1, the English texts are set and count moves to 2. At 2, count only resets to 0 with no
-    ''' text change.
+    ''' At 1, the English texts are set and count moves to 2. At 2, count resets to 0 and the
+    ''' Japanese texts are set at once.
     ''' </summary>
     Dim count As Integer = 0
     Private Sub switch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles switch.Click
@@ -770,7 +774,7 @@ L0:
                 count += 1
             Else
                 count = 0
-
+                switch_Click(sender, e)
             End If
 
         End If
