@@ -283,6 +283,14 @@ Partial Public Class Form7
             g2.DrawLine(p2, X2(i), Y2(i), X2(i + 1), Y2(i + 1))
 
         Next i
+        p.Dispose()
+        p2.Dispose()
+        p3.Dispose()
+        p4.Dispose()
+        g.Dispose()
+        g2.Dispose()
+        g3.Dispose()
+        g4.Dispose()
 
         LabelKakushin.Text = Label100.Text
         ' Scaled by the square root of the posterior squared scale.
