@@ -10,7 +10,7 @@ Partial Public Class Form7
         If count = 0 Then
             count = count + 1
             ' The button text tells which mode is showing: "日/英" after the Japanese branch and
-            ' "JPN/EN" after the English one. The reset click leaves it unchanged.
+            ' "JPN/EN" after the English one.
             switch.Text = "日/英"
 
             'Label:日本語
@@ -868,11 +868,10 @@ Partial Public Class Form7
             ' through it still advances to 1.
             count = count + 1
         Else
-            ' A click with count at 2 (or any value other than 0 or 1) only sets count back to 0.
-            ' No text, font or layout changes, so the window stays in English. The following click
-            ' runs the Japanese branch, which means two clicks are needed to return from English
-            ' to Japanese.
+            ' A click with count at 2 (or any value other than 0 or 1) sets count back to 0 and
+            ' runs the Japanese branch at once, so one click returns from English to Japanese.
             count = 0
+            switch_Click(sender, e)
         End If
     End Sub
 
