@@ -184,13 +184,16 @@ Partial Public Class Form8
         New System.Windows.Forms.PrintDialog
         pdi.Document = pd
 
-        If pdi.ShowDialog() = _
-            System.Windows.Forms.DialogResult.OK Then
-            pd.Print()
-        End If
-        ' Print runs the PrintPage handler before it returns, so the bitmap is still in use until
-        ' this point. It is disposed whether or not the user chose OK.
-        memoryImage.Dispose()
+        Try
+            If pdi.ShowDialog() = _
+                System.Windows.Forms.DialogResult.OK Then
+                pd.Print()
+            End If
+        Finally
+            ' Print runs the PrintPage handler before it returns, so the bitmap is still in use until
+            ' this point. It is disposed whether or not the user chose OK.
+            memoryImage.Dispose()
+        End Try
     End Sub
     Public Function CaptureControl(ByVal ctrl As System.Windows.Forms.Control) As Bitmap
 
@@ -230,13 +233,13 @@ Partial Public Class Form8
 
     End Sub
     Private Sub ButtonPO_Click(sender As System.Object, e As System.EventArgs) Handles ButtonPO.Click
-        ' Any error raised while capturing or printing jumps here, so the click ends with no
-        ' message and nothing printed.
+        ' Any error raised while capturing or printing jumps here, and its description is shown
+        ' to the user.
         On Error GoTo L0
         PrintForm(Me)
-
+        Exit Sub
 L0:
-
+        MsgBox(Err.Description)
     End Sub
 
 End Class
