@@ -11,7 +11,7 @@ Partial Public Class Form9
     Private Sub Sagyo_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
         ar = ar & e.KeyChar
         If ar.Length >= 5 Then
-            ar = ar
+            ar = ar.Substring(ar.Length - 5)
         End If
         If ar.Length = 5 And String.Compare(ar, "kiroa") = 0 Then
 
