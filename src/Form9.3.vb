@@ -543,6 +543,8 @@ Partial Public Class Form9
             gr2.DrawLine(p2, X2(i), Z2(i), X2(i + 1), Z2(i + 1))
             gr3.DrawLine(p3, X1(i), w2(i), X1(i + 1), w2(i + 1))
         Next i
+        gr1.Dispose() : gr2.Dispose() : gr3.Dispose() : gr4.Dispose() : gr5.Dispose() : gr6.Dispose()
+        p1.Dispose() : p2.Dispose() : p3.Dispose() : p4.Dispose() : p5.Dispose() : p6.Dispose()
 
         LabelKakushin.Text = Label100.Text
         LabelKakushin2.Text = t(bb) * ramuda1 ^ 0.5
