@@ -3,10 +3,10 @@ Partial Public Class Form9
 
     '日本語/英語表示の切り替え
     Private Sub switch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles switch.Click
-        ' Each click advances count through three states. At 0 the Japanese captions and layout
-        ' are applied and count becomes 1. At 1 the English ones are applied and count becomes 2.
-        ' Any other value only puts count back to 0. Starting from 0, the clicks therefore give
-        ' Japanese, English, no visible change, then Japanese again. Neither branch restores every
+        ' Each click moves count to its next state. At 0 the Japanese captions and layout
+        ' are applied and count becomes 1. At 1 the English ones are applied and count goes back
+        ' to 0. Any other value only puts count back to 0. Starting from 0, the clicks therefore
+        ' alternate Japanese and English. Neither branch restores every
         ' property. Each one writes only what it lists, and anything it leaves out keeps the value
         ' it had before the click. Removing an assignment from one branch therefore also changes
         ' what the other language shows.
@@ -105,20 +105,16 @@ Partial Public Class Form9
             Label25.Text = "と"
             Label25.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
 
-            ' Both branches write fixed texts into the bound and probability labels of these rows.
-            ' Lower bounds get 0, upper bounds get 1, probValue and probValue3 get ***, and
-            ' Labelpost2 and Labelpost3 get 1. Whatever range or probability was on screen before
-            ' the click is replaced by these texts.
+            ' Neither branch writes the texts of the bound and probability labels of these rows, so
+            ' they keep the range and probabilities that Paint last wrote.
             Label201.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
             Label201.Location = New Point(713, 368)
             Label201.Size = New Size(44, 12)
-            Label201.Text = "0"
             Label201.TextAlign = System.Drawing.ContentAlignment.MiddleRight
 
             probValue.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
             probValue.Location = New Point(977, 368)
             probValue.Size = New Size(40, 12)
-            probValue.Text = "***"
             probValue.TextAlign = System.Drawing.ContentAlignment.MiddleRight
 
             Label21.Font = New Font("MS UI Gothic", 11.25!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
@@ -433,7 +429,6 @@ Partial Public Class Form9
             Label206.Name = "Label206"
             Label206.Size = New Size(44, 12)
             Label206.TabIndex = 371
-            Label206.Text = "1"
             Label206.TextAlign = System.Drawing.ContentAlignment.MiddleRight
 
             Label65.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
@@ -445,13 +440,11 @@ Partial Public Class Form9
             Label207.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
             Label207.Location = New Point(713, 416)
             Label207.Size = New Size(44, 12)
-            Label207.Text = "0"
             Label207.TextAlign = System.Drawing.ContentAlignment.MiddleRight
 
             Labelpost2.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
             Labelpost2.Location = New Point(977, 416)
             Labelpost2.Size = New Size(40, 12)
-            Labelpost2.Text = "1"
             Labelpost2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
 
             Label87.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
@@ -467,7 +460,6 @@ Partial Public Class Form9
             Label204.Name = "Label204"
             Label204.Size = New Size(44, 12)
             Label204.TabIndex = 366
-            Label204.Text = "1"
             Label204.TextAlign = System.Drawing.ContentAlignment.MiddleRight
 
             Label92.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
@@ -483,7 +475,6 @@ Partial Public Class Form9
             Label205.Name = "Label205"
             Label205.Size = New Size(44, 12)
             Label205.TabIndex = 364
-            Label205.Text = "0"
             Label205.TextAlign = System.Drawing.ContentAlignment.MiddleRight
 
             Label98.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
@@ -507,7 +498,6 @@ Partial Public Class Form9
             Label210.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
             Label210.Location = New Point(777, 448)
             Label210.Size = New Size(44, 12)
-            Label210.Text = "1"
             Label210.TextAlign = System.Drawing.ContentAlignment.MiddleRight
 
             Label110.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
@@ -519,13 +509,11 @@ Partial Public Class Form9
             Label211.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
             Label211.Location = New Point(713, 448)
             Label211.Size = New Size(44, 12)
-            Label211.Text = "0"
             Label211.TextAlign = System.Drawing.ContentAlignment.MiddleRight
 
             Labelpost3.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
             Labelpost3.Location = New Point(977, 448)
             Labelpost3.Size = New Size(40, 12)
-            Labelpost3.Text = "1"
             Labelpost3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
 
             Label113.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
@@ -537,7 +525,6 @@ Partial Public Class Form9
             Label208.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
             Label208.Location = New Point(777, 432)
             Label208.Size = New Size(44, 12)
-            Label208.Text = "1"
             Label208.TextAlign = System.Drawing.ContentAlignment.MiddleRight
 
             Label115.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
@@ -550,13 +537,11 @@ Partial Public Class Form9
             Label209.Location = New Point(713, 432)
             Label209.Size = New Size(44, 12)
             Label209.TabIndex = 376
-            Label209.Text = "0"
             Label209.TextAlign = System.Drawing.ContentAlignment.MiddleRight
 
             probValue3.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
             probValue3.Location = New Point(977, 432)
             probValue3.Size = New Size(40, 12)
-            probValue3.Text = "***"
             probValue3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
 
             ' The six t( captions stack 16 px apart from y 486: ① 486, ② 502, ③ 518, ①´ 534, ②´
@@ -600,8 +585,8 @@ Partial Public Class Form9
             Label24.TextAlign = System.Drawing.ContentAlignment.MiddleRight
 
             ' Only font and alignment are set for the mean, degree-of-freedom and variance labels
-            ' of the t( rows. Their text is left as it was, so after an English pass they still
-            ' show the texts written there.
+            ' of the t( rows. Their text is left as it was, so they keep the values last written
+            ' there.
             Labelheikin1.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
             Labelheikin1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
 
@@ -844,7 +829,8 @@ Partial Public Class Form9
             '棒消し
             LabelTEIGI.Visible = False
             ' This list mirrors the one at the end of the English branch entry for entry, with the
-            ' values flipped, and LabelTEIGI and PanelBar are switched the opposite way to the
+            ' values flipped except for Label44 and Label134, which both lists show. LabelTEIGI and
+            ' PanelBar are switched the opposite way to the
             ' rest. A control put in only one of the two lists keeps whatever visibility the last
             ' click gave it. Of the labels also placed in this method, the list holds the second
             ' lines of two-line captions (Label14, Label21, Label63, Label10, Label51, Label79,
@@ -1043,7 +1029,6 @@ Partial Public Class Form9
             Labelmid.Name = "Labelmid"
             Labelmid.Size = New Size(40, 16)
             Labelmid.TabIndex = 159
-            Labelmid.Text = "0"
 
             Labelmid.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
 
@@ -1129,7 +1114,6 @@ Partial Public Class Form9
             Label53.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
 
             Label202.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
-            Label202.Text = "1"
             Label202.TextAlign = System.Drawing.ContentAlignment.MiddleRight
 
             Label55.Font = New Font("MS UI Gothic", 8.5!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
@@ -1137,11 +1121,9 @@ Partial Public Class Form9
             Label55.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
 
             Label203.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
-            Label203.Text = "0"
             Label203.TextAlign = System.Drawing.ContentAlignment.MiddleRight
 
             Labelpost.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
-            Labelpost.Text = "1"
             Labelpost.TextAlign = System.Drawing.ContentAlignment.MiddleRight
 
             Label45.Font = New Font("MS UI Gothic", 9.0!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
@@ -1149,7 +1131,6 @@ Partial Public Class Form9
             Label45.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
 
             Label200.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
-            Label200.Text = "1"
             Label200.TextAlign = System.Drawing.ContentAlignment.MiddleRight
 
             Label25.BackColor = System.Drawing.SystemColors.ControlLightLight
@@ -1159,11 +1140,9 @@ Partial Public Class Form9
             Label25.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
 
             Label201.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
-            Label201.Text = "0"
             Label201.TextAlign = System.Drawing.ContentAlignment.MiddleRight
 
             probValue.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
-            probValue.Text = "***"
             probValue.TextAlign = System.Drawing.ContentAlignment.MiddleRight
 
             Label21.Font = New Font("MS UI Gothic", 11.25!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
@@ -1492,7 +1471,6 @@ Partial Public Class Form9
             Label38.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
 
             Label206.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
-            Label206.Text = "1"
             Label206.TextAlign = System.Drawing.ContentAlignment.MiddleRight
 
             Label65.BackColor = System.Drawing.SystemColors.ControlLightLight
@@ -1501,11 +1479,9 @@ Partial Public Class Form9
             Label65.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
 
             Label207.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
-            Label207.Text = "0"
             Label207.TextAlign = System.Drawing.ContentAlignment.MiddleRight
 
             Labelpost2.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
-            Labelpost2.Text = "1"
             Labelpost2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
 
             Label87.Font = New Font("MS UI Gothic", 9.0!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
@@ -1514,7 +1490,6 @@ Partial Public Class Form9
 
             Label204.BackColor = System.Drawing.SystemColors.ControlLightLight
             Label204.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
-            Label204.Text = "1"
             Label204.TextAlign = System.Drawing.ContentAlignment.MiddleRight
 
             Label92.BackColor = System.Drawing.SystemColors.ControlLightLight
@@ -1523,11 +1498,9 @@ Partial Public Class Form9
             Label92.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
 
             Label205.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
-            Label205.Text = "0"
             Label205.TextAlign = System.Drawing.ContentAlignment.MiddleRight
 
             probValue2.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
-            probValue2.Text = "***"
             probValue2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
 
             Label98.Font = New Font("MS UI Gothic", 9.0!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
@@ -1543,7 +1516,6 @@ Partial Public Class Form9
             Label107.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
 
             Label210.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
-            Label210.Text = "1"
             Label210.TextAlign = System.Drawing.ContentAlignment.MiddleRight
 
             Label110.Font = New Font("MS UI Gothic", 8.5!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
@@ -1551,11 +1523,9 @@ Partial Public Class Form9
             Label110.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
 
             Label211.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
-            Label211.Text = "0"
             Label211.TextAlign = System.Drawing.ContentAlignment.MiddleRight
 
             Labelpost3.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
-            Labelpost3.Text = "1"
             Labelpost3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
 
             Label113.Font = New Font("MS UI Gothic", 9.0!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
@@ -1563,7 +1533,6 @@ Partial Public Class Form9
             Label113.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
 
             Label208.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
-            Label208.Text = "1"
             Label208.TextAlign = System.Drawing.ContentAlignment.MiddleRight
 
             Label115.Font = New Font("MS UI Gothic", 8.5!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
@@ -1571,11 +1540,9 @@ Partial Public Class Form9
             Label115.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
 
             Label209.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
-            Label209.Text = "0"
             Label209.TextAlign = System.Drawing.ContentAlignment.MiddleRight
 
             probValue3.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
-            probValue3.Text = "***"
             probValue3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
 
             Label3.Font = New Font("MS UI Gothic", 9.0!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
@@ -1602,19 +1569,15 @@ Partial Public Class Form9
             Label24.Text = "Marginal prior distribution of μo2 of ②´～t("
             Label24.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
 
-            ' Each value label gets a fixed text here. Labels ending 1, 2 and 3 get a, b and c,
-            ' and those ending 01, 02 and 03 get d, e and f. The heikin labels get five
-            ' characters, the jiyudo labels two and the bunsan labels six.
+            ' Only font and alignment are set for each value label here, and its text is left as
+            ' it was.
             Labelheikin1.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
-            Labelheikin1.Text = "aaaaa"
             Labelheikin1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
 
             Labeljiyudo1.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
-            Labeljiyudo1.Text = "aa"
             Labeljiyudo1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
 
             Labelbunsan1.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
-            Labelbunsan1.Text = "aaaaaa"
             Labelbunsan1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
 
             Label123.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
@@ -1622,63 +1585,48 @@ Partial Public Class Form9
             Label123.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
 
             Labelbunsan2.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
-            Labelbunsan2.Text = "bbbbbb"
             Labelbunsan2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
 
             Labeljiyudo2.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
-            Labeljiyudo2.Text = "bb"
             Labeljiyudo2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
 
             Labelheikin2.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
-            Labelheikin2.Text = "bbbbb"
             Labelheikin2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
 
             Labelbunsan01.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
-            Labelbunsan01.Text = "dddddd"
             Labelbunsan01.TextAlign = System.Drawing.ContentAlignment.MiddleRight
 
             Labeljiyudo01.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
-            Labeljiyudo01.Text = "dd"
             Labeljiyudo01.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
 
             Labelheikin01.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
-            Labelheikin01.Text = "ddddd"
             Labelheikin01.TextAlign = System.Drawing.ContentAlignment.MiddleRight
 
             Labelbunsan3.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
-            Labelbunsan3.Text = "cccccc"
             Labelbunsan3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
 
             Labeljiyudo3.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
-            Labeljiyudo3.Text = "cc"
             Labeljiyudo3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
 
             Labelheikin3.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
-            Labelheikin3.Text = "ccccc"
             Labelheikin3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
 
             Labelbunsan03.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
-            Labelbunsan03.Text = "ffffff"
             Labelbunsan03.TextAlign = System.Drawing.ContentAlignment.MiddleRight
 
             Labeljiyudo03.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
-            Labeljiyudo03.Text = "ff"
             Labeljiyudo03.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
 
             Labelheikin03.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
-            Labelheikin03.Text = "fffff"
             Labelheikin03.TextAlign = System.Drawing.ContentAlignment.MiddleRight
 
             Labelbunsan02.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
-            Labelbunsan02.Text = "eeeeee"
             Labelbunsan02.TextAlign = System.Drawing.ContentAlignment.MiddleRight
 
             Labeljiyudo02.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
-            Labeljiyudo02.Text = "ee"
             Labeljiyudo02.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
 
             Labelheikin02.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
-            Labelheikin02.Text = "eeeee"
             Labelheikin02.TextAlign = System.Drawing.ContentAlignment.MiddleRight
 
             Label73.Font = New Font("MS UI Gothic", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
@@ -1866,7 +1814,6 @@ Partial Public Class Form9
             Labelichi1.Name = "Labelichi1"
             Labelichi1.Size = New Size(44, 12)
             Labelichi1.TabIndex = 450
-            Labelichi1.Text = "11111"
             Labelichi1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
 
             Labelichi2.BackColor = System.Drawing.SystemColors.ControlLightLight
@@ -1875,7 +1822,6 @@ Partial Public Class Form9
             Labelichi2.Name = "Labelichi2"
             Labelichi2.Size = New Size(44, 12)
             Labelichi2.TabIndex = 451
-            Labelichi2.Text = "99999"
             Labelichi2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
 
             Labelichi3.BackColor = System.Drawing.SystemColors.ControlLightLight
@@ -1884,7 +1830,6 @@ Partial Public Class Form9
             Labelichi3.Name = "Labelichi3"
             Labelichi3.Size = New Size(44, 12)
             Labelichi3.TabIndex = 452
-            Labelichi3.Text = "88888"
             Labelichi3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
 
             ' The diagonal of the scale matrix steps 20 px right per entry (704, 724, 744 at y
@@ -1896,7 +1841,6 @@ Partial Public Class Form9
             Labelten1.Name = "Labelten1"
             Labelten1.Size = New Size(20, 12)
             Labelten1.TabIndex = 453
-            Labelten1.Text = "99"
             Labelten1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
 
             Labelten2.BackColor = System.Drawing.SystemColors.ControlLightLight
@@ -1905,7 +1849,6 @@ Partial Public Class Form9
             Labelten2.Name = "Labelten2"
             Labelten2.Size = New Size(20, 12)
             Labelten2.TabIndex = 454
-            Labelten2.Text = "99"
             Labelten2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
 
             Labelten3.BackColor = System.Drawing.SystemColors.ControlLightLight
@@ -1914,7 +1857,6 @@ Partial Public Class Form9
             Labelten3.Name = "Labelten3"
             Labelten3.Size = New Size(20, 12)
             Labelten3.TabIndex = 455
-            Labelten3.Text = "99"
             Labelten3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
 
             Label148.BackColor = System.Drawing.SystemColors.ControlLightLight
@@ -1923,7 +1865,6 @@ Partial Public Class Form9
             Label148.Name = "Label148"
             Label148.Size = New Size(20, 12)
             Label148.TabIndex = 456
-            Label148.Text = "99"
             Label148.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
 
             Label149.BackColor = System.Drawing.SystemColors.ControlLightLight
@@ -1932,7 +1873,6 @@ Partial Public Class Form9
             Label149.Name = "Label149"
             Label149.Size = New Size(20, 12)
             Label149.TabIndex = 480
-            Label149.Text = "99"
             Label149.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
 
             Labelten03.BackColor = System.Drawing.SystemColors.ControlLightLight
@@ -1941,7 +1881,6 @@ Partial Public Class Form9
             Labelten03.Name = "Labelten03"
             Labelten03.Size = New Size(20, 12)
             Labelten03.TabIndex = 479
-            Labelten03.Text = "99"
             Labelten03.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
 
             Labelten02.BackColor = System.Drawing.SystemColors.ControlLightLight
@@ -1950,7 +1889,6 @@ Partial Public Class Form9
             Labelten02.Name = "Labelten02"
             Labelten02.Size = New Size(20, 12)
             Labelten02.TabIndex = 478
-            Labelten02.Text = "99"
             Labelten02.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
 
             Labelten01.BackColor = System.Drawing.SystemColors.ControlLightLight
@@ -1959,7 +1897,6 @@ Partial Public Class Form9
             Labelten01.Name = "Labelten01"
             Labelten01.Size = New Size(20, 12)
             Labelten01.TabIndex = 477
-            Labelten01.Text = "99"
             Labelten01.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
 
             Labelichi03.BackColor = System.Drawing.SystemColors.ControlLightLight
@@ -1968,7 +1905,6 @@ Partial Public Class Form9
             Labelichi03.Name = "Labelichi03"
             Labelichi03.Size = New Size(44, 12)
             Labelichi03.TabIndex = 476
-            Labelichi03.Text = "ccccc"
             Labelichi03.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
 
             Label156.Font = New Font("MS UI Gothic", 9.0!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
@@ -2120,7 +2056,7 @@ Partial Public Class Form9
             Label37.Visible = False
             Label40.Visible = False
             Label41.Visible = False
-            Label44.Visible = False
+            Label44.Visible = True
             Label46.Visible = False
             Label48.Visible = False
             Label51.Visible = False
@@ -2157,16 +2093,16 @@ Partial Public Class Form9
             Label143.Visible = False
             Label144.Visible = False
 
-            Label134.Visible = False
+            Label134.Visible = True
             PanelBar.Visible = True
-            Me.Text = "Inference of μ = (μ1,μ2,μ3) (where σ1^2, σ2^2, and σ3^2 are unknown, σ1^2=σ2^2=σ3^2=σ^2 can be assumed). N1(μ1, σ^2),N2(μ2, σ^2) and N3(μ3, σ^2) : Normal distribution, μ1,μ2and μ2: mean, σ^2: variance)"
-            ' count is advanced only after every English assignment has run, which sends the next
-            ' click to the reset state instead of back into the Japanese branch. If an assignment
+            Me.Text = "Inference of μ = (μ1,μ2,μ3) (where σ1^2, σ2^2, and σ3^2 are unknown, σ1^2=σ2^2=σ3^2=σ^2 can be assumed). N1(μ1, σ^2),N2(μ2, σ^2) and N3(μ3, σ^2) : Normal distribution, μ1,μ2and μ3: mean, σ^2: variance)"
+            ' count is reset only after every English assignment has run, which sends the next
+            ' click back into the Japanese branch. If an assignment
             ' above throws, count stays at 1 and the next click repeats the English branch.
-            count = count + 1
+            count = 0
         Else
-            ' No control is touched in this state. The screen keeps the English layout from the
-            ' previous click. Only the next click, with count back at 0, runs the Japanese branch.
+            ' No control is touched in this state. Only the next click, with count back at 0,
+            ' runs the Japanese branch.
             count = 0
         End If
     End Sub
