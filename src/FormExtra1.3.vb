@@ -371,10 +371,13 @@ Partial Public Class FormExtra1
     End Sub
 
     Private Sub ButtonPO_Click(sender As Object, e As EventArgs) Handles ButtonPO.Click
-        ' Any error while capturing or printing ends the handler with no message.
+        ' Any error while capturing or printing releases the captured image and shows the error.
         On Error GoTo last
         Me.PrintForm(Me)
+        Exit Sub
 last:
+        If memoryImage IsNot Nothing Then memoryImage.Dispose()
+        MessageBox.Show(Err.Description, "印刷できませんでした")
     End Sub
 
 End Class
