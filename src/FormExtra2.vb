@@ -191,6 +191,10 @@ Public Class FormExtra2
             graph.DrawLine(haikei, fa0(I), fa_y(I), fa0(I + 1), fa_y(I + 1))
             graph2.DrawLine(haikei2, fb0(I), fb_y(I), fb0(I + 1), fb_y(I + 1))
         Next
+        haikei.Dispose()
+        haikei2.Dispose()
+        graph.Dispose()
+        graph2.Dispose()
 
         LabelKakushin.Text = LabelJigoheikin.Text
         ' Half-width of the 95% interval, 1.96σ. For σ² ≈ 0.0217, σ ≈ 0.147, so the half-width is
