@@ -178,6 +178,10 @@ Public Class FormExtra3
             tuika3.DrawLine(Fpen1, wb(i), hj(i), wb(i + 1), hj(i + 1))
             tuika.DrawLine(Fpen2, wb0(i), hj0(i), wb0(i + 1), hj0(i + 1))
         Next i
+        Fpen1.Dispose()
+        Fpen2.Dispose()
+        tuika3.Dispose()
+        tuika.Dispose()
 
 
         LabelKakushin.Text = LabelJigoheikin.Text
@@ -436,12 +440,15 @@ Public Class FormExtra3
     End Sub
 
     Private Sub ButtonPO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPO.Click
-        ' Any error in capture or printing ends the handler with no message.
+        ' Any error in capture or printing ends the handler with a message.
         On Error GoTo L0
 
         PrintForm(Me)
+        Exit Sub
 
 L0:
+        If memoryImage IsNot Nothing Then memoryImage.Dispose()
+        MsgBox("印刷できませんでした。" & Chr(13) & Err.Description, MsgBoxStyle.Exclamation)
 
     End Sub
 
