@@ -189,6 +189,10 @@ Partial Public Class Formln2
         ' example, bounds 0 and 500 sum X(0..500).
         sumz /= sumy
         LabelPost.Text = Math.Round(sumz, 4)
+        myPen1.Dispose()
+        myPen2.Dispose()
+        g1.Dispose()
+        g2.Dispose()
     End Sub
 
     Private Sub Sagyo_Closing(ByVal sender As Object, ByVal e As _
@@ -316,20 +320,24 @@ Partial Public Class Formln2
 
         'PrintDocumentオブジェクトを作成
         Dim pd As New System.Drawing.Printing.PrintDocument()
+        Dim dlg As New PrintDialog With {.Document = pd}
+        Try
+            'PrintPageイベントハンドラを追加
+            AddHandler pd.PrintPage, AddressOf PrintDocument1_PrintPage
 
-        'PrintPageイベントハンドラを追加
-        AddHandler pd.PrintPage, AddressOf PrintDocument1_PrintPage
+            '印刷ダイアログを表示
+            Dim dr As DialogResult = dlg.ShowDialog()
 
-        '印刷ダイアログを表示
-        Dim dr As DialogResult = New PrintDialog With {.Document = pd}.ShowDialog()
-
-        If dr = DialogResult.OK Then
-            '印刷する
-            pd.Print()
-        End If
-
-        'リソースを解放する
-        memoryImage.Dispose()
+            If dr = DialogResult.OK Then
+                '印刷する
+                pd.Print()
+            End If
+        Finally
+            'リソースを解放する
+            memoryImage.Dispose()
+            dlg.Dispose()
+            pd.Dispose()
+        End Try
     End Sub
 
     ''' <summary>
