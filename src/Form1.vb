@@ -48,7 +48,7 @@ Public Class Form1
     Dim zure As Double
 
 
-    Dim count As Integer = 0
+    Dim count As Integer = 1
 
     ''' <summary>
     ''' The curves are drawn through CreateGraphics rather than e.Graphics, so they last only until
@@ -649,9 +649,8 @@ L0:
     End Sub
 
     Private Sub switch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles switch.Click
-        ' count cycles 0 → Japanese text (count 1) → English text (count 2) → 0 with nothing
-        ' changed. After English, one click only resets the counter and the next click shows
-        ' Japanese.
+        ' count alternates: 1 → English text (count 0) → Japanese text (count 1). It starts at 1,
+        ' so the first click shows English.
         If count = 0 Then
             switch.Text = "日/英"
             'タイトル
@@ -780,7 +779,7 @@ L0:
             'タイトル
             Me.Text = "Inference of μ with a known σ^2 (μ: mean, σ^2: variance )"
             'JPN->ENG
-            count = count + 1
+            count = 0
         Else
             count = 0
 

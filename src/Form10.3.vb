@@ -4,7 +4,8 @@ Partial Public Class Form10
     ''' <summary>
     ''' Switches the form between the Japanese and English layouts, with count as the state. When
     ''' count is 0 it applies Japanese and becomes 1. When count is 1 it applies English and becomes
-    ''' 2. Any other value resets count to 0 and applies Japanese. The Japanese branch sets Location, Size, Font and
+    ''' 2. Any other value resets count to 0 and applies Japanese. count starts at 1, so the first
+    ''' click applies English. The Japanese branch sets Location, Size, Font and
     ''' Text. The English branch mostly sets Font and Text, so it relies on the positions already in
     ''' place.
     ''' </summary>

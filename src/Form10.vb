@@ -65,7 +65,7 @@ Partial Public Class Form10
     ''' Dim at class level declares a Private field like those above. Its value therefore persists
     ''' across calls and events for as long as this form instance lives.
     ''' </summary>
-    Dim count As Integer
+    Dim count As Integer = 1
 
     'Windows フォーム デザイナで必要です。
     Private components As System.ComponentModel.IContainer

@@ -12,10 +12,9 @@ Partial Public Class Form11
     ''' back. Otherwise the control keeps the position from the last language.
     ''' </summary>
     Private Sub switch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles switch.Click
-        ' count runs a three-step cycle. At 0 the Japanese layout is applied and count becomes 1;
-        ' at 1 the English layout is applied and count becomes 2; any other value only resets
-        ' count to 0. So the first click after English changes nothing on screen, and the second
-        ' click brings back Japanese.
+        ' count alternates. At 0 the Japanese layout is applied and count becomes 1; at 1 the
+        ' English layout is applied and count goes back to 0. It starts at 1, so the first click
+        ' applies English.
         If count = 0 Then
             count = count + 1
             ' The button caption is written in the current language's own script: "日/英" here and
@@ -628,9 +627,9 @@ Partial Public Class Form11
             ' Sets the window title; the English branch replaces it with its own.
             Me.Text = "各々分散が未知で等しい3つの正規母集団からなる、2つのグループの平均値を比較する"
         ElseIf count = 1 Then
-            ' Reached only when count is 1. Afterwards count is 2, so the next click goes to the
-            ' reset branch.
-            count = count + 1
+            ' Reached only when count is 1. Afterwards count is 0, so the next click applies
+            ' Japanese.
+            count = 0
             switch.Text = "JPN/EN"
             ' This branch sets only what differs. Most controls keep the Location and Size last
             ' given to them, which after a Japanese pass are the boxes set above. The English
@@ -851,8 +850,7 @@ Partial Public Class Form11
             PanelBar.Visible = True
             Me.Text = "Comparisons of the means of two groups with three normal populations respectively. Three normal populations' variances are unknown and equal."
         Else
-            ' Any count other than 0 or 1 lands here. Only the counter is reset, and no control
-            ' changes on this click.
+            ' Any count other than 0 or 1 lands here. Only the counter is reset.
             count = 0
         End If
 

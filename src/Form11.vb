@@ -29,7 +29,7 @@ Partial Public Class Form11
     Friend WithEvents LabelTEIGI As System.Windows.Forms.Label
     Friend WithEvents PanelBar As System.Windows.Forms.Panel
 
-    Dim count As Integer = 0
+    Dim count As Integer = 1
 
     'Windows フォーム デザイナーで必要です。
     Private components As System.ComponentModel.IContainer

@@ -31,7 +31,7 @@ Partial Public Class Form12
     Dim yY2(250) As Double
     Dim Y2(250) As Integer
 
-    Dim count As Integer = 0
+    Dim count As Integer = 1
 
     Public Sub New()
         InitializeComponent()

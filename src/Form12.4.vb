@@ -6,16 +6,14 @@ Partial Public Class Form12
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Handles the language button by stepping count through a three-step cycle. At 0 it applies
-    ''' the Japanese layout and sets count to 1. At 1 it applies the English layout and sets count
-    ''' to 2. At any other value it only sets count back to 0 and changes no control. Starting from
-    ''' 0, clicks one, two and three give Japanese, English, then no visible change; click four
-    ''' applies Japanese again.
+    ''' Handles the language button by toggling count. At 0 it applies the Japanese layout and sets
+    ''' count to 1. At 1 it applies the English layout and sets count to 0. At any other value it
+    ''' only sets count back to 0. count starts at 1, so clicks alternate English and Japanese.
     ''' </summary>
     Private Sub switch_Click(ByVal sender As Object, ByVal e As EventArgs) Handles switch.Click
 
         ' count is raised before any control is changed. If a later statement in the branch
-        ' throws, the next click still moves on to the next step of the cycle.
+        ' throws, the next click still applies the other language.
         If count = 0 Then
 
             count = count + 1
@@ -1018,7 +1016,7 @@ Partial Public Class Form12
 
         ElseIf count = 1 Then
 
-            count = count + 1
+            count = 0
 
             switch.Text = "JPN/EN"
             Label15.Font = New Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
@@ -1248,8 +1246,8 @@ Partial Public Class Form12
         Else
 
 
-            ' Only count changes here, and the controls keep the English layout. The next click
-            ' finds count at 0 and applies the Japanese layout again.
+            ' Only count changes here. The next click finds count at 0 and applies the Japanese
+            ' layout.
             count = 0
 
         End If

@@ -26,7 +26,7 @@ Partial Public Class Form13
 	Dim daii As Integer
 	Dim kansokusu As Integer
         ' 表示スイッチ
-    Dim count As Integer = 0
+    Dim count As Integer = 1
 	Private Declare Function BitBlt Lib "gdi32.dll" (ByVal hdcDest As IntPtr, ByVal nXDest As Integer, ByVal nYDest As Integer, ByVal nWidth As Integer, ByVal nHeight As Integer, ByVal hdcSrc As IntPtr, ByVal nXSrc As Integer, ByVal nYSrc As Integer, ByVal dwRop As Integer) As Boolean
 	Private Const SRCCOPY As Integer = &HCC0020
     Private memoryImage As Bitmap
@@ -265,8 +265,8 @@ Partial Public Class Form13
     End Sub
 
     Private Sub switch_Click(sender As Object, e As EventArgs) Handles switch.Click
-        ' count alternates between 0 and 1. 0 applies Japanese and 1 applies English, so every
-        ' click switches the text.
+        ' count alternates between 0 and 1, starting at 1. 0 applies Japanese and 1 applies
+        ' English, so every click switches the text.
         If count = 0 Then
             count += 1
             ' 表示スイッチ表示切替

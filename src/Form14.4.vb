@@ -2,10 +2,9 @@ Partial Class Form14
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Cycles the form's language on each click. A count of 0 applies the Japanese captions and
-    ''' full layout, then moves to 1. A count of 1 applies the English captions, then moves to 2.
-    ''' Any other count only returns to 0, so that click leaves the screen as it is and the
-    ''' following click applies Japanese again.
+    ''' Switches the form's language on each click. A count of 0 applies the Japanese captions and
+    ''' full layout, then moves to 1. A count of 1, the starting value, applies the English
+    ''' captions, then moves back to 0. Any other count only returns to 0.
     ''' </summary>
     Private Sub switch_Click(sender As Object, e As EventArgs) Handles switch.Click
         ' This branch sets Location and Size for nearly every control, while the English branch
@@ -400,7 +399,7 @@ Partial Class Form14
             Me.Text = "二変量正規母集団の平均ベクトルの各要素の周辺事後確率分布を推測する"
 
         ElseIf count = 1 Then
-            count = count + 1
+            count = 0
 
             switch.Text = "JPN/EN"
             Label15.Font = New Font("MS UI Gothic", 11.25, FontStyle.Regular, GraphicsUnit.Point, 128)
@@ -575,8 +574,7 @@ Partial Class Form14
             Me.Text = "Inference of two elements of the mean vector of bivariate normal population"
 
         Else
-            ' No layout is applied here, so the count runs 0, 1, 2 and back; the click after this
-            ' one applies the Japanese layout.
+            ' No layout is applied here; the click after this one applies the Japanese layout.
             count = 0
         End If
 

@@ -624,7 +624,7 @@ L0:
     ''' <summary>
     ''' Cycles the form's language on each click, as Form14 does. A count of 0 applies the Japanese
     ''' captions and layout, then moves to 1. A count of 1 applies the English captions, then moves
-    ''' to 2. Any other count only returns to 0.
+    ''' back to 0, and count starts at 1. Any other count only returns to 0.
     ''' </summary>
     Private Sub switch_Click(sender As Object, e As EventArgs) Handles switch.Click
         ' This branch sets the designer's Font, Location, Size and Text again, while the English
@@ -888,7 +888,7 @@ L0:
             Me.Text = "二変量正規母集団の分散共分散行列の対角要素の周辺事後確率分布を推測する"
 
         ElseIf count = 1 Then
-            count = count + 1
+            count = 0
 
             switch.Text = "JPN/EN"
             Label15.Font = New Font("MS UI Gothic", 11.25, FontStyle.Regular, GraphicsUnit.Point, 128)

@@ -93,7 +93,7 @@ Partial Public Class Form15
     ''' OverflowException instead of wrapping.
     ''' </summary>
     Dim n As Integer
-    Dim count As Integer
+    Dim count As Integer = 1
 #End Region
 
     ''' <summary>

@@ -2,8 +2,8 @@ Partial Public Class Form17
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Each click moves count one step through 0 → 1 → 2 → 0. At 0 the Japanese layout is applied,
-    ''' at 1 the English layout, and at 2 count is only reset. Both branches set properties one at a
+    ''' Each click toggles count between 1 and 0. At 0 the Japanese layout is applied, at 1 (the
+    ''' starting value) the English layout; any other value is only reset. Both branches set properties one at a
     ''' time and nothing is reset between them. Any property set in one branch therefore keeps that
     ''' value after a switch until the other branch sets it again. When you add a caption, move or
     ''' resize to one branch, set its counterpart in the other.
@@ -425,7 +425,7 @@ Partial Public Class Form17
             ' For most controls the English branch changes only Text and Font. Location and Size
             ' stay as last set, so the English text has to fit the boxes sized for Japanese.
             ' English fonts run 8–10 pt, against 9–12 pt in the Japanese branch.
-            count += 1
+            count = 0
             ' The switch button's own caption is written in the language just applied.
             switch.Text = "JPN/EN"
             Label15.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
@@ -696,8 +696,7 @@ Partial Public Class Form17
             Labelbar4.TextAlign = System.Drawing.ContentAlignment.TopCenter
             Me.Text = "Inference of difference between two elements of two mean vector of two bivariate normal populations"
         Else
-            ' At count 2 this click changes no property. The English layout stays on screen until
-            ' the next click applies Japanese again.
+            ' This click changes no property; the next click applies Japanese.
             count = 0
         End If
 

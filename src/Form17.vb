@@ -47,7 +47,7 @@ Partial Public Class Form17
 
     Friend WithEvents LabelDOF As System.Windows.Forms.Label
 
-    Dim count As Integer = 0 'スタートボタンとストップボタンのカウント．
+    Dim count As Integer = 1 'スタートボタンとストップボタンのカウント．
 
     Public Sub New()
         InitializeComponent()

@@ -510,10 +510,11 @@ L0:
         Exit Sub
     End Sub
 
-    Dim count As Integer = 0
+    Dim count As Integer = 1
     Private Sub switch_Click(sender As Object, e As EventArgs) Handles switch.Click
         ' count alternates between 0 and 1. A value of 0 applies the Japanese texts and 1 the
-        ' English ones. Any other value only resets it to 0.
+        ' English ones; it starts at 1, so the first click applies English. Any other value only
+        ' resets it to 0.
         If count = 0 Then
 
             count += 1

@@ -37,7 +37,7 @@ Public Class Form3
                       , 2.055530786, 2.051829142, 2.048409442, 2.045230758, 2.042270353, 2.039514584 _
                       , 2.036931619, 2.03451691, 2.032243174}
 
-    Dim count As Integer = 0    '日本語・英語切り替え用変数
+    Dim count As Integer = 1    '日本語・英語切り替え用変数
     Dim jiyuDo As Long, prejiyuDo As Long
     Dim hehoWa As Double, sampleSu As Long, bunsan As Double
     Dim heikin As Double, kansokuheikin As Double
@@ -428,8 +428,8 @@ Public Class Form3
 
     Private Sub switch_Click(sender As Object, e As EventArgs) Handles switch.Click
 
-        ' count runs 0 → 1 → 0. At 0 the Japanese texts are applied and at 1 the English
-        ' texts. Any other value only resets the counter.
+        ' count runs 1 → 0 → 1, starting at 1. At 0 the Japanese texts are applied and at 1 the
+        ' English texts. Any other value only resets the counter.
         If count = 0 Then
             count += 1
             switch.Text = "日/英"

@@ -534,10 +534,10 @@ L0:
     End Sub
     ''' <summary>
     ''' The language cycle works as follows. At 0, the Japanese texts are set and count moves to 1.
-    ''' At 1, the English texts are set and count moves to 2. At 2, count resets to 0 and the
-    ''' Japanese texts are set at once.
+    ''' At 1, the starting value, the English texts are set and count moves to 2. At 2, count resets
+    ''' to 0 and the Japanese texts are set at once.
     ''' </summary>
-    Dim count As Integer = 0
+    Dim count As Integer = 1
     Private Sub switch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles switch.Click
 
 

@@ -5,8 +5,8 @@ Partial Public Class Form6
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' count 0 applies the Japanese text and moves count to 1; count 1 applies the English text and
-    ''' moves count to 2.
+    ''' count 0 applies the Japanese text and moves count to 1; count 1 (the starting value) applies
+    ''' the English text and moves count back to 0.
     ''' </summary>
     Private Sub switch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles switch.Click
 
@@ -347,9 +347,9 @@ Partial Public Class Form6
             Me.Text = "Inference of μ1-μ2 (where σ1^2 = σ2^2 = σ^2 and σ^2 is unknown)  " &
                 "N1(μ1, σ^2) and N2(μ2, σ^2) : Normal distribution, μ1, μ2: mean, σ^2: " &
                 "variance)"
-            ' This branch increments count after its changes, while the Japanese branch does it
-            ' first. Either way each branch advances count by exactly one.
-            count += 1
+            ' This branch resets count after its changes, while the Japanese branch advances it
+            ' first. Either way the next click applies the other language.
+            count = 0
         Else : count = 0
         End If
     End Sub

@@ -57,7 +57,7 @@ Partial Public Class Form7
     ''' Field initializers run before the constructor body, so count is already 0 when
     ''' InitializeComponent runs.
     ''' </summary>
-    Dim count As Integer = 0
+    Dim count As Integer = 1
 
     'Windows フォーム デザイナで必要です。
 

@@ -3,8 +3,9 @@ Partial Public Class Form7
 
     '表示文字言語切換
     Private Sub switch_Click(sender As Object, e As EventArgs) Handles switch.Click
-        ' Three-state cycle on the form field count. At 0 it shows Japanese and moves to 1; at 1
-        ' it shows English and moves to 2; any other value takes the reset path below. Each branch
+        ' Cycle on the form field count, which starts at 1. At 0 it shows Japanese and moves to 1;
+        ' at 1 it shows English and moves to 2; any other value takes the reset path below, which
+        ' shows Japanese at once. Each branch
         ' rewrites only the properties it lists. A property set in one branch and not the other
         ' keeps its last value after switching back.
         If count = 0 Then

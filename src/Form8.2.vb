@@ -43,7 +43,7 @@ Partial Public Class Form8
     Dim Y2(250) As Integer
 
     'テスト
-    Dim count As Integer = 0
+    Dim count As Integer = 1
 
     ''' <summary>
     ''' The WithEvents control fields stay Nothing until InitializeComponent assigns them, so

@@ -8,9 +8,8 @@ Partial Public Class Form8
     ''' </summary>
     Private Sub switch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles switch.Click
         ' count picks the branch. 0 applies the Japanese layout and moves to 1. 1 applies the
-        ' English layout and moves to 2. Any other value only resets count to 0. This handler does
-        ' not set the starting value, so the first click applies whichever branch matches the
-        ' value count holds at that moment.
+        ' English layout and moves back to 0. Any other value only resets count to 0. count starts
+        ' at 1, so the first click applies English.
         If count = 0 Then
             ' count is advanced before any control is touched, so the state already points at the
             ' next branch while the captions below are rewritten.
@@ -1283,7 +1282,7 @@ Partial Public Class Form8
             Text = "２つの正規母集団の分散の比を推測する"
         ElseIf count = 1 Then
             switch.Text = "JPN/EN"
-            count += 1
+            count = 0
             Label15.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
             Label15.Text = "Select one of the following"
             Button4.Text = "Instructions"
@@ -1548,10 +1547,8 @@ Partial Public Class Form8
 
             Text = "Inference of variance ratio (σ2^2/σ1^2) on two normal populations.  N1(μ1, σ^2) and N2(μ2, σ^2) : Normal distribution, μ1 and μ2: mean, σ1^2 and σ2^2: variance)"
         Else
-            ' This branch changes no control. Once the English branch has set count to 2, one
-            ' click only resets count to 0 and leaves the captions and switch.Text as they are.
-            ' The click after that runs the Japanese branch. Any other value that is neither 0 nor
-            ' 1 also lands here and is reset to 0.
+            ' This branch changes no control. Any value that is neither 0 nor 1 lands here and is
+            ' reset to 0.
             count = 0
         End If 'countの制御文の終わり
     End Sub

@@ -5,8 +5,8 @@ Partial Public Class Form9
     Private Sub switch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles switch.Click
         ' Each click moves count to its next state. At 0 the Japanese captions and layout
         ' are applied and count becomes 1. At 1 the English ones are applied and count goes back
-        ' to 0. Any other value only puts count back to 0. Starting from 0, the clicks therefore
-        ' alternate Japanese and English. Neither branch restores every
+        ' to 0. Any other value only puts count back to 0. Starting from 1, the clicks therefore
+        ' alternate English and Japanese. Neither branch restores every
         ' property. Each one writes only what it lists, and anything it leaves out keeps the value
         ' it had before the click. Removing an assignment from one branch therefore also changes
         ' what the other language shows.

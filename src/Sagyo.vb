@@ -196,15 +196,15 @@ Public Class Sagyo
     End Sub
 
     ''' <summary>
-    ''' This counter is shared by all five switchP buttons. At 0 the next click applies Japanese, at
-    ''' 1 English, and at 2 it only resets to 0 without changing any text. So text changes on two of
-    ''' every three clicks, and a click on one tab's switch moves the cycle for the others.
+    ''' This counter is shared by all five switchP buttons. At 1, the starting value, the next click
+    ''' applies English and sets it to 0; at 0 the next click applies Japanese and sets it to 1. So a
+    ''' click on one tab's switch also decides the language of the next click on the others.
     ''' </summary>
-    Dim count As Integer = 0
+    Dim count As Integer = 1
 
     Private Sub switchP1_Click(sender As Object, e As EventArgs) Handles switchP1.Click
-        ' The first click reapplies Japanese. This mostly matches the designer text, but it
-        ' replaces the window title (dropping "1.6") and renames tab 1 from "正規分布" to "一つの正規分布".
+        ' The Japanese branch mostly matches the designer text, but it replaces the window title
+        ' (dropping "1.6") and renames tab 1 from "正規分布" to "一つの正規分布".
         If count = 0 Then
             switchP1.Text = "日/英"
             Text = "B.I.T. Menu : 正規分布のベイズ推測ツール選択画面"
@@ -233,9 +233,9 @@ Public Class Sagyo
             Text = "B.I.T. Menu : Bayesian inference tool selection screen of normal distribution"
             refButton1.Text = "Instructions"
             EndButton1.Text = "Quit"
-            count += 1
+            count = 0
         Else
-            ' The third click lands here and leaves every label as it was.
+            ' Any other value lands here and leaves every label as it was.
             count = 0
         End If
     End Sub
@@ -266,7 +266,7 @@ Public Class Sagyo
             Text = "B.I.T. Menu : Bayesian inference tool selection screen of normal distribution"
             refButton2.Text = "Instructions"
             EndButton2.Text = "Quit"
-            count += 1
+            count = 0
         Else
             count = 0
         End If
@@ -318,7 +318,7 @@ Public Class Sagyo
             Text = "B.I.T. Menu : Bayesian inference tool selection screen of normal distribution"
             refButton3.Text = "Instructions"
             EndButton3.Text = "Quit"
-            count += 1
+            count = 0
         Else
             count = 0
         End If
@@ -362,7 +362,7 @@ Public Class Sagyo
             Text = "B.I.T. Menu : Bayesian inference tool selection screen of normal distribution"
             refButton4.Text = "Instructions"
             EndButton4.Text = "Quit"
-            count += 1
+            count = 0
         Else
             count = 0
         End If
@@ -397,7 +397,7 @@ Public Class Sagyo
             Text = "B.I.T. Menu : Bayesian inference tool selection screen of normal distribution"
             refButton5.Text = "Instructions"
             EndButton5.Text = "Quit"
-            count += 1
+            count = 0
         Else
             count = 0
         End If

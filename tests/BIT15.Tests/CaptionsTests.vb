@@ -1,6 +1,6 @@
 ''' <summary>
-''' Captions after the language switch. Each form's switch runs a three-step cycle (Japanese,
-''' English, no change); every test ends the cycle where it began.
+''' Captions after the language switch. Each form's switch alternates English and Japanese,
+''' starting with English; every test ends in Japanese, where it began.
 ''' </summary>
 Public Class CaptionsTests
     ' Form5, English: Label14 sits beside maeHeikinBar, which feeds μo1; Label61 beside
@@ -11,7 +11,6 @@ Public Class CaptionsTests
                    Dim f = Module1.F5
                    UI.Show(f)
                    UI.Pump()
-                   f.switch.PerformClick()
                    f.switch.PerformClick()
                    Assert.Contains("μo1", f.Label14.Text)
                    Assert.Contains("μo2", f.Label61.Text)
@@ -28,9 +27,8 @@ Public Class CaptionsTests
                    UI.Show(f)
                    UI.Pump()
                    f.switch.PerformClick()
+                   f.switch.PerformClick()
                    Assert.Equal("　②の観測値の偏差平方和S", f.Label57.Text)
-                   f.switch.PerformClick()
-                   f.switch.PerformClick()
                    f.Hide()
                End Sub)
     End Sub
@@ -44,27 +42,19 @@ Public Class CaptionsTests
                    UI.Show(f10)
                    UI.Pump()
                    f10.switch.PerformClick()
-                   f10.switch.PerformClick()
                    Assert.True(f10.Label42.Visible)
                    Assert.True(f10.Label44.Visible)
                    f10.switch.PerformClick()
-                   f10.switch.PerformClick()
                    Assert.True(f10.Label42.Visible)
                    Assert.True(f10.Label44.Visible)
-                   f10.switch.PerformClick()
-                   f10.switch.PerformClick()
                    f10.Hide()
                    Dim f11 = Module1.F11
                    UI.Show(f11)
                    UI.Pump()
                    f11.switch.PerformClick()
-                   f11.switch.PerformClick()
                    Assert.True(f11.Label44.Visible)
                    f11.switch.PerformClick()
-                   f11.switch.PerformClick()
                    Assert.True(f11.Label44.Visible)
-                   f11.switch.PerformClick()
-                   f11.switch.PerformClick()
                    f11.Hide()
                End Sub)
     End Sub
@@ -79,7 +69,6 @@ Public Class CaptionsTests
                    For Each sw In {m.switchP3, m.switchP4, m.switchP5}
                        m.TabControl1.SelectedTab = CType(sw.Parent, TabPage)
                        UI.Pump()
-                       sw.PerformClick()
                        sw.PerformClick()
                        Assert.Equal("3 normal populations ; N1(θ1, σ1^2) , N2(θ2, σ2^2) and N3(θ3, σ3^2)", m.TabPage3.Text)
                        sw.PerformClick()
@@ -97,14 +86,11 @@ Public Class CaptionsTests
                    Dim f = Module1.F9
                    UI.Show(f)
                    UI.Pump()
-                   For k = 1 To 4
-                       f.switch.PerformClick()
-                   Next
+                   f.switch.PerformClick()
+                   f.switch.PerformClick()
                    Assert.Equal("①の平均の周辺事後分布のグラフを表示", f.CheckBox1.Text)
                    Assert.Equal("③の平均の事前分布③´のグラフを表示", f.CheckBox6.Text)
                    Assert.Equal("note", f.Button8.Text)
-                   f.switch.PerformClick()
-                   f.switch.PerformClick()
                    f.Hide()
                End Sub)
     End Sub
@@ -116,7 +102,6 @@ Public Class CaptionsTests
                    Dim f = Module1.F17
                    UI.Show(f)
                    UI.Pump()
-                   f.switch.PerformClick()
                    f.switch.PerformClick()
                    Assert.Equal("Sample size of prior distribution of X1 =(x1 ,y1): no1", f.Label115.Text)
                    Assert.Equal("Sample size of prior distribution of X2 =(x2 ,y2): no2", f.Label126.Text)

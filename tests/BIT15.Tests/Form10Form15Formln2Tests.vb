@@ -40,16 +40,13 @@ Public Class Form10Form15Formln2Tests
     End Sub
 
     <Fact>
-    Sub Form15SwitchGivesEnglishOnSecondStep()
+    Sub Form15SwitchGivesEnglishThenJapanese()
         UI.Run(Sub()
                    Dim f = Module1.F15
                    UI.Show(f)
                    f.switch.PerformClick()
-                   Assert.Equal("以下の2つのうちいずれかを選択してください", f.Label15.Text)
-                   f.switch.PerformClick()
                    Assert.Equal("Select one of the following", f.Label15.Text)
                    Assert.Equal("JPN/EN", f.switch.Text)
-                   f.switch.PerformClick()
                    f.switch.PerformClick()
                    Assert.Equal("以下の2つのうちいずれかを選択してください", f.Label15.Text)
                    f.Hide()

@@ -130,7 +130,7 @@ Public Class Form8Tests
                    f.yokoScaleBar.Value = 4
                    f.TrackBarJogen.Value = 5
                    UI.Pump()
-                   For k = 1 To 3
+                   For k = 1 To 2
                        f.switch.PerformClick()
                        UI.Pump()
                        For Each l In {f.LabelJogen, f.Label201, f.Label203}
