@@ -356,6 +356,14 @@ Partial Public Class Form15
 
             Next
         End If
+        pen1.Dispose()
+        pen2.Dispose()
+        pen3.Dispose()
+        pen4.Dispose()
+        chara1.Dispose()
+        chara2.Dispose()
+        chara3.Dispose()
+        chara4.Dispose()
     End Sub
     Private Sub NumericUpDown2_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown2.ValueChanged
         Refresh()
