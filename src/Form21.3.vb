@@ -135,6 +135,8 @@ Partial Public Class Form21
             For ii = 0 To 249
                 g.DrawLine(gPen, X1(ii), Y1(ii), X1(ii + 1), Y1(ii + 1))
             Next
+            gPen.Dispose()
+            g.Dispose()
 
             ' These repeat the values written at the start of the branch. The two LabelHanni
             ' labels receive the same bound values.
@@ -219,6 +221,8 @@ Partial Public Class Form21
             For ii = 0 To 249
                 g.DrawLine(gPen, X1(ii), Y1(ii), X1(ii + 1), Y1(ii + 1))
             Next
+            gPen.Dispose()
+            g.Dispose()
 
             ' The bounds are scaled to this mode's axis. TrackBarJogen = 150 with HS = 50 shows
             ' 150 × 0.08 − 5 = 7, the x of sample 150 on this grid.
@@ -304,6 +308,8 @@ Partial Public Class Form21
             For ii = 0 To 249
                 g.DrawLine(gPen, X1(ii), Y1(ii), X1(ii + 1), Y1(ii + 1))
             Next
+            gPen.Dispose()
+            g.Dispose()
 
             ' The bounds are scaled to this mode's axis. TrackBarJogen = 150 with HS = 500 shows
             ' 1.2 + 4 = 5.2, the x of sample 150 on this grid.
@@ -324,6 +330,12 @@ Partial Public Class Form21
             End If
 
         End If
+        gPen1.Dispose()
+        gPen2.Dispose()
+        gPen3.Dispose()
+        g1.Dispose()
+        g2.Dispose()
+        g3.Dispose()
     End Sub
 
 
