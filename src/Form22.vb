@@ -158,6 +158,8 @@ Public Class Form22
         For i = 0 To 249
             g.DrawLine(pen, X1(i), Y1(i), X1(i + 1), Y1(i + 1))
         Next
+        pen.Dispose()
+        g.Dispose()
     End Sub
 #End Region
 #Region "NumericUpDown2_ValueChanged"
