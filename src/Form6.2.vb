@@ -197,6 +197,14 @@ Partial Public Class Form6
             g2.DrawLine(p2, X2(i), Y2(i), X2(i + 1), Y2(i + 1))
 
         Next
+        p1.Dispose()
+        p2.Dispose()
+        p3.Dispose()
+        p4.Dispose()
+        g1.Dispose()
+        g2.Dispose()
+        g3.Dispose()
+        g4.Dispose()
 
         LabelKakushin.Text = Label100.Text
         If RadioButton1.Checked Then
