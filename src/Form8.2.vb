@@ -224,6 +224,10 @@ Partial Public Class Form8
             g.DrawLine(HP2, X1(i), Y1(i), X1(i + 1), Y1(i + 1))
             G2.DrawLine(HP, X1(i), Y2(i), X1(i + 1), Y2(i + 1))
         Next i
+        HP.Dispose()
+        HP2.Dispose()
+        g.Dispose()
+        G2.Dispose()
 
     End Sub
 
