@@ -117,6 +117,10 @@ Partial Public Class FormExtra1
             tuika3.DrawLine(Fpen1, wb(i), hj(i), wb(i + 1), hj(i + 1))
             tuika.DrawLine(Fpen2, wb0(i), hj0(i), wb0(i + 1), hj0(i + 1))
         Next i
+        Fpen1.Dispose()
+        Fpen2.Dispose()
+        tuika3.Dispose()
+        tuika.Dispose()
 
         ' A range-bar value (0 to 250) is π = value*0.004, the same mapping as the panels' x.
         LabelJogen.Text = Math.Round(TrackBarJogen.Value * 0.004, 3)
