@@ -142,6 +142,10 @@ Public Class Formln1
 
             G.DrawLine(P, PreHis2(i), postHis2(i), PreHis2(i + 1), postHis2(i + 1))
         Next
+        P.Dispose()
+        P2.Dispose()
+        G.Dispose()
+        g2.Dispose()
 
         Dim y As Integer
         Dim PostiorKakuritu As Double = 0
