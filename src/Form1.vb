@@ -577,13 +577,17 @@ ByVal hdcSrc As IntPtr, ByVal nXSrc As Integer, ByVal nYSrc As Integer, ByVal dw
         AddHandler pd.PrintPage, AddressOf PrintDocument1_PrintPage
         Dim ppd As New PrintDialog
         ppd.Document = pd
-        Dim result As DialogResult = ppd.ShowDialog()
-        If result = DialogResult.OK Then
-            pd.Print()
-        End If
-
-        ' 印刷終了処理
-        memoryImage.Dispose()
+        Try
+            Dim result As DialogResult = ppd.ShowDialog()
+            If result = DialogResult.OK Then
+                pd.Print()
+            End If
+        Finally
+            ' 印刷終了処理
+            memoryImage.Dispose()
+            pd.Dispose()
+            ppd.Dispose()
+        End Try
     End Sub
 
     ' コントロールのキャプチャ
@@ -642,10 +646,12 @@ ByVal hdcSrc As IntPtr, ByVal nXSrc As Integer, ByVal nYSrc As Integer, ByVal dw
 
     Private Sub ButtonPO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPO.Click
         ' Any error while capturing or printing, such as no printer being installed, ends the
-        ' handler silently.
+        ' handler with an error message.
         On Error GoTo L0
         PrintForm(Me)
+        Exit Sub
 L0:
+        MessageBox.Show(Err.Description)
     End Sub
 
     Private Sub switch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles switch.Click
