@@ -444,14 +444,19 @@ Public Class Form2
         'PrintDialogオブジェクトの作成
         Dim pdlg As New PrintDialog
         pdlg.Document = pd
-        'ダイアログを表示する
-        If pdlg.ShowDialog = Windows.Forms.DialogResult.OK Then
-            '印刷する
-            pd.Print()
-        End If
-        ' PrintPage reads memoryImage during pd.Print(), so it can only be disposed after that
-        ' call returns. It is also disposed when the dialog is cancelled.
-        memoryImage.Dispose()
+        Try
+            'ダイアログを表示する
+            If pdlg.ShowDialog = Windows.Forms.DialogResult.OK Then
+                '印刷する
+                pd.Print()
+            End If
+        Finally
+            ' PrintPage reads memoryImage during pd.Print(), so it can only be disposed after that
+            ' call returns. It is also disposed when the dialog is cancelled.
+            memoryImage.Dispose()
+            pd.Dispose()
+            pdlg.Dispose()
+        End Try
 
     End Sub
 
@@ -503,10 +508,12 @@ Public Class Form2
 
 
     Private Sub ButtonPO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPO.Click
-        ' Any error from capture or printing ends the handler without a message.
+        ' Any error from capture or printing ends the handler with an error message.
         On Error GoTo L0
         PrintForm(Me)
+        Exit Sub
 L0:
+        MessageBox.Show(Err.Description)
         Exit Sub
     End Sub
 
