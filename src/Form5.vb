@@ -475,12 +475,16 @@ Partial Public Class Form5
 
         Dim dlg As New PrintDialog()
         dlg.Document = pd
-        If dlg.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            'OKボタンがクリックされた時は、印刷を実行する
-            pd.Print()
-        End If
-
-        memoryImage.Dispose()
+        Try
+            If dlg.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+                'OKボタンがクリックされた時は、印刷を実行する
+                pd.Print()
+            End If
+        Finally
+            memoryImage.Dispose()
+            pd.Dispose()
+            dlg.Dispose()
+        End Try
 
     End Sub
 
@@ -527,10 +531,12 @@ ByVal e As System.Drawing.Printing.PrintPageEventArgs)
     End Sub
 
     Private Sub ButtonPO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPO.Click
-        ' Any error while capturing or printing ends the handler with no message.
+        ' Any error while capturing or printing ends the handler with an error message.
         On Error GoTo L0
         PrintForm(Me)
+        Exit Sub
 L0:
+        MessageBox.Show(Err.Description)
     End Sub
     ''' <summary>
     ''' The language cycle works as follows. At 0, the Japanese texts are set and count moves to 1.
