@@ -447,12 +447,17 @@ Partial Public Class Form6
         AddHandler pd.PrintPage, AddressOf PrintDocument1_PrintPage
         Dim ppd As New PrintDialog()
         ppd.Document = pd
-        If ppd.ShowDialog() = DialogResult.OK Then
-            pd.Print()
-        End If
-        ' PrintDocument.Print prints every page before returning, so the capture is released only
-        ' after the job has used it. It is also released when the dialog is cancelled.
-        memoryImage.Dispose()
+        Try
+            If ppd.ShowDialog() = DialogResult.OK Then
+                pd.Print()
+            End If
+        Finally
+            ' PrintDocument.Print prints every page before returning, so the capture is released only
+            ' after the job has used it. It is also released when the dialog is cancelled.
+            memoryImage.Dispose()
+            pd.Dispose()
+            ppd.Dispose()
+        End Try
     End Sub
 
 End Class

@@ -403,12 +403,14 @@ Partial Public Class Form6
 
 
     Private Sub ButtonPO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPO.Click
-        ' Any runtime error raised during PrintForm jumps to L0, and the click ends without any
+        ' Any runtime error raised during PrintForm jumps to L0, and the click ends with an error
         ' message.
         On Error GoTo L0
         PrintForm(Me)
+        Exit Sub
 
 L0:
+        MessageBox.Show(Err.Description)
     End Sub
 
 End Class
