@@ -568,11 +568,16 @@ Partial Public Class Form7
         AddHandler pd.PrintPage, AddressOf PrintDocument1_PrintPage
         Dim ppd As New PrintDialog()
         ppd.Document = pd
-        If ppd.ShowDialog() = DialogResult.OK Then
-            pd.Print()
-        End If
-        ' Print returns after the last page, so the capture is released only after use.
-        memoryImage.Dispose()
+        Try
+            If ppd.ShowDialog() = DialogResult.OK Then
+                pd.Print()
+            End If
+        Finally
+            ' Print returns after the last page, so the capture is released only after use.
+            memoryImage.Dispose()
+            pd.Dispose()
+            ppd.Dispose()
+        End Try
     End Sub
 
     ''' <summary>
@@ -605,11 +610,13 @@ Partial Public Class Form7
     End Sub
 
     Private Sub ButtonPO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPO.Click
-        ' Any runtime error in PrintForm ends the click without a message.
+        ' Any runtime error in PrintForm ends the click with an error message.
         On Error GoTo L0
         PrintForm(Me)
+        Exit Sub
 
 L0:
+        MessageBox.Show(Err.Description)
     End Sub
 
 End Class
