@@ -265,11 +265,16 @@ Partial Public Class Form9
         New System.Windows.Forms.PrintDialog
         pdi.Document = pd
 
-        If pdi.ShowDialog() = _
-            System.Windows.Forms.DialogResult.OK Then
-            pd.Print()
-        End If
-        memoryImage.Dispose()
+        Try
+            If pdi.ShowDialog() = _
+                System.Windows.Forms.DialogResult.OK Then
+                pd.Print()
+            End If
+        Finally
+            memoryImage.Dispose()
+            pd.Dispose()
+            pdi.Dispose()
+        End Try
     End Sub
     Public Function CaptureControl(ByVal ctrl As System.Windows.Forms.Control) As Bitmap
 
@@ -306,8 +311,10 @@ Partial Public Class Form9
     Private Sub ButtonPO_Click(sender As System.Object, e As System.EventArgs) Handles ButtonPO.Click
         On Error GoTo L0
         PrintForm(Me)
+        Exit Sub
 
 L0:
+        MessageBox.Show(Err.Description)
 
     End Sub
 
