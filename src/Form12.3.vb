@@ -637,10 +637,15 @@ Partial Public Class Form12
         Dim dlg As New PrintDialog()
 
         dlg.Document = pd
-        If dlg.ShowDialog() = DialogResult.OK Then
-            pd.Print()
-        End If
-        memoryImage.Dispose()
+        Try
+            If dlg.ShowDialog() = DialogResult.OK Then
+                pd.Print()
+            End If
+        Finally
+            memoryImage.Dispose()
+            pd.Dispose()
+            dlg.Dispose()
+        End Try
 
     End Sub
 
