@@ -574,11 +574,15 @@ Partial Public Class Form15
         Dim pdf As New PrintDialog()
         pdf.Document = pd
 
-        If pdf.ShowDialog() = DialogResult.OK Then
-            pd.Print()
-        End If
-
-        memoryImage.Dispose()
+        Try
+            If pdf.ShowDialog() = DialogResult.OK Then
+                pd.Print()
+            End If
+        Finally
+            memoryImage.Dispose()
+            pd.Dispose()
+            pdf.Dispose()
+        End Try
     End Sub
     ''' <summary>
     ''' This copies the form's pixels as they are on screen. Any window lying over the form is
@@ -622,11 +626,13 @@ Partial Public Class Form15
 #End Region
 
     Private Sub ButtonPO_Click(sender As Object, e As EventArgs) Handles ButtonPO.Click
-        ' Any error while capturing or printing jumps to L0 and ends the handler without a
+        ' Any error while capturing or printing jumps to L0 and ends the handler with an error
         ' message.
         On Error GoTo L0
         PrintForm(Me)
+        Exit Sub
 L0:
+        MessageBox.Show(Err.Description)
     End Sub
 
     ''' <summary>
