@@ -332,12 +332,17 @@ Public Class Form22
         Dim pdi As New PrintDialog()
         'ドキュメントを設定する
         pdi.Document = pd
-        '印刷可能か調べ、可能なら印刷する
-        If pdi.ShowDialog() = DialogResult.OK Then
-            pd.Print()
-        End If
-        '後始末
-        memoryImage.Dispose()
+        Try
+            '印刷可能か調べ、可能なら印刷する
+            If pdi.ShowDialog() = DialogResult.OK Then
+                pd.Print()
+            End If
+        Finally
+            '後始末
+            memoryImage.Dispose()
+            pd.Dispose()
+            pdi.Dispose()
+        End Try
 
     End Sub
 
@@ -387,8 +392,10 @@ Public Class Form22
         On Error GoTo L0
         '印刷
         PrintForm(Me)
+        Exit Sub
 
 L0:
+        MessageBox.Show(Err.Description)
 
     End Sub
 
