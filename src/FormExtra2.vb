@@ -386,13 +386,17 @@ Public Class FormExtra2
         ' Printing runs only when the dialog returns OK. The captured image is disposed on both
         ' paths.
         dlg.Document = pd
-        If dlg.ShowDialog() = DialogResult.OK Then
-            '印刷の実行
-            pd.Print()
-        End If
-
-        '後始末
-        memoryImage.Dispose()
+        Try
+            If dlg.ShowDialog() = DialogResult.OK Then
+                '印刷の実行
+                pd.Print()
+            End If
+        Finally
+            '後始末
+            memoryImage.Dispose()
+            pd.Dispose()
+            dlg.Dispose()
+        End Try
     End Sub
 
     'コントロールのスクリーンショットを撮る
@@ -451,10 +455,12 @@ Public Class FormExtra2
         ByVal dwRop As Integer) As Boolean
 
     Private Sub ButtonPO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPO.Click
-        ' Any error while capturing or printing is ignored, and the click simply ends.
+        ' Any error while capturing or printing ends the click with an error message.
         On Error GoTo L0
         PrintForm(Me)
+        Exit Sub
 L0:
+        MessageBox.Show(Err.Description)
     End Sub
 
 End Class
