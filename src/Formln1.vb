@@ -270,14 +270,19 @@ Public Class Formln1
         Dim dr As DialogResult
         Dim ppd As New PrintDialog
         ppd.Document = pd
-        dr = ppd.ShowDialog()
-        If dr = DialogResult.OK Then
-            ' Print raises PrintPage before returning, so memoryImage is still alive when it is
-            ' drawn.
-            pd.Print()
-        End If
-        'リソースを解放する
-        memoryImage.Dispose()
+        Try
+            dr = ppd.ShowDialog()
+            If dr = DialogResult.OK Then
+                ' Print raises PrintPage before returning, so memoryImage is still alive when it is
+                ' drawn.
+                pd.Print()
+            End If
+        Finally
+            'リソースを解放する
+            memoryImage.Dispose()
+            pd.Dispose()
+            ppd.Dispose()
+        End Try
     End Sub
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         NumericUpDown100.Value = 5
@@ -333,10 +338,12 @@ Public Class Formln1
     Private Const SRCCOPY As Integer = &HCC0020
 
     Private Sub ButtonPO_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonPO.Click
-        ' Any error while capturing or printing ends the handler without a message.
+        ' Any error while capturing or printing ends the handler with an error message.
         On Error GoTo L0
         PrintForm(Me)
+        Exit Sub
 L0:
+        MessageBox.Show(Err.Description)
     End Sub
 
 End Class
