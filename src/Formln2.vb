@@ -401,7 +401,7 @@ Partial Public Class Formln2
     End Sub
 
     ''' <summary>
-    ''' Any error during capture or printing ends the click without a message.
+    ''' Any error during capture or printing ends the click with an error message.
     ''' </summary>
     Private Sub ButtonPO_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonPO.Click
         'フォームのイメージを印刷する
@@ -410,6 +410,7 @@ Partial Public Class Formln2
         PrintForm(Me)
         Exit Sub
 L0:
+        MessageBox.Show(Err.Description)
 
     End Sub
 
