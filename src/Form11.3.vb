@@ -383,13 +383,13 @@ Partial Public Class Form11
     End Sub
 
     Private Sub Button4_Click_1(sender As Object, e As EventArgs) Handles Button4.Click
-        ' The relative path resolves against the working directory. Process.Start opens the file
-        ' with its registered viewer.
-        If Not (System.IO.File.Exists("BIT_manual.pdf")) Then
+        ' The manual is looked up in the program's folder. Process.Start opens the file with its
+        ' registered viewer.
+        If Not (System.IO.File.Exists(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf"))) Then
             MessageBox.Show("正しくインストールされてないか、または誤って削除された可能性があります", "ファイルが見つかりません")
             Return
         End If
-        System.Diagnostics.Process.Start("BIT_manual.pdf")
+        System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf"))
     End Sub
 
     Private Sub Button3_Click_1(sender As Object, e As EventArgs) Handles Button3.Click

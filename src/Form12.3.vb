@@ -410,15 +410,14 @@ Partial Public Class Form12
     Private Sub Button4_Click_1(sender As Object, e As EventArgs) Handles Button4.Click
 
 
-        ' The relative path resolves against the current working directory, not necessarily the
-        ' executable's folder.
-        If File.Exists("BIT_manual.pdf") = False Then
+        ' The manual is looked up in the executable's folder.
+        If File.Exists(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf")) = False Then
             MessageBox.Show("正しくインストールされてないか、または誤って削除された可能性があります", "ファイルが見つかりません")
 
             Return
         End If
         ' The PDF opens in whatever application the shell associates with it.
-        System.Diagnostics.Process.Start("BIT_manual.pdf")
+        System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf"))
 
 
     End Sub

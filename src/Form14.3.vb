@@ -408,9 +408,9 @@ Partial Public Class Form14
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
 
-        ' A relative path, resolved against the process's current working directory.
-        If File.Exists("BIT_manual.pdf") Then
-            System.Diagnostics.Process.Start("BIT_manual.pdf")
+        ' The manual is looked up in the program's folder.
+        If File.Exists(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf")) Then
+            System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf"))
         Else
             MessageBox.Show("正しくインストールされてないか、または誤って削除された可能性があります", "ファイルが見つかりません")
 

@@ -435,11 +435,11 @@ Partial Public Class Form17
     End Sub
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
-        ' The relative file name is resolved against the process's current directory.
-        If System.IO.File.Exists("BIT_manual.pdf") = False Then
+        ' The manual is looked up in the program's folder.
+        If System.IO.File.Exists(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf")) = False Then
             MessageBox.Show("正しくインストールされてないか、または誤って削除された可能性があります", "ファイルが見つかりません")
         Else
-            System.Diagnostics.Process.Start("BIT_manual.pdf")
+            System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf"))
         End If
     End Sub
 

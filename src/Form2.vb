@@ -332,8 +332,8 @@ Public Class Form2
 
     Private Sub Button4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Dim FilePath As String
-        FilePath = "BIT_manual.pdf"
-        ' The relative path resolves against the process's current directory.
+        FilePath = IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf")
+        ' The manual is looked up in the program's folder.
         If System.IO.File.Exists(FilePath) = False Then
             System.Windows.Forms.MessageBox.Show _
             ("正しくインストールされてないか、または誤って削除された可能性があります", _

@@ -20,16 +20,14 @@ Partial Public Class Form21
     End Sub
 
     Private Sub Button5_Click(sender As System.Object, e As System.EventArgs) Handles Button5.Click
-        ' The relative file name is resolved against the process's current working directory, not
-        ' the executable's folder. The manual is therefore found only when the working directory
-        ' holds it.
-        If System.IO.File.Exists("BIT_manual.pdf") = False Then
+        ' The manual is looked up in the executable's folder, whatever the working directory.
+        If System.IO.File.Exists(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf")) = False Then
             MessageBox.Show("正しくインストールされてないか、または誤って削除された可能性があります",
                             "ファイルが見つかりません")
         Else
             ' Starting a document path opens it in whatever program Windows associates with .pdf
             ' files. If no program is associated, this call fails.
-            System.Diagnostics.Process.Start("BIT_manual.pdf")
+            System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf"))
         End If
     End Sub
 

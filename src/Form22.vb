@@ -200,13 +200,13 @@ Public Class Form22
 #End Region
 #Region "説明書"
     Private Sub Button4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        ' The path is relative, so the lookup uses the current working directory.
-        If System.IO.File.Exists("BIT_manual.pdf") = False Then
+        ' The manual is looked up in the program's folder.
+        If System.IO.File.Exists(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf")) = False Then
             MessageBox.Show("正しくインストールされてないか、または誤って削除された可能性があります",
                 "ファイルが見つかりません")
             Return
         End If
-        System.Diagnostics.Process.Start("BIT_manual.pdf")
+        System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf"))
     End Sub
 
     Private Sub Button3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click

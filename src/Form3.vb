@@ -298,12 +298,12 @@ Public Class Form3
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        ' Relative path, resolved against the current working directory. Process.Start opens the
-        ' file with its associated viewer.
-        If System.IO.File.Exists("BIT_manual.pdf") = False Then
+        ' The manual is looked up in the program's folder. Process.Start opens the file with its
+        ' associated viewer.
+        If System.IO.File.Exists(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf")) = False Then
             MessageBox.Show("正しくインストールされてないか、または誤って削除された可能性があります", "ファイルが見つかりません")
         Else
-            System.Diagnostics.Process.Start("BIT_manual.pdf")
+            System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf"))
         End If
     End Sub
 

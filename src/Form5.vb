@@ -304,15 +304,15 @@ Partial Public Class Form5
         versionD.ShowDialog()
     End Sub
     ''' <summary>
-    ''' The PDF path is relative, so File.Exists and Process.Start both resolve it against the
-    ''' current working directory, not the executable's folder.
+    ''' File.Exists and Process.Start both look for the PDF in the executable's folder, whatever
+    ''' the current working directory.
     ''' </summary>
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         'manualの表示
-        If File.Exists("BIT_manual.pdf") = False Then
+        If File.Exists(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf")) = False Then
             MessageBox.Show("正しくインストールされてないか、または誤って削除された可能性があります", "ファイルが見つかりません")
         Else
-            System.Diagnostics.Process.Start("BIT_manual.pdf")
+            System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf"))
         End If
 
     End Sub

@@ -296,13 +296,12 @@ Partial Public Class Form6
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
 
-        ' The relative path is resolved against the process's current directory, not necessarily
-        ' the executable's folder.
-        If Not System.IO.File.Exists("BIT_manual.pdf") Then
+        ' The manual is looked up in the executable's folder.
+        If Not System.IO.File.Exists(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf")) Then
             MessageBox.Show("正しくインストールされてないか、または誤って削除された可能性があります", "ファイルが見つかりません")
             Exit Sub
         End If
-        System.Diagnostics.Process.Start("BIT_manual.pdf")
+        System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf"))
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click

@@ -389,13 +389,12 @@ Partial Public Class Form7
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
 
-        ' The relative path is resolved against the current working directory, not necessarily the
-        ' program folder.
-        If System.IO.File.Exists("BIT_manual.pdf") = False Then
+        ' The manual is looked up in the program folder.
+        If System.IO.File.Exists(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf")) = False Then
             MessageBox.Show("正しくインストールされてないか、または誤って削除された可能性があります", "ファイルが見つかりません")
             Exit Sub
         End If
-        System.Diagnostics.Process.Start("BIT_manual.pdf")
+        System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf"))
 
     End Sub
 

@@ -47,10 +47,10 @@ Partial Public Class Form9
 
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        ' The relative path resolves against the current working directory, not necessarily the
-        ' executable's folder. Process.Start opens the file with the program associated with .pdf.
-        If System.IO.File.Exists("BIT_manual.pdf") Then
-            System.Diagnostics.Process.Start("BIT_manual.pdf")
+        ' The manual is looked up in the executable's folder. Process.Start opens the file with
+        ' the program associated with .pdf.
+        If System.IO.File.Exists(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf")) Then
+            System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf"))
         Else
             MessageBox.Show("正しくインストールされてないか、または誤って削除された可能性があります", "ファイルが見つかりません")
         End If

@@ -178,11 +178,11 @@ Partial Public Class FormExtra1
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
 
-        ' A relative name is resolved against the current working directory.
-        If IO.File.Exists("BIT_manual.pdf") = False Then
+        ' The manual is looked up in the program's folder.
+        If IO.File.Exists(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf")) = False Then
             MessageBox.Show("正しくインストールされてないか、または誤って削除された可能性があります", "ファイルが見つかりません")
         Else
-            System.Diagnostics.Process.Start("BIT_manual.pdf")
+            System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf"))
         End If
 
     End Sub

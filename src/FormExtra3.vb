@@ -234,13 +234,13 @@ Public Class FormExtra3
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        ' A relative path, resolved against the current working directory.
-        If Not System.IO.File.Exists("BIT_manual.pdf") Then
+        ' The manual is looked up in the program's folder.
+        If Not System.IO.File.Exists(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf")) Then
             MessageBox.Show( _
                         "正しくインストールされてないか、または誤って削除された可能性があります", _
                         "ファイルが見つかりません")
         Else
-            System.Diagnostics.Process.Start("BIT_manual.pdf")
+            System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf"))
         End If
 
     End Sub

@@ -213,13 +213,13 @@ Partial Public Class Formln2
     Private Sub Button4_Click(ByVal sender As System.Object, _
     ByVal e As System.EventArgs) Handles Button4.Click
 
-        ' The relative path is resolved against the current working directory.
-        If System.IO.File.Exists("BIT_manual.pdf") = False Then
+        ' The manual is looked up in the program's folder.
+        If System.IO.File.Exists(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf")) = False Then
             MessageBox.Show("正しくインストールされてないか、または誤って削除された可能性があります", "ファイルが見つかりません")
             Return
         Else
             ' Process.Start opens the file with whatever application is associated with it.
-            System.Diagnostics.Process.Start("BIT_manual.pdf")
+            System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf"))
         End If
 
     End Sub
