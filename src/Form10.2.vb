@@ -483,6 +483,8 @@ Partial Public Class Form10
         ' Print runs synchronously, so every PrintPage call has used the image before it is
         ' disposed here.
         memoryImage.Dispose()
+        pd.Dispose()
+        PrintDialog1.Dispose()
     End Sub
 
     '指定されたコントロールのイメージを作成する

@@ -20,6 +20,8 @@ Partial Public Class Form14
             End If
         Finally
             memoryImage.Dispose()
+            pd.Dispose()
+            ppd.Dispose()
         End Try
 
         ' Print raises PrintPage before returning, so the bitmap is disposed only after use,

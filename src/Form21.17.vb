@@ -59,6 +59,8 @@ Partial Public Class Form21
             ' Print runs synchronously, so every PrintPage call has finished by this point. The
             ' snapshot is disposed whether the user printed or cancelled.
             memoryImage.Dispose()
+            pd.Dispose()
+            dlg.Dispose()
         End Try
     End Sub
 

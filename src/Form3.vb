@@ -424,6 +424,8 @@ Public Class Form3
         ' memoryImage is read by PrintDocument1_PrintPage, so it must stay alive until Print
         ' returns. On cancel it is simply disposed.
         memoryImage.Dispose()
+        pd.Dispose()
+        dlg.Dispose()
     End Sub
 
     Private Sub switch_Click(sender As Object, e As EventArgs) Handles switch.Click

@@ -193,6 +193,8 @@ Partial Public Class Form8
             ' Print runs the PrintPage handler before it returns, so the bitmap is still in use until
             ' this point. It is disposed whether or not the user chose OK.
             memoryImage.Dispose()
+            pd.Dispose()
+            pdi.Dispose()
         End Try
     End Sub
     Public Function CaptureControl(ByVal ctrl As System.Windows.Forms.Control) As Bitmap

@@ -342,6 +342,8 @@ Partial Public Class FormExtra1
         ' PrintPage reads this bitmap, so it is released only after printing has finished or been
         ' cancelled.
         memoryImage.Dispose()
+        pd.Dispose()
+        dlg.Dispose()
 
     End Sub
     Public Function CaptureControl(ByVal ctrl As Control) As Bitmap

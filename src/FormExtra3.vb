@@ -386,6 +386,8 @@ Public Class FormExtra3
 
         'リソースを解放する
         memoryImage.Dispose()
+        pd.Dispose()
+        pdlg.Dispose()
     End Sub
 
 
