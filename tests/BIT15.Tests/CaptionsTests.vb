@@ -34,7 +34,8 @@ Public Class CaptionsTests
     End Sub
 
     ' Form10 and Form11: the scale's tick label Label42 (Form10's "100") and the origin's "0"
-    ' (Label44) stay shown in English and after the switch back to Japanese.
+    ' (Label44) stay shown in English and after the switch back to Japanese. Form11's Japanese
+    ' subscript Label144 shows only in Japanese, and Label3 gets its Japanese font back.
     <Fact>
     Sub Form10Form11AxisLabelsShowInBothLanguages()
         UI.Run(Sub()
@@ -51,10 +52,14 @@ Public Class CaptionsTests
                    Dim f11 = Module1.F11
                    UI.Show(f11)
                    UI.Pump()
+                   Dim label3Size = f11.Label3.Font.Size
                    f11.switch.PerformClick()
                    Assert.True(f11.Label44.Visible)
+                   Assert.False(f11.Label144.Visible)
                    f11.switch.PerformClick()
                    Assert.True(f11.Label44.Visible)
+                   Assert.True(f11.Label144.Visible)
+                   Assert.Equal(label3Size, f11.Label3.Font.Size)
                    f11.Hide()
                End Sub)
     End Sub

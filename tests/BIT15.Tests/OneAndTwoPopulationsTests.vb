@@ -4,7 +4,8 @@
 ''' </summary>
 Public Class OneAndTwoPopulationsTests
     ' Form1, no prior: the posterior is N(x̄, σ²/n). σ² = 100, n = 4 gives 100/4 = 25, and the 95%
-    ' half-width is 1.96·√25 = 9.8.
+    ' half-width is 1.96·√25 = 9.8. With n = 3 it is 1.96·√(100/3) = 11.3161 to four places, also
+    ' after a range bar moves.
     <Fact>
     Sub Form1PosteriorVarianceAndHalfWidth()
         UI.Run(Sub()
@@ -16,6 +17,10 @@ Public Class OneAndTwoPopulationsTests
                    UI.Pump()
                    Assert.Equal(25.0, CDbl(f.LabelJigobunsan.Text), 4)
                    Assert.Equal(9.8, CDbl(f.LabelKakushin2.Text), 4)
+                   f.NumericUpDown2.Value = 3
+                   f.TrackBarJogen.Value = 200
+                   UI.Pump()
+                   Assert.Equal("11.3161", f.LabelKakushin2.Text)
                    f.Button5.PerformClick()
                    f.Hide()
                End Sub)
