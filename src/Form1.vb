@@ -392,7 +392,7 @@ Public Class Form1
     ''' Wired to TrackBarJogen.ValueChanged, while the handler named after Jogen takes
     ''' TrackBarKagen. Both handlers move both markers, so either bar updates the whole range.
     ''' </summary>
-    Private Sub TrackBarKagen_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrackBarJogen.ValueChanged
+    Private Sub TrackBarJogen_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrackBarJogen.ValueChanged
         ' Refresh runs first because the paint handler updates postbunsan, postheikin and
         ' LabelJigoheikin, which are read below.
         Me.Refresh()
@@ -440,7 +440,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub TrackBarJogen_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrackBarKagen.ValueChanged
+    Private Sub TrackBarKagen_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrackBarKagen.ValueChanged
         Me.Refresh()
         PanelJogen.Location = New System.Drawing.Point(450 + (TrackBarJogen.Value * 2), 50)
         PanelKagen.Location = New System.Drawing.Point(450 + (TrackBarKagen.Value * 2), 50)

@@ -445,14 +445,14 @@ Partial Public Class Form14
     ''' Both this handler and the next move both range markers, so either handler serves either
     ''' trackbar. Marker x = position*2 + 450 matches the curve pixel x.
     ''' </summary>
-    Private Sub TrackBarKagen_ValueChanged(sender As Object, e As EventArgs) Handles TrackBarJogen.ValueChanged
+    Private Sub TrackBarJogen_ValueChanged(sender As Object, e As EventArgs) Handles TrackBarJogen.ValueChanged
 
         Refresh()
         PanelKagen.Location = New Point(TrackBarKagen.Value * 2 + 450, 50)
         PanelJogen.Location = New Point(TrackBarJogen.Value * 2 + 450, 50)
     End Sub
 
-    Private Sub TrackBarJogen_ValueChanged(sender As Object, e As EventArgs) Handles TrackBarKagen.ValueChanged
+    Private Sub TrackBarKagen_ValueChanged(sender As Object, e As EventArgs) Handles TrackBarKagen.ValueChanged
         Refresh()
         PanelJogen.Location = New Point(TrackBarJogen.Value * 2 + 450, 50)
         PanelKagen.Location = New Point(TrackBarKagen.Value * 2 + 450, 50)

@@ -460,10 +460,10 @@ Partial Public Class Form17
     End Sub
 
     ''' <summary>
-    ''' Despite its name, this runs when TrackBarJogen changes. Refresh reruns Paint, which redraws
+    ''' Runs when TrackBarJogen changes. Refresh reruns Paint, which redraws
     ''' everything from the current control values.
     ''' </summary>
-    Private Sub TrackBarKagen_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBarJogen.ValueChanged
+    Private Sub TrackBarJogen_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBarJogen.ValueChanged
         Refresh()
 
         ' 450 + 2 * position is the pixel column of that grid index, so each panel sits on the
@@ -472,7 +472,7 @@ Partial Public Class Form17
         PanelJogen.Location = New Point(450 + TrackBarJogen.Value * 2, 50)
     End Sub
 
-    Private Sub TrackBarJogen_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBarKagen.ValueChanged
+    Private Sub TrackBarKagen_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBarKagen.ValueChanged
         Refresh()
 
         PanelJogen.Location = New Point(450 + TrackBarJogen.Value * 2, 50)

@@ -46,7 +46,7 @@ Partial Public Class Form21
 
     End Sub
 
-    Private Sub TrackBarKagen_ValueChanged(sender As System.Object, e As System.EventArgs) Handles TrackBarJogen.ValueChanged
+    Private Sub TrackBarJogen_ValueChanged(sender As System.Object, e As System.EventArgs) Handles TrackBarJogen.ValueChanged
         Refresh()
         ' Both handlers reposition both markers, so it does not matter which slider's ValueChanged
         ' arrives in which handler. Each slider step moves its marker 2 pixels from x = 450, for
@@ -54,7 +54,7 @@ Partial Public Class Form21
         PanelKagen.Location = New Point(450 + TrackBarKagen.Value * 2, 50)
         PanelJogen.Location = New Point(450 + TrackBarJogen.Value * 2, 50)
     End Sub
-    Private Sub TrackBarJogen_ValueChanged(sender As Object, e As EventArgs) Handles TrackBarKagen.ValueChanged
+    Private Sub TrackBarKagen_ValueChanged(sender As Object, e As EventArgs) Handles TrackBarKagen.ValueChanged
         Refresh()
         ' The marker for the slider that did not move is placed again too, because the Scroll
         ' handlers may have just changed that slider's value.

@@ -330,18 +330,17 @@ Public Class Form3
     End Sub
 
     ''' <summary>
-    ''' Wired to TrackBarJogen despite its name, while TrackBarJogen_ValueChanged is wired to
-    ''' TrackBarKagen. Both place both markers, so the crossed wiring has no effect. Marker x = 450
+    ''' Both this handler and TrackBarKagen_ValueChanged place both markers. Marker x = 450
     ''' + 2·value, the same pixel as curve point i = value.
     ''' </summary>
-    Private Sub TrackBarKagen_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles TrackBarJogen.ValueChanged
+    Private Sub TrackBarJogen_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles TrackBarJogen.ValueChanged
         Me.Refresh()
         PanelKagen.Location = New Point(450 + TrackBarKagen.Value * 2, 50)
         PanelJogen.Location = New Point(450 + TrackBarJogen.Value * 2, 50)
     End Sub
 
 
-    Private Sub TrackBarJogen_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles TrackBarKagen.ValueChanged
+    Private Sub TrackBarKagen_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles TrackBarKagen.ValueChanged
         Me.Refresh()
         PanelJogen.Location = New Point(450 + TrackBarJogen.Value * 2, 50)
         PanelKagen.Location = New Point(450 + TrackBarKagen.Value * 2, 50)

@@ -338,13 +338,13 @@ Partial Public Class Form5
     ''' Runs on TrackBarJogen changes. Both markers are moved either way, at x = 450 + 2*value, the
     ''' same mapping as the curve grid.
     ''' </summary>
-    Private Sub TrackBarKagen_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBarJogen.ValueChanged
+    Private Sub TrackBarJogen_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBarJogen.ValueChanged
         Me.Refresh()
         PanelKagen.Location = New Point(450 + TrackBarKagen.Value * 2, 50)
         PanelJogen.Location = New Point(450 + TrackBarJogen.Value * 2, 50)
     End Sub
 
-    Private Sub TrackBarJogen_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBarKagen.ValueChanged
+    Private Sub TrackBarKagen_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBarKagen.ValueChanged
         Me.Refresh()
         PanelJogen.Location = New Point(450 + TrackBarJogen.Value * 2, 50)
         PanelKagen.Location = New Point(450 + TrackBarKagen.Value * 2, 50)

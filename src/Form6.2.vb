@@ -326,13 +326,13 @@ Partial Public Class Form6
 
     End Sub
 
-    Private Sub TrackBarKagen_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBarJogen.ValueChanged
+    Private Sub TrackBarJogen_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBarJogen.ValueChanged
         Me.Refresh()
         ' A panel's x = 450 + 2 * index, which is the same pixel as X(index) on the curve.
         PanelKagen.Location = New Point(450 + TrackBarKagen.Value * 2, 50)
         PanelJogen.Location = New Point(450 + TrackBarJogen.Value * 2, 50)
     End Sub
-    Private Sub TrackBarJogen_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBarKagen.ValueChanged
+    Private Sub TrackBarKagen_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBarKagen.ValueChanged
         Me.Refresh()
         PanelJogen.Location = New Point(450 + TrackBarJogen.Value * 2, 50)
         PanelKagen.Location = New Point(450 + TrackBarKagen.Value * 2, 50)

@@ -424,17 +424,16 @@ Partial Public Class Form7
     End Sub
 
     ''' <summary>
-    ''' This handles TrackBarJogen despite its name. Both handlers reposition both markers, so
-    ''' either event gives the same layout.
+    ''' Both handlers reposition both markers, so either event gives the same layout.
     ''' </summary>
-    Private Sub TrackBarKagen_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBarJogen.ValueChanged
+    Private Sub TrackBarJogen_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBarJogen.ValueChanged
         Me.Refresh()
         PanelKagen.Location = New Point(450 + (TrackBarKagen.Value * 2), 50)
         PanelJogen.Location = New Point(450 + (TrackBarJogen.Value * 2), 50)
 
     End Sub
 
-    Private Sub TrackBarJogen_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBarKagen.ValueChanged
+    Private Sub TrackBarKagen_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBarKagen.ValueChanged
         Me.Refresh()
         PanelJogen.Location = New Point(450 + (TrackBarJogen.Value * 2), 50)
         PanelKagen.Location = New Point(450 + (TrackBarKagen.Value * 2), 50)

@@ -69,10 +69,10 @@ Partial Public Class Form9
         MsgBox("グラフ曲線の縦軸方向は適当な縮尺を用い高さを一定以内に表示しております。" + vbCr + "計算結果は桁を丸めておりますので実際の数値と少し異なることがあります。" + vbCr + "確率は確率密度関数の積分にニュートン・コーツ法を用いて算出しておりますので、グラフ曲線の形によっては実際の値と大きく異なる場合があります。" + vbCr + "本ソフトの操作時に画面がちらつくことがあります。健康のため、ちらつきを見つめることや長時間連続してコンピュータを操作することはやめましょう。", MsgBoxStyle.Exclamation)
     End Sub
     '両側検定法のパネル位置
-    Private Sub TrackBarKagen_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBarJogen.ValueChanged
+    Private Sub TrackBarJogen_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBarJogen.ValueChanged
 
-        ' Wired to TrackBarJogen despite its name, and the next handler to TrackBarKagen. Each one
-        ' moves both panels, so either event keeps both markers in place.
+        ' This handler and the next, for TrackBarKagen, each move both panels, so either event
+        ' keeps both markers in place.
         Me.Refresh()
 
         ' The panel's x is 500 plus twice the slider value; for example 40 gives 580. y stays at
@@ -82,7 +82,7 @@ Partial Public Class Form9
         Me.PanelJogen.Location = New System.Drawing.Point(500 + (TrackBarJogen.Value * 2), 30)
     End Sub
 
-    Private Sub TrackBarJogen_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBarKagen.ValueChanged
+    Private Sub TrackBarKagen_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBarKagen.ValueChanged
         Me.Refresh()
 
         Me.PanelJogen.Location = New System.Drawing.Point(500 + (TrackBarJogen.Value * 2), 30)

@@ -196,7 +196,7 @@ Partial Public Class FormExtra1
     ''' Runs when the upper-bound slider changes. Both panels are moved whichever slider changed, so
     ''' each panel sits at x = 450 + 2 × its slider value, e.g. 250 gives x = 950.
     ''' </summary>
-    Private Sub TrackBarKagen_ValueChanged(sender As Object, e As EventArgs) Handles TrackBarJogen.ValueChanged
+    Private Sub TrackBarJogen_ValueChanged(sender As Object, e As EventArgs) Handles TrackBarJogen.ValueChanged
         '便宜上2つのTrackBarValueChanged後に行う処理を記してます
 
         Me.Refresh()
@@ -210,7 +210,7 @@ Partial Public Class FormExtra1
     ''' Runs when the lower-bound slider changes and mirrors the handler above, so both panels stay
     ''' in step.
     ''' </summary>
-    Private Sub TrackBarJogen_ValueChanged(sender As Object, e As EventArgs) Handles TrackBarKagen.ValueChanged
+    Private Sub TrackBarKagen_ValueChanged(sender As Object, e As EventArgs) Handles TrackBarKagen.ValueChanged
         '便宜上2つのTrackBarValueChanged後に行う処理を記してます
 
         Me.Refresh()

@@ -278,13 +278,13 @@ Public Class FormExtra2
     ''' Both value handlers move both markers so they stay in step whichever bar fires. Pixel
     ''' 450+value is the curve's x for that value.
     ''' </summary>
-    Private Sub TrackBarKagen_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrackBarJogen.ValueChanged
+    Private Sub TrackBarJogen_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrackBarJogen.ValueChanged
         Me.Refresh()
         PanelKagen.Location = New Point(450 + TrackBarKagen.Value, 50)
         PanelJogen.Location = New Point(450 + TrackBarJogen.Value, 50)
     End Sub
 
-    Private Sub TrackBarJogen_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrackBarKagen.ValueChanged
+    Private Sub TrackBarKagen_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrackBarKagen.ValueChanged
         Me.Refresh()
         PanelJogen.Location = New Point(450 + TrackBarJogen.Value, 50)
         PanelKagen.Location = New Point(450 + TrackBarKagen.Value, 50)

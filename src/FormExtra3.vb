@@ -255,16 +255,16 @@ Public Class FormExtra3
     End Sub
 
     ''' <summary>
-    ''' Wired to TrackBarJogen despite its name. It moves both markers to x = 450 + value so they
+    ''' It moves both markers to x = 450 + value so they
     ''' line up with the plotted log odds.
     ''' </summary>
-    Private Sub TrackBarKagen_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrackBarJogen.ValueChanged
+    Private Sub TrackBarJogen_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrackBarJogen.ValueChanged
         Refresh()
         PanelKagen.Location = New Point(450 + TrackBarKagen.Value, 50)
         PanelJogen.Location = New Point(450 + TrackBarJogen.Value, 50)
     End Sub
 
-    Private Sub TrackBarJogen_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrackBarKagen.ValueChanged
+    Private Sub TrackBarKagen_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrackBarKagen.ValueChanged
         Refresh()
 
         PanelJogen.Location = New Point(450 + TrackBarJogen.Value, 50)

@@ -201,16 +201,15 @@ Public Class Formln1
     End Sub
 
     ''' <summary>
-    ''' Each handler is wired to the other bar's event. Both move both markers, so the result is the
-    ''' same either way.
+    ''' Both handlers move both markers, so the result is the same either way.
     ''' </summary>
-    Private Sub TrackBarKagen_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBarJogen.ValueChanged
+    Private Sub TrackBarJogen_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBarJogen.ValueChanged
         Me.Refresh()
         PanelKagen.Location = New Point(450 + TrackBarKagen.Value * 1, 50)
         PanelJogen.Location = New Point(450 + TrackBarJogen.Value * 1, 50)
     End Sub
 
-    Private Sub TrackBarJogen_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBarKagen.ValueChanged
+    Private Sub TrackBarKagen_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBarKagen.ValueChanged
         Me.Refresh()
         PanelJogen.Location = New Point(450 + TrackBarJogen.Value * 1, 50)
         PanelKagen.Location = New Point(450 + TrackBarKagen.Value * 1, 50)

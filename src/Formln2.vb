@@ -249,14 +249,14 @@ Partial Public Class Formln2
     ''' The method name and its Handles clause refer to different bars. Both handlers do the same
     ''' work, so a change in either bar moves both markers.
     ''' </summary>
-    Private Sub TrackBarKagen_ValueChanged(ByVal sender As Object, _
+    Private Sub TrackBarJogen_ValueChanged(ByVal sender As Object, _
     ByVal e As System.EventArgs) Handles TrackBarJogen.ValueChanged
         Me.Refresh()
         PanelKagen.Location = New System.Drawing.Point(450 + TrackBarKagen.Value * 1, 50)
         PanelJogen.Location = New System.Drawing.Point(450 + TrackBarJogen.Value * 1, 50)
     End Sub
 
-    Private Sub TrackBarJogen_ValueChanged(ByVal sender As Object, _
+    Private Sub TrackBarKagen_ValueChanged(ByVal sender As Object, _
     ByVal e As System.EventArgs) Handles TrackBarKagen.ValueChanged
         Me.Refresh()
         PanelJogen.Location = New System.Drawing.Point(450 + TrackBarJogen.Value * 1, 50)
