@@ -33,11 +33,11 @@ Public Class Form1
     ''' <summary>
     ''' KeyPreview lets the form's KeyPress handler see keys typed while a control has focus.
     ''' </summary>
-    Private Sub Sagyo_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.KeyPreview = True
     End Sub
 
-    Private Sub Sagyo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
+    Private Sub Form1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
         q = q & e.KeyChar
         If q.Length >= 5 Then
             q = q
@@ -264,7 +264,7 @@ Public Class Form1
     End Sub
 
 
-    Private Sub Sagyo_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+    Private Sub Form1_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click

@@ -6,7 +6,7 @@ Partial Public Class Form10
     'sciはスクロールバーの値、scは表示する分布の幅が何個分かを表す数値
 #End Region
 #Region "Form10_Load"
-    Private Sub Sagyo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form10_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Lets the form see key presses before the focused control does.
         Me.KeyPreview = True
 
@@ -14,7 +14,7 @@ Partial Public Class Form10
     End Sub
 #End Region
 #Region "Form10_KeyPress"
-    Private Sub Sagyo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
+    Private Sub Form10_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         s = s & e.KeyChar
         If s.Length >= 5 Then s = s
 
@@ -274,7 +274,7 @@ Partial Public Class Form10
 #End Region
 
 #Region "追加"
-    Private Sub Sagyo_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+    Private Sub Form10_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
 
     End Sub
 

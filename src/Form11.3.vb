@@ -55,14 +55,14 @@ Partial Public Class Form11
     Friend WithEvents maebunsanBar3 As TrackBar
     Friend WithEvents Labelmaeheihouwa2 As Label
 
-    Private Sub Sagyo_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Form11_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' KeyPreview lets the form's KeyPress handler see keys typed while a child control has
         ' focus.
         Me.KeyPreview = True
     End Sub
 
     Dim v As String
-    Private Sub Sagyo_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
+    Private Sub Form11_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
         v = v & e.KeyChar
         If Len(v) >= 5 Then
             v = v
@@ -378,7 +378,7 @@ Partial Public Class Form11
         LabelJogen.Text = TrackBarJogen.Value * sc
     End Sub
 
-    Private Sub Sagyo_Closing(sender As Object, e As CancelEventArgs) Handles Me.Closing
+    Private Sub Form11_Closing(sender As Object, e As CancelEventArgs) Handles Me.Closing
 
     End Sub
 

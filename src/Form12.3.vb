@@ -12,13 +12,13 @@ Partial Public Class Form12
     Private 実線限界 As Double = 0.5
     Private confir As Integer = 0
 
-    Private Sub Sagyo_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form12_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         KeyPreview = True
 
 
     End Sub
 
-    Private Sub Sagyo_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
+    Private Sub Form12_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
 
         x = x & e.KeyChar
         If x.Length >= (5) Then
@@ -403,7 +403,7 @@ Partial Public Class Form12
         Label203.Text = TrackBarJogen.Value * sc
     End Sub
 
-    Private Sub Sagyo_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+    Private Sub Form12_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
 
     End Sub
 

@@ -40,13 +40,13 @@ Partial Public Class Form13
 		' InitializeComponent() 呼び出しの後で初期化を追加します。
 	End Sub
 
-	Private Sub Sagyo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+	Private Sub Form13_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 		KeyPreview = True
 	End Sub
 
     Dim ab As String
     Dim y As String
-    Private Sub Sagyo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
+    Private Sub Form13_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
         ab = ab & e.KeyChar
         If ab.Length >= 5 Then
             ab = ab
@@ -147,7 +147,7 @@ Partial Public Class Form13
 		Refresh()
 	End Sub
 
-	Private Sub Sagyo_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+	Private Sub Form13_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
 	End Sub
 
 	Private Sub Button4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click

@@ -3,7 +3,7 @@ Imports System.IO
 Partial Public Class Form14
     Inherits System.Windows.Forms.Form
 
-    Private Sub Sagyo_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Form14_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     End Sub
 
@@ -402,7 +402,7 @@ Partial Public Class Form14
         Refresh()
 
     End Sub
-    Private Sub Sagyo_Closing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+    Private Sub Form14_Closing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         Refresh()
     End Sub
 

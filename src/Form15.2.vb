@@ -1,7 +1,7 @@
 Partial Public Class Form15
     Inherits System.Windows.Forms.Form
 
-    Private Sub Sagyo_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Form15_Load(sender As Object, e As EventArgs) Handles MyBase.Load
     End Sub
 
     Private Sub 分散推測_Paint(sender As Object, e As PaintEventArgs) Handles Me.Paint
@@ -418,7 +418,7 @@ Partial Public Class Form15
         Label203.Text = TrackBarJogen.Value * sc
     End Sub
 
-    Private Sub Sagyo_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+    Private Sub Form15_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
 
     End Sub
 

@@ -15,7 +15,7 @@ Partial Public Class Form17
     Private hhoWa1x As Double, hhoWa1y As Double, hhoWa2x As Double, hhoWa2y As Double
     Private n As Double, nn As Double
 
-    Private Sub Sagyo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form17_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 
@@ -430,7 +430,7 @@ Partial Public Class Form17
         Me.Refresh()
     End Sub
 
-    Private Sub Sagyo_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+    Private Sub Form17_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         Me.Refresh()
     End Sub
 

@@ -35,11 +35,11 @@ Public Class Form2
     Dim daii As Integer
     Friend WithEvents LabelDOF As Label
 
-    Private Sub Sagyo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         KeyPreview = True
     End Sub
 
-    Private Sub Sagyo_KeyPress(ByVal sender As Object, _
+    Private Sub Form2_KeyPress(ByVal sender As Object, _
                   ByVal e As System.Windows.Forms.KeyPressEventArgs) _
          Handles Me.KeyPress
         Static keydown As String
@@ -326,7 +326,7 @@ Public Class Form2
         Label203.Text = TrackBarJogen.Value * sc
     End Sub
 
-    Private Sub Sagyo_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+    Private Sub Form2_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
     End Sub
 
 

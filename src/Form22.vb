@@ -20,7 +20,7 @@ Public Class Form22
     ''' </summary>
     Dim gmA() As Double = {1, 1.772453851, 1, 0.886226925, 1, 1.329340388, 2, 3.32335097, 6, 11.63172839, 24, 52.34277778, 120, 287.8852778, 720, 1871.254305, 5040, 14034.40729, 40320, 119292.462, 362880, 1133278.389, 3628800, 11899423.08, 39916800, 136843365.4, 479001600, 1710542068, 6227020800, 23092317917, 87178291200}
 #Region "Form_Load"
-    Private Sub Sagyo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form22_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 #End Region
@@ -194,8 +194,8 @@ Public Class Form22
         Label201.Text = TrackBarJogen.Value * sc
     End Sub
 #End Region
-#Region "Sagyo_Closing"
-    Private Sub Sagyo_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+#Region "Form22_Closing"
+    Private Sub Form22_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
     End Sub
 #End Region
 #Region "説明書"

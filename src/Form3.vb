@@ -51,10 +51,10 @@ Public Class Form3
         InitializeComponent()
     End Sub
 
-    Private Sub Sagyo_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form3_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.KeyPreview = True
     End Sub
-    Private Sub Sagyo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
+    Private Sub Form3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
         Static keyBuffer As String
         keyBuffer = keyBuffer + e.KeyChar
         If keyBuffer.Length >= 5 Then
@@ -292,7 +292,7 @@ Public Class Form3
         If NumericUpDown1.Value + NumericUpDown3.Value > 31 Then NumericUpDown3.Value = 31 - NumericUpDown1.Value
     End Sub
 
-    Private Sub Sagyo_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+    Private Sub Form3_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         Me.Refresh()
         If NumericUpDown1.Value + NumericUpDown3.Value > 31 Then NumericUpDown3.Value = 31 - NumericUpDown1.Value
     End Sub

@@ -70,17 +70,17 @@ Public Class Form4
         ByVal hdcSrc As IntPtr, ByVal nXSrc As Integer, _
         ByVal nYSrc As Integer, ByVal dwRop As Integer) As Boolean
 
-#Region "Sagyo_Load"
-    Private Sub Sagyo_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+#Region "Form4_Load"
+    Private Sub Form4_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'FormのKeyPressイベントを捕捉する
         Me.KeyPreview = True
     End Sub
 #End Region
 
-#Region "Sagyo_KeyPress"
+#Region "Form4_KeyPress"
     Dim ag As String
     Dim ah As String
-    Private Sub Sagyo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
+    Private Sub Form4_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
         ah = ah + e.KeyChar
         If ah.Length >= 5 Then
             ah = ah
@@ -453,7 +453,7 @@ Public Class Form4
         Label203.Text = TrackBarJogen.Value * sc
     End Sub
 
-    Private Sub Sagyo_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+    Private Sub Form4_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
     End Sub
 
     Private Sub Button4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click

@@ -32,12 +32,12 @@ Partial Public Class Form5
 
     End Sub
 
-    Private Sub Sagyo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form5_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Lets the form's KeyPress handler see keys typed while a child control has focus.
         KeyPreview = True
     End Sub
-    Private Sub Sagyo_KeyPress( _
+    Private Sub Form5_KeyPress( _
     ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) _
     Handles MyBase.KeyPress
         aj = aj & e.KeyChar
@@ -292,7 +292,7 @@ Partial Public Class Form5
         Label17.Text = maebunsanBar.Value
         Me.Refresh()
     End Sub
-    Private Sub Sagyo_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+    Private Sub Form5_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
 
     End Sub
 

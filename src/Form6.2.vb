@@ -6,11 +6,11 @@ Partial Public Class Form6
     ''' <summary>
     ''' KeyPreview lets the form's KeyPress handler see keys typed while a child control has focus.
     ''' </summary>
-    Private Sub Sagyo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form6_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.KeyPreview = True
     End Sub
 
-    Private Sub Sagyo_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
+    Private Sub Form6_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
         Static al As String
         al &= e.KeyChar
         If al.Length >= 5 Then
@@ -289,7 +289,7 @@ Partial Public Class Form6
         Me.Refresh()
     End Sub
 
-    Private Sub Sagyo_Closing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+    Private Sub Form6_Closing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         Me.Refresh()
     End Sub
 

@@ -7,12 +7,12 @@ Partial Public Class Form7
     ''' <summary>
     ''' Lets the form see key presses before the focused control does.
     ''' </summary>
-    Private Sub Sagyo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form7_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.KeyPreview = True
 
     End Sub
     Private an As String
-    Private Sub Sagyo_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
+    Private Sub Form7_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
 
         an += e.KeyChar
         If an.Length >= 5 Then
@@ -381,7 +381,7 @@ Partial Public Class Form7
 
     End Sub
 
-    Private Sub Sagyo_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+    Private Sub Form7_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
 
         Me.Refresh()
 

@@ -67,12 +67,12 @@ Partial Public Class Form8
 
     'Windows フォーム デザイナーで必要です。
 
-    Private Sub Sagyo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form8_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'FormのKeyPressイベントを捕捉する
         Me.KeyPreview = True
     End Sub
 
-    Private Sub Sagyo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
+    Private Sub Form8_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         Static keydown As String
         keydown = keydown & e.KeyChar
         If keydown.Length >= 5 Then keydown = keydown

@@ -3,12 +3,12 @@ Partial Public Class Form9
 
     Dim ar As String
 
-    Private Sub Sagyo_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Form9_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Lets the form receive key presses even while a child control has focus.
         Me.KeyPreview = True
     End Sub
 
-    Private Sub Sagyo_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
+    Private Sub Form9_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
         ar = ar & e.KeyChar
         If ar.Length >= 5 Then
             ar = ar.Substring(ar.Length - 5)

@@ -41,7 +41,7 @@ Partial Public Class Form9
         Me.Refresh()
     End Sub
 
-    Private Sub Sagyo_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+    Private Sub Form9_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         Me.Refresh()
     End Sub
 

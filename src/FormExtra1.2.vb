@@ -4,12 +4,12 @@ Partial Public Class FormExtra1
 #Region "メインフォーム終端"
 
     Private au As String
-    Private Sub Sagyo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormExtra1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Lets the form get KeyPress before the focused control, so typing anywhere is recorded.
         Me.KeyPreview = True
     End Sub
 
-    Private Sub Sagyo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
+    Private Sub FormExtra1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         '彩蛋菜单
         au = au & e.KeyChar
         If au.Length >= 5 Then

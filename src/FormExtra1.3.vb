@@ -160,7 +160,7 @@ Partial Public Class FormExtra1
         Me.Refresh()
     End Sub
 
-    Private Sub Sagyo_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+    Private Sub FormExtra1_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
 
 
     End Sub

@@ -31,7 +31,7 @@ Public Class FormExtra2
     Dim b01 As Double
     Dim a02 As Double
     Dim b02 As Double
-    Private Sub Sagyo_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormExtra2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
     End Sub
@@ -233,7 +233,7 @@ Public Class FormExtra2
         ddd = (2 * System.Math.PI) ^ 0.5 * Math.Exp(-g - z) * (z + g) ^ (z + g)
     End Sub
 
-    Private Sub Sagyo_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+    Private Sub FormExtra2_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
 
     End Sub
 

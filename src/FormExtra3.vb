@@ -17,7 +17,7 @@ Public Class FormExtra3
     Dim a1, b1, a2, b2 As Double
     Dim a01, b01, a02, b02 As Double
 
-    Private Sub Sagyo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormExtra3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
     ''' <summary>
@@ -221,7 +221,7 @@ Public Class FormExtra3
 
 
     End Sub
-    Private Sub Sagyo_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+    Private Sub FormExtra3_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
 
     End Sub
 

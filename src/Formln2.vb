@@ -195,7 +195,7 @@ Partial Public Class Formln2
         g2.Dispose()
     End Sub
 
-    Private Sub Sagyo_Closing(ByVal sender As Object, ByVal e As _
+    Private Sub Formln2_Closing(ByVal sender As Object, ByVal e As _
     System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
 
     End Sub
