@@ -47,7 +47,7 @@ Partial Public Class Form17
 
     Friend WithEvents LabelDOF As System.Windows.Forms.Label
 
-    Dim count As Integer = 1 'スタートボタンとストップボタンのカウント．
+    Dim count As Integer = 1 '日本語・英語切り替え用変数
 
     Public Sub New()
         InitializeComponent()
