@@ -4,12 +4,12 @@ Partial Class Form12
     Friend WithEvents Labelnyu13 As System.Windows.Forms.Label
     Friend WithEvents Labelnyu12 As System.Windows.Forms.Label
     Friend WithEvents Labelnyu11 As System.Windows.Forms.Label
-    Friend WithEvents LabelLalala1 As System.Windows.Forms.Label
+    Friend WithEvents Labelbunsan1 As System.Windows.Forms.Label
     Friend WithEvents LabelLelele2 As System.Windows.Forms.Label
     Friend WithEvents LabelLelele1 As System.Windows.Forms.Label
     Friend WithEvents LabelLelele3 As System.Windows.Forms.Label
-    Friend WithEvents LabelLalala3 As System.Windows.Forms.Label
-    Friend WithEvents LabelLalala2 As System.Windows.Forms.Label
+    Friend WithEvents Labelbunsan3 As System.Windows.Forms.Label
+    Friend WithEvents Labelbunsan2 As System.Windows.Forms.Label
     Friend WithEvents DLabel As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Label4 As System.Windows.Forms.Label

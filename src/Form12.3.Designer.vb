@@ -162,8 +162,8 @@ Partial Class Form12
         Me.Label141 = New System.Windows.Forms.Label()
         Me.Label142 = New System.Windows.Forms.Label()
         Me.Label143 = New System.Windows.Forms.Label()
-        Me.LabelLalala3 = New System.Windows.Forms.Label()
-        Me.LabelLalala2 = New System.Windows.Forms.Label()
+        Me.Labelbunsan3 = New System.Windows.Forms.Label()
+        Me.Labelbunsan2 = New System.Windows.Forms.Label()
         Me.Label146 = New System.Windows.Forms.Label()
         Me.Labelnyu1 = New System.Windows.Forms.Label()
         Me.Labelnyu2 = New System.Windows.Forms.Label()
@@ -179,7 +179,7 @@ Partial Class Form12
         Me.Label158 = New System.Windows.Forms.Label()
         Me.Labelnyu11 = New System.Windows.Forms.Label()
         Me.Label160 = New System.Windows.Forms.Label()
-        Me.LabelLalala1 = New System.Windows.Forms.Label()
+        Me.Labelbunsan1 = New System.Windows.Forms.Label()
         Me.Label162 = New System.Windows.Forms.Label()
         Me.Label163 = New System.Windows.Forms.Label()
         Me.Label164 = New System.Windows.Forms.Label()
@@ -1809,23 +1809,23 @@ Partial Class Form12
         Me.Label143.TabIndex = 727
         Me.Label143.Text = ")＋"
         '
-        'LabelLalala3
+        'Labelbunsan3
         '
-        Me.LabelLalala3.Location = New System.Drawing.Point(748, 668)
-        Me.LabelLalala3.Name = "LabelLalala3"
-        Me.LabelLalala3.Size = New System.Drawing.Size(50, 16)
-        Me.LabelLalala3.TabIndex = 726
-        Me.LabelLalala3.Text = "35000.99"
-        Me.LabelLalala3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.Labelbunsan3.Location = New System.Drawing.Point(748, 668)
+        Me.Labelbunsan3.Name = "Labelbunsan3"
+        Me.Labelbunsan3.Size = New System.Drawing.Size(50, 16)
+        Me.Labelbunsan3.TabIndex = 726
+        Me.Labelbunsan3.Text = "35000.99"
+        Me.Labelbunsan3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'LabelLalala2
+        'Labelbunsan2
         '
-        Me.LabelLalala2.Location = New System.Drawing.Point(540, 668)
-        Me.LabelLalala2.Name = "LabelLalala2"
-        Me.LabelLalala2.Size = New System.Drawing.Size(50, 16)
-        Me.LabelLalala2.TabIndex = 725
-        Me.LabelLalala2.Text = "35000.99"
-        Me.LabelLalala2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.Labelbunsan2.Location = New System.Drawing.Point(540, 668)
+        Me.Labelbunsan2.Name = "Labelbunsan2"
+        Me.Labelbunsan2.Size = New System.Drawing.Size(50, 16)
+        Me.Labelbunsan2.TabIndex = 725
+        Me.Labelbunsan2.Text = "35000.99"
+        Me.Labelbunsan2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'Label146
         '
@@ -1947,14 +1947,14 @@ Partial Class Form12
         Me.Label160.TabIndex = 710
         Me.Label160.Text = ")"
         '
-        'LabelLalala1
+        'Labelbunsan1
         '
-        Me.LabelLalala1.Location = New System.Drawing.Point(324, 668)
-        Me.LabelLalala1.Name = "LabelLalala1"
-        Me.LabelLalala1.Size = New System.Drawing.Size(50, 16)
-        Me.LabelLalala1.TabIndex = 709
-        Me.LabelLalala1.Text = "35000.99"
-        Me.LabelLalala1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.Labelbunsan1.Location = New System.Drawing.Point(324, 668)
+        Me.Labelbunsan1.Name = "Labelbunsan1"
+        Me.Labelbunsan1.Size = New System.Drawing.Size(50, 16)
+        Me.Labelbunsan1.TabIndex = 709
+        Me.Labelbunsan1.Text = "35000.99"
+        Me.Labelbunsan1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'Label162
         '
@@ -2861,8 +2861,8 @@ Partial Class Form12
         Me.Controls.Add(Me.Label141)
         Me.Controls.Add(Me.Label142)
         Me.Controls.Add(Me.Label143)
-        Me.Controls.Add(Me.LabelLalala3)
-        Me.Controls.Add(Me.LabelLalala2)
+        Me.Controls.Add(Me.Labelbunsan3)
+        Me.Controls.Add(Me.Labelbunsan2)
         Me.Controls.Add(Me.Label146)
         Me.Controls.Add(Me.Labelnyu1)
         Me.Controls.Add(Me.Labelnyu2)
@@ -2878,7 +2878,7 @@ Partial Class Form12
         Me.Controls.Add(Me.Label158)
         Me.Controls.Add(Me.Labelnyu11)
         Me.Controls.Add(Me.Label160)
-        Me.Controls.Add(Me.LabelLalala1)
+        Me.Controls.Add(Me.Labelbunsan1)
         Me.Controls.Add(Me.Label162)
         Me.Controls.Add(Me.Label163)
         Me.Controls.Add(Me.Label164)

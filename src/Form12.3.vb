@@ -155,9 +155,9 @@ Partial Public Class Form12
             Labelnyu12.Text = NumericUpDown2.Value - 1
             Labelnyu13.Text = NumericUpDown3.Value - 1
             Labelnyunyu.Text = NumericUpDown1.Value + NumericUpDown2.Value + NumericUpDown3.Value - 3
-            LabelLalala1.Text = Math.Round((heihouwaBar.Value / (NumericUpDown1.Value - 1)), 2)
-            LabelLalala2.Text = Math.Round((heihouwaBar2.Value / (NumericUpDown2.Value - 1)), 2)
-            LabelLalala3.Text = Math.Round((heihouwaBar3.Value / (NumericUpDown3.Value - 1)), 2)
+            Labelbunsan1.Text = Math.Round((heihouwaBar.Value / (NumericUpDown1.Value - 1)), 2)
+            Labelbunsan2.Text = Math.Round((heihouwaBar2.Value / (NumericUpDown2.Value - 1)), 2)
+            Labelbunsan3.Text = Math.Round((heihouwaBar3.Value / (NumericUpDown3.Value - 1)), 2)
             LabelLelele1.Text = Math.Round((heihouwaBar.Value + heihouwaBar2.Value + heihouwaBar3.Value) / (NumericUpDown1.Value + NumericUpDown2.Value + NumericUpDown3.Value - 3), 2)
             LabelLelele2.Text = Math.Round((heihouwaBar.Value + heihouwaBar2.Value + heihouwaBar3.Value) / (NumericUpDown1.Value + NumericUpDown2.Value + NumericUpDown3.Value - 3), 2)
             LabelLelele3.Text = Math.Round((heihouwaBar.Value + heihouwaBar2.Value + heihouwaBar3.Value) / (NumericUpDown1.Value + NumericUpDown2.Value + NumericUpDown3.Value - 3), 2)
@@ -240,9 +240,9 @@ Partial Public Class Form12
             Dim heihouwa2 As Double = (maebunsanBar2.Value + heihouwaBar2.Value) + (NumericUpDown02.Value * NumericUpDown2.Value) / (NumericUpDown02.Value + NumericUpDown2.Value) * (maeHeikinBar2.Value / 10 - kansokuheikinBar2.Value / 10) * (maeHeikinBar2.Value / 10 - kansokuheikinBar2.Value / 10)
             Dim heihouwa3 As Double = (maebunsanBar3.Value + heihouwaBar3.Value) + (NumericUpDown03.Value * NumericUpDown3.Value) / (NumericUpDown03.Value + NumericUpDown3.Value) * (maeHeikinBar3.Value / 10 - kansokuheikinBar3.Value / 10) * (maeHeikinBar3.Value / 10 - kansokuheikinBar3.Value / 10)
 
-            LabelLalala1.Text = Math.Round(heihouwa1 / kii1, 2)
-            LabelLalala2.Text = Math.Round(heihouwa2 / kii2, 2)
-            LabelLalala3.Text = Math.Round(heihouwa3 / kii3, 2)
+            Labelbunsan1.Text = Math.Round(heihouwa1 / kii1, 2)
+            Labelbunsan2.Text = Math.Round(heihouwa2 / kii2, 2)
+            Labelbunsan3.Text = Math.Round(heihouwa3 / kii3, 2)
             LabelLelele1.Text = Math.Round((heihouwa1 + heihouwa2 + heihouwa3) / kii4, 2)
             LabelLelele2.Text = Math.Round((heihouwa1 + heihouwa2 + heihouwa3) / kii4, 2)
             LabelLelele3.Text = Math.Round((heihouwa1 + heihouwa2 + heihouwa3) / kii4, 2)
@@ -573,7 +573,7 @@ Partial Public Class Form12
 
     End Sub
 
-    Private Sub Label144_Click(sender As Object, e As EventArgs) Handles LabelLalala3.Click
+    Private Sub Labelbunsan3_Click(sender As Object, e As EventArgs) Handles Labelbunsan3.Click
 
     End Sub
 
