@@ -562,18 +562,18 @@ Partial Public Class Form14
 
         Labelmaeshaku2.Text = "***"
 
-        Labelkansokuheikin.Text = CInt(0)
+        Labelkansokuheikin.Text = 0
 
-        Labelkansokuheikin2.Text = CInt(0)
+        Labelkansokuheikin2.Text = 0
 
-        Labelheihouwa.Text = CInt(400)
+        Labelheihouwa.Text = 400
 
-        Labelheihouwa2.Text = CInt(400)
+        Labelheihouwa2.Text = 400
 
         LabelKagen.Text = -100
 
 
-        LabelJogen.Text = CInt(100)
+        LabelJogen.Text = 100
 
 
         LabelmaeKakushin.Text = "***"

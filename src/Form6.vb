@@ -39,7 +39,7 @@ Partial Public Class Form6
     ' 変数宣言
     Private memoryImage As Bitmap   'バッファー
     ' BitBltの定数
-    Private Const SRCCOPY As Integer = CInt(&HCC0020)
+    Private Const SRCCOPY As Integer = &HCC0020
     ''' <summary>
     ''' BitBlt copies a block of pixels from the source device context to the destination one. Both
     ''' handles are raw GDI handles and must stay valid for the whole call. Sizes and offsets are in
