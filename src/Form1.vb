@@ -276,14 +276,13 @@ Public Class Form1
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        Dim manualPath As String = Path.Combine(Application.StartupPath, "BIT_manual.pdf")
-        If File.Exists(manualPath) = False Then
+        If File.Exists(ManualPath) = False Then
             MessageBox.Show("正しくインストールされてないか、または誤って削除された可能性があります", "ファイルが見つかりません")
             Exit Sub
         End If
         ' File.Exists and Process.Start both use the full path of the manual in the program's
         ' folder. Process.Start opens the file with the program associated with .pdf.
-        System.Diagnostics.Process.Start(manualPath)
+        System.Diagnostics.Process.Start(ManualPath)
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click

@@ -279,13 +279,13 @@ Partial Public Class Form10
     End Sub
 
     Private Sub Button4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        If System.IO.File.Exists(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf")) = False Then
+        If System.IO.File.Exists(ManualPath) = False Then
             MessageBox.Show("正しくインストールされてないか、または誤って削除された可能性があります", "ファイルが見つかりません")
 
         Else
             ' Opens the file through its shell association, in the program's folder as the check
             ' above.
-            System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf"))
+            System.Diagnostics.Process.Start(ManualPath)
         End If
     End Sub
     Private Sub Button3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click

@@ -385,11 +385,11 @@ Partial Public Class Form11
     Private Sub Button4_Click_1(sender As Object, e As EventArgs) Handles Button4.Click
         ' The manual is looked up in the program's folder. Process.Start opens the file with its
         ' registered viewer.
-        If Not (System.IO.File.Exists(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf"))) Then
+        If Not (System.IO.File.Exists(ManualPath)) Then
             MessageBox.Show("正しくインストールされてないか、または誤って削除された可能性があります", "ファイルが見つかりません")
             Return
         End If
-        System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf"))
+        System.Diagnostics.Process.Start(ManualPath)
     End Sub
 
     Private Sub Button3_Click_1(sender As Object, e As EventArgs) Handles Button3.Click

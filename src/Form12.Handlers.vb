@@ -411,13 +411,13 @@ Partial Public Class Form12
 
 
         ' The manual is looked up in the executable's folder.
-        If File.Exists(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf")) = False Then
+        If File.Exists(ManualPath) = False Then
             MessageBox.Show("正しくインストールされてないか、または誤って削除された可能性があります", "ファイルが見つかりません")
 
             Return
         End If
         ' The PDF opens in whatever application the shell associates with it.
-        System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf"))
+        System.Diagnostics.Process.Start(ManualPath)
 
 
     End Sub

@@ -152,11 +152,11 @@ Partial Public Class Form13
 
 	Private Sub Button4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
 		' The manual is looked up in the program's folder.
-		If System.IO.File.Exists(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf")) = False Then
+		If System.IO.File.Exists(ManualPath) = False Then
 			System.Windows.Forms.MessageBox.Show("正しくインストールされてないか、または誤って削除された可能性があります", "ファイルが見つかりません")
 			Exit Sub
 		End If
-		System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf"))
+		System.Diagnostics.Process.Start(ManualPath)
 	End Sub
 
 	Private Sub Button3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click

@@ -409,8 +409,8 @@ Partial Public Class Form14
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
 
         ' The manual is looked up in the program's folder.
-        If File.Exists(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf")) Then
-            System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf"))
+        If File.Exists(ManualPath) Then
+            System.Diagnostics.Process.Start(ManualPath)
         Else
             MessageBox.Show("正しくインストールされてないか、または誤って削除された可能性があります", "ファイルが見つかりません")
 

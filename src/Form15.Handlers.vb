@@ -424,12 +424,12 @@ Partial Public Class Form15
 
     Private Sub Button4_Click_1(sender As Object, e As EventArgs) Handles Button4.Click
         '取説
-        If IO.File.Exists(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf")) = False Then
+        If IO.File.Exists(ManualPath) = False Then
             MessageBox.Show("正しくインストールされてないか、または誤って削除された可能性があります", "ファイルが見つかりません")
             Exit Sub
         End If
         ' Process.Start on a document opens it with the application associated with .pdf files.
-        Process.Start(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf"))
+        Process.Start(ManualPath)
     End Sub
 
     Private Sub Button3_Click_1(sender As Object, e As EventArgs) Handles Button3.Click

@@ -332,7 +332,7 @@ Public Class Form2
 
     Private Sub Button4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Dim FilePath As String
-        FilePath = IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf")
+        FilePath = ManualPath
         ' The manual is looked up in the program's folder.
         If System.IO.File.Exists(FilePath) = False Then
             System.Windows.Forms.MessageBox.Show _

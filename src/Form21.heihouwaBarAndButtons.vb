@@ -21,13 +21,13 @@ Partial Public Class Form21
 
     Private Sub Button5_Click(sender As System.Object, e As System.EventArgs) Handles Button5.Click
         ' The manual is looked up in the executable's folder, whatever the working directory.
-        If System.IO.File.Exists(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf")) = False Then
+        If System.IO.File.Exists(ManualPath) = False Then
             MessageBox.Show("正しくインストールされてないか、または誤って削除された可能性があります",
                             "ファイルが見つかりません")
         Else
             ' Starting a document path opens it in whatever program Windows associates with .pdf
             ' files. If no program is associated, this call fails.
-            System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf"))
+            System.Diagnostics.Process.Start(ManualPath)
         End If
     End Sub
 

@@ -300,10 +300,10 @@ Public Class Form3
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         ' The manual is looked up in the program's folder. Process.Start opens the file with its
         ' associated viewer.
-        If System.IO.File.Exists(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf")) = False Then
+        If System.IO.File.Exists(ManualPath) = False Then
             MessageBox.Show("正しくインストールされてないか、または誤って削除された可能性があります", "ファイルが見つかりません")
         Else
-            System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf"))
+            System.Diagnostics.Process.Start(ManualPath)
         End If
     End Sub
 

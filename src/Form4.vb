@@ -460,14 +460,13 @@ Public Class Form4
 
         ' The manual is looked up in the executable's folder, not the process's current
         ' directory.
-        Dim manualPath As String = System.IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf")
-        If Not System.IO.File.Exists(manualPath) Then
+        If Not System.IO.File.Exists(ManualPath) Then
             MessageBox.Show("正しくインストールされてないか、または誤って削除された可能性があります", "ファイルが見つかりません")
             Return
         End If
 
         ' Process.Start on a document opens it with the shell's associated viewer.
-        Dim myprocess As System.Diagnostics.Process = System.Diagnostics.Process.Start(manualPath)
+        Dim myprocess As System.Diagnostics.Process = System.Diagnostics.Process.Start(ManualPath)
 
     End Sub
 

@@ -297,11 +297,11 @@ Partial Public Class Form6
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
 
         ' The manual is looked up in the executable's folder.
-        If Not System.IO.File.Exists(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf")) Then
+        If Not System.IO.File.Exists(ManualPath) Then
             MessageBox.Show("正しくインストールされてないか、または誤って削除された可能性があります", "ファイルが見つかりません")
             Exit Sub
         End If
-        System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf"))
+        System.Diagnostics.Process.Start(ManualPath)
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click

@@ -49,8 +49,8 @@ Partial Public Class Form9
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         ' The manual is looked up in the executable's folder. Process.Start opens the file with
         ' the program associated with .pdf.
-        If System.IO.File.Exists(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf")) Then
-            System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf"))
+        If System.IO.File.Exists(ManualPath) Then
+            System.Diagnostics.Process.Start(ManualPath)
         Else
             MessageBox.Show("正しくインストールされてないか、または誤って削除された可能性があります", "ファイルが見つかりません")
         End If

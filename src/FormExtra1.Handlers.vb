@@ -179,10 +179,10 @@ Partial Public Class FormExtra1
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
 
         ' The manual is looked up in the program's folder.
-        If IO.File.Exists(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf")) = False Then
+        If IO.File.Exists(ManualPath) = False Then
             MessageBox.Show("正しくインストールされてないか、または誤って削除された可能性があります", "ファイルが見つかりません")
         Else
-            System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf"))
+            System.Diagnostics.Process.Start(ManualPath)
         End If
 
     End Sub

@@ -248,14 +248,14 @@ Public Class FormExtra2
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         '説明書のファイルがあるか調べる
-        If System.IO.File.Exists(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf")) = False Then
+        If System.IO.File.Exists(ManualPath) = False Then
             System.Windows.Forms.MessageBox.Show( _
              "正しくインストールされてないか、または誤って削除された可能性があります", _
              "ファイルが見つかりません")
             Return
         End If
         '説明書を開く
-        System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf"))
+        System.Diagnostics.Process.Start(ManualPath)
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click

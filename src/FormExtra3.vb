@@ -235,12 +235,12 @@ Public Class FormExtra3
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         ' The manual is looked up in the program's folder.
-        If Not System.IO.File.Exists(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf")) Then
+        If Not System.IO.File.Exists(ManualPath) Then
             MessageBox.Show( _
                         "正しくインストールされてないか、または誤って削除された可能性があります", _
                         "ファイルが見つかりません")
         Else
-            System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf"))
+            System.Diagnostics.Process.Start(ManualPath)
         End If
 
     End Sub

@@ -175,7 +175,7 @@ Public Class Formln1
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        Dim fileName As String = IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf")
+        Dim fileName As String = ManualPath
         If System.IO.File.Exists(fileName) = False Then
             System.Windows.Forms.MessageBox.Show( _
                 "正しくインストールされてないか、" + _

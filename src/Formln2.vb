@@ -214,12 +214,12 @@ Partial Public Class Formln2
     ByVal e As System.EventArgs) Handles Button4.Click
 
         ' The manual is looked up in the program's folder.
-        If System.IO.File.Exists(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf")) = False Then
+        If System.IO.File.Exists(ManualPath) = False Then
             MessageBox.Show("正しくインストールされてないか、または誤って削除された可能性があります", "ファイルが見つかりません")
             Return
         Else
             ' Process.Start opens the file with whatever application is associated with it.
-            System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf"))
+            System.Diagnostics.Process.Start(ManualPath)
         End If
 
     End Sub

@@ -30,6 +30,9 @@ Module Module1
     Public FEX2 As New FormExtra2
     Public FEX3 As New FormExtra3
 
+    ''' The manual, looked up in the program's folder whatever the working directory.
+    Public ReadOnly ManualPath As String = IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf")
+
     ''' <summary>
     ''' STAThread is required by Windows Forms dialogs. The splash screen runs modally first, and
     ''' Sagyo becomes the main form after it ends, unless Quit ended it.

@@ -113,13 +113,13 @@ Public Class Sagyo
 
     Private Sub refButton1_Click(sender As Object, e As EventArgs) Handles refButton1.Click
         ' The manual is looked up in the executable's folder, whatever the working directory.
-        If System.IO.File.Exists(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf")) = False Then
+        If System.IO.File.Exists(ManualPath) = False Then
             ' When the file is missing, only the message is shown and nothing is launched.
             Call MessageBox.Show("正しくインストールされてないか、または誤って削除された可能性があります", "ファイルが見つかりません")
         Else
             ' On .NET Framework, Process.Start with a document name uses shell execution, so the
             ' PDF opens in the user's default handler for that file type.
-            Call Process.Start(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf"))
+            Call Process.Start(ManualPath)
 
         End If
     End Sub
@@ -129,28 +129,28 @@ Public Class Sagyo
     ''' of these handlers.
     ''' </summary>
     Private Sub refButton2_Click(sender As Object, e As EventArgs) Handles refButton2.Click
-        If System.IO.File.Exists(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf")) = False Then
+        If System.IO.File.Exists(ManualPath) = False Then
             Call MessageBox.Show("正しくインストールされてないか、または誤って削除された可能性があります", "ファイルが見つかりません")
         Else
-            Call Process.Start(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf"))
+            Call Process.Start(ManualPath)
 
         End If
     End Sub
 
     Private Sub refButton3_Click(sender As Object, e As EventArgs) Handles refButton3.Click
-        If System.IO.File.Exists(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf")) = False Then
+        If System.IO.File.Exists(ManualPath) = False Then
             Call MessageBox.Show("正しくインストールされてないか、または誤って削除された可能性があります", "ファイルが見つかりません")
         Else
-            Call Process.Start(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf"))
+            Call Process.Start(ManualPath)
 
         End If
     End Sub
 
     Private Sub refButton4_Click(sender As Object, e As EventArgs) Handles refButton4.Click
-        If System.IO.File.Exists(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf")) = False Then
+        If System.IO.File.Exists(ManualPath) = False Then
             Call MessageBox.Show("正しくインストールされてないか、または誤って削除された可能性があります", "ファイルが見つかりません")
         Else
-            Call Process.Start(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf"))
+            Call Process.Start(ManualPath)
 
         End If
     End Sub
@@ -173,10 +173,10 @@ Public Class Sagyo
     End Sub
 
     Private Sub refButton5_Click(sender As Object, e As EventArgs) Handles refButton5.Click
-        If System.IO.File.Exists(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf")) = False Then
+        If System.IO.File.Exists(ManualPath) = False Then
             Call MessageBox.Show("正しくインストールされてないか、または誤って削除された可能性があります", "ファイルが見つかりません")
         Else
-            Call Process.Start(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf"))
+            Call Process.Start(ManualPath)
 
         End If
     End Sub
@@ -185,10 +185,10 @@ Public Class Sagyo
     ''' refButton6 is also created with Visible = False.
     ''' </summary>
     Private Sub refButton6_Click(sender As Object, e As EventArgs) Handles refButton6.Click
-        If System.IO.File.Exists(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf")) = False Then
+        If System.IO.File.Exists(ManualPath) = False Then
             Call MessageBox.Show("正しくインストールされてないか、または誤って削除された可能性があります", "ファイルが見つかりません")
         Else
-            Call Process.Start(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf"))
+            Call Process.Start(ManualPath)
 
         End If
     End Sub
@@ -405,10 +405,10 @@ Public Class Sagyo
     ''' This is the regression tab's manual button. It repeats the refButton1 logic.
     ''' </summary>
     Private Sub refButton7_Click(sender As Object, e As EventArgs) Handles refButton7.Click
-        If System.IO.File.Exists(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf")) = False Then
+        If System.IO.File.Exists(ManualPath) = False Then
             Call MessageBox.Show("正しくインストールされてないか、または誤って削除された可能性があります", "ファイルが見つかりません")
         Else
-            Call Process.Start(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf"))
+            Call Process.Start(ManualPath)
         End If
     End Sub
 
@@ -436,10 +436,10 @@ Public Class Sagyo
     ''' Button25 is the log-normal tab's manual button despite its generic name.
     ''' </summary>
     Private Sub Button25_Click(sender As Object, e As EventArgs) Handles Button25.Click
-        If System.IO.File.Exists(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf")) = False Then
+        If System.IO.File.Exists(ManualPath) = False Then
             Call MessageBox.Show("正しくインストールされてないか、または誤って削除された可能性があります", "ファイルが見つかりません")
         Else
-            Call Process.Start(IO.Path.Combine(Application.StartupPath, "BIT_manual.pdf"))
+            Call Process.Start(ManualPath)
         End If
     End Sub
 
