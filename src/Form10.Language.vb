@@ -3,8 +3,8 @@ Partial Public Class Form10
 
     ''' <summary>
     ''' Switches the form between the Japanese and English layouts, with count as the state. When
-    ''' count is 0 it applies Japanese and becomes 1. When count is 1 it applies English and becomes
-    ''' 2. Any other value resets count to 0 and applies Japanese. count starts at 1, so the first
+    ''' count is 0 it applies Japanese and becomes 1. When count is 1 it applies English and goes
+    ''' back to 0. Any other value only resets count to 0. count starts at 1, so the first
     ''' click applies English. The Japanese branch sets Location, Size, Font and
     ''' Text. The English branch mostly sets Font and Text, so it relies on the positions already in
     ''' place.
@@ -692,7 +692,7 @@ Partial Public Class Form10
             ' For the English layout only the three bars get new coordinates. Every other control
             ' keeps the Location and Size it had before, whether set by the designer or by the
             ' Japanese branch.
-            count += 1
+            count = 0
             switch.Text = "JPN/EN"
             Label15.Font = New Font("MS UI Gothic", 11.25!, FontStyle.Regular, GraphicsUnit.Point, CType(128, Byte))
             Label15.Text = "Select one of the following"
@@ -882,10 +882,8 @@ Partial Public Class Form10
             Panel5.Visible = True
             Me.Text = "Inference of the variance of three normal populations (where the three groups' variances are unknown but their equality is known."
         Else
-            ' Runs when count is 2 or any other value. It resets count to 0 and applies the
-            ' Japanese layout at once.
+            ' Runs when count is neither 0 nor 1. It only resets count to 0.
             count = 0
-            switch_Click(sender, e)
         End If
     End Sub
 

@@ -540,8 +540,8 @@ L0:
     End Sub
     ''' <summary>
     ''' The language cycle works as follows. At 0, the Japanese texts are set and count moves to 1.
-    ''' At 1, the starting value, the English texts are set and count moves to 2. At 2, count resets
-    ''' to 0 and the Japanese texts are set at once.
+    ''' At 1, the starting value, the English texts are set and count moves back to 0. Any other
+    ''' value only resets count to 0.
     ''' </summary>
     Dim count As Integer = 1
     Private Sub switch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles switch.Click
@@ -777,10 +777,9 @@ L0:
 
                 Me.Text = "Inference of μ1-μ2 (where σ1^2 = σ2^2 = σ^2 and σ^2 is known)  N1(μ1, σ^2) and N2(μ2, σ^2) : Normal distribution, μ1, μ2: mean, σ^" & _
                     "2: variance)"
-                count += 1
+                count = 0
             Else
                 count = 0
-                switch_Click(sender, e)
             End If
 
         End If

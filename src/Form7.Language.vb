@@ -4,8 +4,8 @@ Partial Public Class Form7
     '表示文字言語切換
     Private Sub switch_Click(sender As Object, e As EventArgs) Handles switch.Click
         ' Cycle on the form field count, which starts at 1. At 0 it shows Japanese and moves to 1;
-        ' at 1 it shows English and moves to 2; any other value takes the reset path below, which
-        ' shows Japanese at once. Each branch
+        ' at 1 it shows English and moves back to 0; any other value takes the reset path below.
+        ' Each branch
         ' rewrites only the properties it lists. A property set in one branch and not the other
         ' keeps its last value after switching back.
         If count = 0 Then
@@ -863,16 +863,14 @@ Partial Public Class Form7
             ' each branch replaces the other's title.
             Text = "Inference of μ1-μ2 (where σ1^2 ≠ σ2^2,　σ1^2 and σ2^2 are unknown).  N1(μ1, σ^2) and N2(μ2, σ^2" + _
     ") : Normal distribution, μ1 and μ2: mean, σ1^2 and σ2^2: variance)"
-            ' The English branch increments count only after every assignment has run. If any
-            ' assignment throws, count stays at 1 and the next click repeats the English branch
-            ' instead of resetting. The Japanese branch increments first, so a failure part-way
-            ' through it still advances to 1.
-            count = count + 1
-        Else
-            ' A click with count at 2 (or any value other than 0 or 1) sets count back to 0 and
-            ' runs the Japanese branch at once, so one click returns from English to Japanese.
+            ' The English branch resets count only after every assignment has run. If any
+            ' assignment throws, count stays at 1 and the next click repeats the English branch.
+            ' The Japanese branch advances count first, so a failure part-way through it still
+            ' moves to 1.
             count = 0
-            switch_Click(sender, e)
+        Else
+            ' A click with any value other than 0 or 1 only sets count back to 0.
+            count = 0
         End If
     End Sub
 
