@@ -125,10 +125,6 @@ Public Class Formln1
             LabelJogen.Text = TrackBarJogen.Value * 1
         Next i
 
-        ' Bin 1 is left out of the drawn curve and the range sum, so PriorCount, already summed,
-        ' drops it too.
-        PriorCount = PriorCount - PreHis(1)
-        PreHis(1) = 0
         For i = 0 To 500
 
             ' The curve peak maps to y=50 and zero to y=300, matching Panel1 and Panel2. Example:
@@ -149,7 +145,8 @@ Public Class Formln1
 
         Dim y As Integer
         Dim PostiorKakuritu As Double = 0
-        ' Inclusive range. The lower bound can be 0, and PreHis(0) is 0, so it adds nothing.
+        ' Inclusive range. The lower bound can be 0, and PreHis(0) is 0, so it adds nothing; bin 1
+        ' counts here as it does in PriorCount.
         For y = TrackBarKagen.Value To TrackBarJogen.Value
 
             PostiorKakuritu = PostiorKakuritu + PreHis(y) * 1

@@ -98,9 +98,10 @@ Public Class FiguresTests
     End Sub
 
     ' Formln1 at its defaults (n = 5, z = 1, s² = 1): the range 0 to 500 holds all but the far
-    ' tail, so its probability is near 1.
+    ' tail, so its probability is near 1. The density at i is (4 + 5(ln i - 1)²)^(-5/2)/i up to a
+    ' constant, so bins 1 and 2 hold 0.004115 + 0.011831 of the 10000-bin sum 0.037052: 0.4304.
     <Fact>
-    Sub Formln1FullRangeIsNearOne()
+    Sub Formln1RangeProbability()
         UI.Run(Sub()
                    Dim f = Module1.Fln1
                    UI.Show(f)
@@ -108,6 +109,10 @@ Public Class FiguresTests
                    f.Button5.PerformClick()
                    UI.Pump()
                    Assert.InRange(CDbl(f.LabelPost.Text), 0.999, 1)
+                   f.TrackBarJogen.Value = 2
+                   UI.Pump()
+                   Assert.Equal("0.4304", f.LabelPost.Text)
+                   f.Button5.PerformClick()
                    f.Hide()
                End Sub)
     End Sub
