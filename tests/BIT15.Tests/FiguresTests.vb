@@ -258,6 +258,14 @@ Public Class FiguresTests
                    f.kansokuheikinBar2.Value = 300
                    Assert.True(f.LabelAt.Visible)
                    f.ButtonReSet.PerformClick()
+                   ' Mode c, n = 3, S = 2: the view 0.5..2.5 holds the flank at 0.38 of a 0.82 peak, drawn
+                   ' 116 px high, so choosing the mode hides the notice that the old axis showed.
+                   f.HScrollBar1.Value = 150
+                   f.keisanBar1.Value = 2
+                   Assert.True(f.LabelAt.Visible)
+                   f.RadioButton3.PerformClick()
+                   Assert.False(f.LabelAt.Visible)
+                   f.ButtonReSet.PerformClick()
                    f.Hide()
                End Sub)
     End Sub
