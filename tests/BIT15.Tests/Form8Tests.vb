@@ -120,7 +120,7 @@ Public Class Form8Tests
     End Sub
 
     ' The language switch leaves the bound labels at the upper bar's value: scale 4 (sc = 0.2), bar
-    ' at 5, bound 5・0.2 = 1 in Japanese and in English.
+    ' at 5, bound 5・0.2 = 1 in Japanese and in English; the English posterior row says posterior.
     <Fact>
     Sub SwitchKeepsTheBoundLabels()
         UI.Run(Sub()
@@ -136,6 +136,7 @@ Public Class Form8Tests
                        For Each l In {f.LabelJogen, f.Label201, f.Label203}
                            Assert.Equal("1", l.Text)
                        Next
+                       If k = 1 Then Assert.StartsWith("⇒In posterior", f.Label58.Text)
                    Next
                    f.Button5.PerformClick()
                    f.Hide()
